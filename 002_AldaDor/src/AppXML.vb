@@ -135,9 +135,10 @@ Public Class AppXML
             Dim iStep As Integer = 0
 
             While Not sr.EndOfStream
-                ' WriteLine ends each record with vbCrLf, so the text ends with an empty element.
-                ' Three records split into four elements, and g.Maximum becomes 3.
-                sa = Split(sr.ReadToEnd, vbCrLf)
+                ' WriteLine ends each record with a line end (vbCrLf or a bare vbLf), so the text
+                ' ends with an empty element. Three records split into four elements, and
+                ' g.Maximum becomes 3.
+                sa = Split(Replace(sr.ReadToEnd, vbCrLf, vbLf), vbLf)
                 g.Maximum = sa.Length - 1
                 For Each s In sa
                     sa2 = Split(s, ",")
@@ -444,8 +445,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         ' This call reads up to sa2(19), the last field
                                         ' SaveOfflineLog writes. A line with fewer than 20 fields
-                                        ' throws and is kept. sa2(11) is passed both as a number
-                                        ' and as text, so it must be numeric.
+                                        ' throws and is kept.
                                         objRti.ShipRTINoTrailerScanner(sa2(1), _
                                                                             CLng(sa2(2)), _
                                                                             CLng(sa2(16)), _
@@ -453,16 +453,16 @@ Public Class AppXML
                                                                             CLng(sa2(10)), _
                                                                             CLng(sa2(11)), _
                                                                             sa2(4), _
-                                                                            sa2(11), _
+                                                                            sa2(12), _
                                                                             sa2(3), _
-                                                                            CLng(sa2(12)), _
                                                                             CLng(sa2(13)), _
+                                                                            CLng(sa2(14)), _
                                                                             CLng(sa2(5)), _
                                                                             CLng(sa2(6)), _
                                                                             strstatus, _
                                                                             "ShipRTINoTrailer_Scanner", _
                                                                             "OfflineMode_Scanner", _
-                                                                            sa2(7), False, CLng(sa2(14)), sa2(8), CLng(sa2(17)), sa2(18), CInt(sa2(19)), "")
+                                                                            sa2(7), False, CLng(sa2(15)), sa2(8), CLng(sa2(17)), sa2(18), CInt(sa2(19)), "")
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -478,16 +478,16 @@ Public Class AppXML
                                                                             CLng(sa2(10)), _
                                                                             CLng(sa2(11)), _
                                                                             sa2(4), _
-                                                                            sa2(11), _
+                                                                            sa2(12), _
                                                                             sa2(3), _
-                                                                            CLng(sa2(12)), _
                                                                             CLng(sa2(13)), _
+                                                                            CLng(sa2(14)), _
                                                                             CLng(sa2(5)), _
                                                                             CLng(sa2(6)), _
                                                                             strstatus, _
                                                                             "ShipRTINoTrailer_Scanner", _
                                                                             "OfflineMode_Scanner", _
-                                                                            sa2(7), False, CLng(sa2(14)), sa2(8), CLng(sa2(17)), sa2(18), CInt(sa2(19)), "")
+                                                                            sa2(7), False, CLng(sa2(15)), sa2(8), CLng(sa2(17)), sa2(18), CInt(sa2(19)), "")
                                     End If
                             End Select
 skip:

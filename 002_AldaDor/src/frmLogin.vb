@@ -172,6 +172,7 @@ Public Class frmLogin
                     dtServiceCategoryList = ws.POCategoryList(m_strAccessID, "", "POCategoryList_Scanner", "Login_Scanner", txtUsername.Text)
                     dtTrailerSizeList = ws.TrailerSizeList(m_strAccessID, "", "TrailerSizeList_Scanner", "Login_Scanner", txtUsername.Text) 'get trailer size
                     dtShipMethodList = ws.ShipMethodList(m_strAccessID, "", "ShipMethodList_Scanner", "Login_Scanner", txtUsername.Text)
+                    dtFreightTermsList = ws.FreightTermsList(m_strAccessID, "", "FreightTermsList_Scanner", "Login_Scanner", txtUsername.Text)
                     dtShipTypeList = ws.GetFilteredList(m_strAccessID, "ShipmentTypes", "", 0, 0, 0, 0, Nothing, "", "Login_Scanner", txtUsername.Text)
 
                     ' Puts a blank entry with ID 0 at index 0, ahead of the server rows. This
@@ -366,6 +367,7 @@ Public Class frmLogin
                     dtServiceCategoryList = ws.POCategoryList(m_strAccessID, "", "POCategoryList_Scanner", "Login_Scanner", txtUsername.Text)
                     dtTrailerSizeList = ws.TrailerSizeList(m_strAccessID, "", "TrailerSizeList_Scanner", "Login_Scanner", txtUsername.Text) 'get trailer size
                     dtShipMethodList = ws.ShipMethodList(m_strAccessID, "", "ShipMethodList_Scanner", "Login_Scanner", txtUsername.Text)
+                    dtFreightTermsList = ws.FreightTermsList(m_strAccessID, "", "FreightTermsList_Scanner", "Login_Scanner", txtUsername.Text)
                     dtShipTypeList = ws.GetFilteredList(m_strAccessID, "ShipmentTypes", "", 0, 0, 0, 0, Nothing, "", "Login_Scanner", txtUsername.Text)
 
                     ' Same blank first entry as in the test-mode branch, on the same lists.

@@ -510,7 +510,7 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
             ' Offline mode queues a RECEIVETRAILERCOMPLETE entry instead of calling the service,
             ' and an empty sResult again means success.
             If m_bWorkOffline Then
-                If AppXML.SaveOfflineLog("RECEIVETRAILERCOMPLETE", m_strAccessID, cbTrailers.SelectedValue, "", "", m_lLocationID, m_lDeviceID, m_strUsername, "", "", "", "", "", "", "", 0, 0, "", 0) Then
+                If AppXML.SaveOfflineLog("RECEIVETRAILERCOMPLETE", m_strAccessID, cbTrailers.SelectedValue, "", "0", m_lLocationID, m_lDeviceID, m_strUsername, "0", "", "", "", "", "", "", 0, 0, "", 0) Then
                     sResult = ""
                 Else
                     sResult = m_sLanguageCannotSaveToOfflineMode

@@ -126,6 +126,7 @@ Public Class frmReceive4
                         wp.Credentials = System.Net.CredentialCache.DefaultCredentials
                         prod.Proxy = wp
                     End If
+                    prod.ReceiveRTILocationWithDockScanner(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, bIsNotBundle, bIsBundle, m_lLocationID, m_lDeviceID, sWarningMsg, sErrMsg, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "", txTrailer.Text, cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
                 End If
             End If
             ' An empty sErrMsg counts as success even when the service returned a warning. The
@@ -604,6 +605,7 @@ ReadFailed:
                         wp.Credentials = System.Net.CredentialCache.DefaultCredentials
                         prod.Proxy = wp
                     End If
+                    prod.ReceiveRTILocationWithDockScannerComplete(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, 0, 0, m_lLocationID, m_lDeviceID, "", sErrMsg, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "", txTrailer.Text, cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
                 End If
 
             End If

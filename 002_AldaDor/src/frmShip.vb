@@ -782,7 +782,7 @@ Public Class frmShip
                         myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
                         rtiWSSCAN.Proxy = myProxy
                     End If
-                    rtiWSSCAN.ShipmentComplete(m_strAccessID, m_lLocationID, m_lShippingID, m_lDeviceID, strErrMsg, "ShipmentComplete_Scanner", "frmShip_Scanner", m_strUsername)
+                    rtiWSSCAN.ShipmentComplete(m_strAccessID, m_lLocationID, m_lShippingID, m_lDeviceID, strErrMsg, "ShipmentComplete_Scanner", "frmShip_Scanner", m_strUsername, "", "", "0" + Trim(tbWeightNbr.Text), "")
                 Else
                     Dim rtiWSSCAN As New DRASADEX.ReusablesWS()
                     If m_bUseProxy = True Then
@@ -790,7 +790,7 @@ Public Class frmShip
                         myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
                         rtiWSSCAN.Proxy = myProxy
                     End If
-                    rtiWSSCAN.ShipmentComplete(m_strAccessID, m_lLocationID, m_lShippingID, m_lDeviceID, strErrMsg, "ShipmentComplete_Scanner", "frmShip_Scanner", m_strUsername)
+                    rtiWSSCAN.ShipmentComplete(m_strAccessID, m_lLocationID, m_lShippingID, m_lDeviceID, strErrMsg, "ShipmentComplete_Scanner", "frmShip_Scanner", m_strUsername, "", "", "0" + Trim(tbWeightNbr.Text), "")
                 End If
 
 

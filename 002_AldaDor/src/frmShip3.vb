@@ -423,6 +423,8 @@ Public Class frmShip3
             GetCarriers()
             GetShipMethods()
             GetShipTypes()
+            GetFreightTerms()
+            GetTrailerSizes()
             GetPickUpLocations()
 
             btnCounter.Text = 0

@@ -46,7 +46,7 @@ namespace Intermec.Device.IO
             Num0 = 0x01, Num1 = 0x02, Num2 = 0x04,
             Num3 = 0x08, Num4 = 0x10, Num5 = 0x20,
             Num6 = 0x40, Num7 = 0x80, Num8 = 0x0100,
-            Num9 = 0x020B, Num10 = 0x0400, Num11 = 0x0800,
+            Num9 = 0x0200, Num10 = 0x0400, Num11 = 0x0800,
             Num12 = 0x1000, Num13 = 0x2000, Num14 = 0x4000,
             Num15 = 0x8000
         }
@@ -257,17 +257,17 @@ namespace Intermec.Device.IO
 			}
 		}
 		/// <summary>
-		/// Relay 9 (0x0020B), true=ON, false=OFF
+		/// Relay 9 (0x00200), true=ON, false=OFF
 		/// </summary>
 		public bool Relay9
 		{
 			get
 			{
-				if( (iRelays & 0x20B) >0 ){return true;}
+				if( (iRelays & 0x200) >0 ){return true;}
 				else{return false;}
 			}
 			set{
-				SetRelay( 0x20B,value);
+				SetRelay( 0x200,value);
 			}
 		}
 		/// <summary>
@@ -449,7 +449,7 @@ namespace Intermec.Device.IO
 			}
 		}
 		/// <summary>
-		/// Gets the value of optoSensor 9, (0x0020B)
+		/// Gets the value of optoSensor 9, (0x00200)
 		/// </summary>
 		public bool Opto9
 		{
@@ -569,6 +569,8 @@ namespace Intermec.Device.IO
 			// Change events are marshalled to the UI through this control, so the component should
 			// be constructed on the UI thread.
 			FormsCtrl = new Control();
+			// Invoke needs the window handle; reading it creates it on this thread.
+			IntPtr hWnd = FormsCtrl.Handle;
 
 			// If the driver DLL is absent, the first status assignment throws, and construction
 			// stops there.

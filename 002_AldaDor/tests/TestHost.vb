@@ -1,0 +1,175 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms the way a user does: on one UI thread, against the web-service
+''' stand-in started in-process, with message boxes and modal dialogs answered by the test.
+''' </summary>
+Public Module TestHost
+
+    Public Const ServicePort As Integer = 18765
+    ''' <summary>Texts of the message boxes shown since the last Reset, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>Answers for the next message boxes; without one, Yes or OK is pressed.</summary>
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+    ''' <summary>Each modal form is offered to these until one returns True (it closed it).</summary>
+    Public ReadOnly DialogHandlers As New List(Of Func(Of Form, Boolean))
+
+    Private ReadOnly queue As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private uiThread As Thread
+    Private watcher As System.Windows.Forms.Timer
+    Private host As ReusablesService.ServiceHost
+
+    Public ReadOnly Property Service As ReusablesService.ServiceHost
+        Get
+            If host Is Nothing Then host = ReusablesService.ServiceHost.Start(ServicePort)
+            Return host
+        End Get
+    End Property
+
+    Public ReadOnly Property ScanFeed As String
+        Get
+            Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "scanfeed.txt")
+        End Get
+    End Property
+
+    ''' <summary>Runs the action on the UI thread and rethrows what it threw.</summary>
+    Public Sub OnUi(action As Action)
+        SyncLock queue
+            If uiThread Is Nothing Then
+                Environment.SetEnvironmentVariable("ALDADOR_SCAN_FEED", ScanFeed)
+                Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
+                uiThread = New Thread(AddressOf UiLoop) With {.IsBackground = True}
+                uiThread.SetApartmentState(ApartmentState.STA)
+                uiThread.Start()
+            End If
+        End SyncLock
+        Dim err As Exception = Nothing
+        Using done As New ManualResetEventSlim()
+            queue.Add(Sub()
+                          Try
+                              action()
+                          Catch ex As Exception
+                              err = ex
+                          Finally
+                              done.Set()
+                          End Try
+                      End Sub)
+            done.Wait()
+        End Using
+        If err IsNot Nothing Then Throw New Exception(err.GetType().Name & ": " & err.Message, err)
+    End Sub
+
+    Private Sub UiLoop()
+        watcher = New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler watcher.Tick, AddressOf AnswerDialogs
+        watcher.Start()
+        For Each a In queue.GetConsumingEnumerable()
+            a()
+        Next
+    End Sub
+
+    Private Sub AnswerDialogs(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                If f.DialogResult <> DialogResult.None Then Continue For
+                Dim text As String = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                Messages.Add(text)
+                Dim buttons = CType(f.GetType().GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), MessageBoxButtons)
+                If Answers.Count > 0 Then
+                    f.DialogResult = Answers.Dequeue()
+                ElseIf buttons = MessageBoxButtons.YesNo Or buttons = MessageBoxButtons.YesNoCancel Then
+                    f.DialogResult = DialogResult.Yes
+                ElseIf buttons = MessageBoxButtons.RetryCancel Then
+                    f.DialogResult = DialogResult.Cancel
+                Else
+                    f.DialogResult = DialogResult.OK
+                End If
+            ElseIf f.Modal Then
+                For Each handler In DialogHandlers.ToList()
+                    If handler(f) Then Exit For
+                Next
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the UI thread handle its messages (scans, timers) for a while.</summary>
+    Public Sub Pump(Optional ms As Integer = 300)
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While DateTime.Now < until
+    End Sub
+
+    ''' <summary>Feeds a barcode to the scanner stand-in and lets the form handle it.</summary>
+    Public Sub Scan(barcode As String)
+        File.AppendAllText(ScanFeed, barcode & vbLf)
+        Pump(600)
+    End Sub
+
+    ''' <summary>Closes every open form and clears the answers, logs and offline state.</summary>
+    Public Sub Reset()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Messages.Clear()
+        Answers.Clear()
+        DialogHandlers.Clear()
+        m_bWorkOffline = False
+        For Each f In Directory.GetFiles(".", "*WAVEReusables_*log*.txt")
+            File.Delete(f)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Starts the program as Sub Main does, with the device family and the proxy setting that
+    ''' the start command writes, and logs in through the login screen. Returns the login form;
+    ''' the workbook it opened is OpenForm(Of frmWorkbook)().
+    ''' </summary>
+    Public Function Login(Optional user As String = "demo", Optional password As String = "demo", Optional accessID As String = "DEMO", Optional oem As String = "HONEYWELL", Optional model As String = "") As frmLogin
+        Dim proxy = Service
+        Reset()
+        Environment.SetEnvironmentVariable("ALDADOR_OEM", oem)
+        Environment.SetEnvironmentVariable("ALDADOR_MODEL", model)
+        Dim prefix As String = Select_Prefix(oem)
+        File.WriteAllText(prefix & "WAVEReusables_appconfig.xml",
+            "<Configuration><Section Name=""Database"">" &
+            "<Key Name=""AccessID"" Value=""""/><Key Name=""UseProxy"" Value=""True""/>" &
+            "<Key Name=""ProxyURL"" Value=""http://127.0.0.1:" & ServicePort & """/>" &
+            "<Key Name=""BeepVolume"" Value=""3""/><Key Name=""BeepFrequency"" Value=""1500""/><Key Name=""BeepDuration"" Value=""500""/>" &
+            "</Section></Configuration>")
+        Dim login As New frmLogin
+        login.Show()
+        Pump(100)
+        login.txtAccessID.Text = accessID
+        login.txtUsername.Text = user
+        login.txtPassword.Text = password
+        login.btnLogin.PerformClick()
+        Pump(200)
+        Return login
+    End Function
+
+    Private Function Select_Prefix(oem As String) As String
+        Select Case UCase(oem)
+            Case "HONEYWELL", "HHP" : Return "ipsm\"
+            Case "MICROSOFT DEVICEEMULATOR" : Return "Temp\"
+            Case "SYMBOL MC9090G", "MOTOROLA MC9190G", "MOTOROLA MC95", "MOTOROLA MC92N0G" : Return "Application\"
+            Case Else : Return "Flash File Store\"
+        End Select
+    End Function
+
+    ''' <summary>The open form of the given type, Nothing when there is none.</summary>
+    Public Function OpenForm(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().LastOrDefault()
+    End Function
+
+    ''' <summary>Rows of the stand-in service's table that match a filter (DataTable.Select).</summary>
+    Public Function Rows(table As String, filter As String) As DataRow()
+        Return Service.Data.Tables(table).Select(filter)
+    End Function
+
+End Module
