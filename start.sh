@@ -23,14 +23,18 @@ oem=${ALDADOR_OEM:-HONEYWELL}
 export ALDADOR_OEM=$oem
 export ALDADOR_SCAN_FEED=${ALDADOR_SCAN_FEED:-$root/$app/scanfeed.txt}
 case "${oem^^}" in
-  HONEYWELL|HHP) dir='ipsm\' ;;
-  "MICROSOFT DEVICEEMULATOR") dir='Temp\' ;;
-  "SYMBOL MC9090G"|"MOTOROLA MC9190G"|"MOTOROLA MC95"|"MOTOROLA MC92N0G") dir='Application\' ;;
-  *) dir='Flash File Store\' ;;
+  HONEYWELL|HHP) dir=ipsm ;;
+  "MICROSOFT DEVICEEMULATOR") dir=Temp ;;
+  "SYMBOL MC9090G"|"MOTOROLA MC9190G"|"MOTOROLA MC95"|"MOTOROLA MC92N0G") dir=Application ;;
+  *) dir="Flash File Store" ;;
 esac
 cd "$app"
 touch scanfeed.txt
-cfg="${dir}WAVEReusables_appconfig.xml"
+# The program checks the config file under its literal name, backslash included, but reads it
+# through a URI, where the backslash separates a folder: the literal name links to the file.
+mkdir -p "$dir"
+cfg="$dir/WAVEReusables_appconfig.xml"
+ln -sfn "$(pwd)/$cfg" "$dir\\WAVEReusables_appconfig.xml"
 url="http://127.0.0.1:$port"
 if [ -f "$cfg" ]; then
   sed -i -e "s|Name=\"UseProxy\" Value=\"[^\"]*\"|Name=\"UseProxy\" Value=\"True\"|" \
@@ -40,5 +44,5 @@ else
 <Configuration><Section Name="Database"><Key Name="Username" Value="" /><Key Name="Password" Value="" /><Key Name="AccessID" Value="" /><Key Name="UseProxy" Value="True" /><Key Name="ProxyURL" Value="$url" /><Key Name="BeepVolume" Value="3" /><Key Name="BeepFrequency" Value="1500" /><Key Name="BeepDuration" Value="500" /></Section></Configuration>
 XML
 fi
-[ -f WAVEReusables_help.htm ] && cp WAVEReusables_help.htm "${dir}WAVEReusables_help.htm"
+[ -f WAVEReusables_help.htm ] && cp WAVEReusables_help.htm "$dir\WAVEReusables_help.htm"
 if [ -n "${DISPLAY:-}" ]; then mono AldaDor.exe; else xvfb-run -a mono AldaDor.exe; fi

@@ -3,8 +3,8 @@
 # every test (VB tests of the program, C# tests of the Intermec library) under Mono and Xvfb.
 set -uo pipefail
 cd "$(dirname "$0")"
-dotnet build AldaDor.sln -nologo -v q || exit 1
-run=(dotnet test AldaDor.sln --no-build -nologo)
+dotnet build AldaDor.slnx -nologo -v q || exit 1
+run=(dotnet test AldaDor.slnx --no-build -nologo)
 [ -n "${DISPLAY:-}" ] || run=(xvfb-run -a "${run[@]}")
 "${run[@]}" 2>&1 | tee /tmp/aldador-test.log
 rc=${PIPESTATUS[0]}

@@ -9,7 +9,8 @@ Imports System.Threading
 ''' </summary>
 Public Module TestHost
 
-    Public Const ServicePort As Integer = 18765
+    ''' <summary>A free port of this machine for the stand-in service.</summary>
+    Public ReadOnly ServicePort As Integer = FreePort()
     ''' <summary>Texts of the message boxes shown since the last Reset, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>Answers for the next message boxes; without one, Yes or OK is pressed.</summary>
@@ -28,6 +29,13 @@ Public Module TestHost
             Return host
         End Get
     End Property
+
+    Private Function FreePort() As Integer
+        Dim probe As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, System.Net.IPEndPoint).Port
+        probe.Stop()
+    End Function
 
     Public ReadOnly Property ScanFeed As String
         Get
@@ -135,30 +143,38 @@ Public Module TestHost
         Reset()
         Environment.SetEnvironmentVariable("ALDADOR_OEM", oem)
         Environment.SetEnvironmentVariable("ALDADOR_MODEL", model)
-        Dim prefix As String = Select_Prefix(oem)
-        File.WriteAllText(prefix & "WAVEReusables_appconfig.xml",
+        ' The program checks the config file under its literal name (backslash included), but
+        ' XmlDocument.Load reads it through a URI, where the backslash separates a folder: the
+        ' literal name links to the file in the folder, as the start command lays it out.
+        Dim folder As String = DeviceFolder(oem)
+        Dim config As String = folder & "/WAVEReusables_appconfig.xml"
+        Directory.CreateDirectory(folder)
+        File.Delete(folder & "\WAVEReusables_appconfig.xml")
+        Process.Start("ln", "-s """ & Path.GetFullPath(config) & """ """ & folder & "\WAVEReusables_appconfig.xml""").WaitForExit()
+        File.WriteAllText(config,
             "<Configuration><Section Name=""Database"">" &
             "<Key Name=""AccessID"" Value=""""/><Key Name=""UseProxy"" Value=""True""/>" &
             "<Key Name=""ProxyURL"" Value=""http://127.0.0.1:" & ServicePort & """/>" &
             "<Key Name=""BeepVolume"" Value=""3""/><Key Name=""BeepFrequency"" Value=""1500""/><Key Name=""BeepDuration"" Value=""500""/>" &
             "</Section></Configuration>")
-        Dim login As New frmLogin
-        login.Show()
+        Dim form As New frmLogin
+        form.Show()
         Pump(100)
-        login.txtAccessID.Text = accessID
-        login.txtUsername.Text = user
-        login.txtPassword.Text = password
-        login.btnLogin.PerformClick()
+        form.txtAccessID.Text = accessID
+        form.txtUsername.Text = user
+        form.txtPassword.Text = password
+        form.btnLogin.PerformClick()
         Pump(200)
-        Return login
+        Return form
     End Function
 
-    Private Function Select_Prefix(oem As String) As String
+    ''' <summary>The device folder that frmLogin_Load names for the family.</summary>
+    Public Function DeviceFolder(oem As String) As String
         Select Case UCase(oem)
-            Case "HONEYWELL", "HHP" : Return "ipsm\"
-            Case "MICROSOFT DEVICEEMULATOR" : Return "Temp\"
-            Case "SYMBOL MC9090G", "MOTOROLA MC9190G", "MOTOROLA MC95", "MOTOROLA MC92N0G" : Return "Application\"
-            Case Else : Return "Flash File Store\"
+            Case "HONEYWELL", "HHP" : Return "ipsm"
+            Case "MICROSOFT DEVICEEMULATOR" : Return "Temp"
+            Case "SYMBOL MC9090G", "MOTOROLA MC9190G", "MOTOROLA MC95", "MOTOROLA MC92N0G" : Return "Application"
+            Case Else : Return "Flash File Store"
         End Select
     End Function
 
