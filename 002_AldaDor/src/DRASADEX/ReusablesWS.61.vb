@@ -43,6 +43,49 @@ Namespace DRASADEX
             strMessage = CType(results(1),String)
         End Sub
         
+        ''' <summary>
+        ''' Extends the scanner form with strTrailer, lngDockDoorID and lngCarrierID after
+        ''' strTransDate. These three must stay in this order at the end of the array.
+        ''' </summary>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ReceiveRTILocationWithDockScanner", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Sub ReceiveRTILocationWithDockScanner(ByVal strAccessCode As String, ByVal lngToLocationID As Long, ByVal strRTI As String, ByVal lngSKUID As Long, ByVal lngQuantity As Long, ByVal lngLocationID As Long, ByVal lngDeviceID As Long, ByRef strFlagMessage As String, ByRef strMessage As String, ByVal strModuleName As String, ByVal strPageName As String, ByVal strUserName As String, ByVal strTransDate As String, ByVal strTrailer As String, ByVal lngDockDoorID As Long, ByVal lngCarrierID As Long)
+            Dim results() As Object = Me.Invoke("ReceiveRTILocationWithDockScanner", New Object() {strAccessCode, lngToLocationID, strRTI, lngSKUID, lngQuantity, lngLocationID, lngDeviceID, strFlagMessage, strMessage, strModuleName, strPageName, strUserName, strTransDate, strTrailer, lngDockDoorID, lngCarrierID})
+            strFlagMessage = CType(results(0),String)
+            strMessage = CType(results(1),String)
+        End Sub
+        
+        Public Function BeginReceiveRTILocationWithDockScanner(ByVal strAccessCode As String, ByVal lngToLocationID As Long, ByVal strRTI As String, ByVal lngSKUID As Long, ByVal lngQuantity As Long, ByVal lngLocationID As Long, ByVal lngDeviceID As Long, ByVal strFlagMessage As String, ByVal strMessage As String, ByVal strModuleName As String, ByVal strPageName As String, ByVal strUserName As String, ByVal strTransDate As String, ByVal strTrailer As String, ByVal lngDockDoorID As Long, ByVal lngCarrierID As Long, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("ReceiveRTILocationWithDockScanner", New Object() {strAccessCode, lngToLocationID, strRTI, lngSKUID, lngQuantity, lngLocationID, lngDeviceID, strFlagMessage, strMessage, strModuleName, strPageName, strUserName, strTransDate, strTrailer, lngDockDoorID, lngCarrierID}, callback, asyncState)
+        End Function
+        
+        Public Sub EndReceiveRTILocationWithDockScanner(ByVal asyncResult As System.IAsyncResult, ByRef strFlagMessage As String, ByRef strMessage As String)
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            strFlagMessage = CType(results(0),String)
+            strMessage = CType(results(1),String)
+        End Sub
+        
+        ''' <summary>
+        ''' Same parameter list and result layout as ReceiveRTILocationWithDockScanner. Only the
+        ''' operation name and the SOAP action differ, so a call to one must not be pointed at the
+        ''' other when editing.
+        ''' </summary>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ReceiveRTILocationWithDockScannerComplete", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Sub ReceiveRTILocationWithDockScannerComplete(ByVal strAccessCode As String, ByVal lngToLocationID As Long, ByVal strRTI As String, ByVal lngSKUID As Long, ByVal lngQuantity As Long, ByVal lngLocationID As Long, ByVal lngDeviceID As Long, ByRef strFlagMessage As String, ByRef strMessage As String, ByVal strModuleName As String, ByVal strPageName As String, ByVal strUserName As String, ByVal strTransDate As String, ByVal strTrailer As String, ByVal lngDockDoorID As Long, ByVal lngCarrierID As Long)
+            Dim results() As Object = Me.Invoke("ReceiveRTILocationWithDockScannerComplete", New Object() {strAccessCode, lngToLocationID, strRTI, lngSKUID, lngQuantity, lngLocationID, lngDeviceID, strFlagMessage, strMessage, strModuleName, strPageName, strUserName, strTransDate, strTrailer, lngDockDoorID, lngCarrierID})
+            strFlagMessage = CType(results(0),String)
+            strMessage = CType(results(1),String)
+        End Sub
+        
+        Public Function BeginReceiveRTILocationWithDockScannerComplete(ByVal strAccessCode As String, ByVal lngToLocationID As Long, ByVal strRTI As String, ByVal lngSKUID As Long, ByVal lngQuantity As Long, ByVal lngLocationID As Long, ByVal lngDeviceID As Long, ByVal strFlagMessage As String, ByVal strMessage As String, ByVal strModuleName As String, ByVal strPageName As String, ByVal strUserName As String, ByVal strTransDate As String, ByVal strTrailer As String, ByVal lngDockDoorID As Long, ByVal lngCarrierID As Long, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("ReceiveRTILocationWithDockScannerComplete", New Object() {strAccessCode, lngToLocationID, strRTI, lngSKUID, lngQuantity, lngLocationID, lngDeviceID, strFlagMessage, strMessage, strModuleName, strPageName, strUserName, strTransDate, strTrailer, lngDockDoorID, lngCarrierID}, callback, asyncState)
+        End Function
+        
+        Public Sub EndReceiveRTILocationWithDockScannerComplete(ByVal asyncResult As System.IAsyncResult, ByRef strFlagMessage As String, ByRef strMessage As String)
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            strFlagMessage = CType(results(0),String)
+            strMessage = CType(results(1),String)
+        End Sub
+        
         '''<remarks/>
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ReceiveRTITrailer", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub ReceiveRTITrailer(ByVal strAccessCode As String, ByVal lngTrailerID As Long, ByVal strRTI As String, ByVal lngSKUID As Long, ByVal lngQuantity As Long, ByVal lngLocationID As Long, ByVal lngDeviceID As Long, ByRef strFlagMessage As String, ByRef strMessage As String, ByVal strModuleName As String, ByVal strPageName As String, ByVal strUserName As String)
