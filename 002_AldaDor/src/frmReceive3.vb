@@ -463,9 +463,10 @@ Public Class frmReceive3
                 strScanData = r.Replace(strScanData, "")
 
                 ' A BOL prefix selects a shipment rather than an item. "BOL12345" sets the
-                ' shipment value to "12345" and clears the RTI field.
+                ' shipment value to "12345" and clears the RTI field. The number takes the type of
+                ' the list's ID column, as Mono matches SelectedValue by type.
                 If strScanData.StartsWith("BOL") Then
-                    cbShipments.SelectedValue = strScanData.Remove(0, 3)
+                    cbShipments.SelectedValue = Convert.ChangeType(strScanData.Remove(0, 3), CType(cbShipments.DataSource, DataTable).Columns(0).DataType)
                     txtBarcodeNbr.Text = ""
                     txtBarcodeNbr.Focus()
                 Else
