@@ -680,12 +680,12 @@ Public Class frmShip
 
             ' cbLocations sits on the Parts tab. That tab is selected while its value is set, then
             ' Summary is selected again for the remaining fields.
-            cbLocations.SelectedValue = dtsShipmentDetail.Rows(0)("ShipToID").ToString
+            cbLocations.SelectedValue = dtsShipmentDetail.Rows(0)("ShipToID")
             TabControl1.SelectedIndex = 0
 
             ' Header fields are taken from the first row only. The same header values are expected
             ' on every row of the shipment.
-            cbCarriers.SelectedValue = dtsShipmentDetail.Rows(0)("CarrierID").ToString
+            cbCarriers.SelectedValue = dtsShipmentDetail.Rows(0)("CarrierID")
             cbDockdoors.Text = dtsShipmentDetail.Rows(0)("Dock").ToString
             cbWeightUM.Text = dtsShipmentDetail.Rows(0)("WeightUM").ToString
             tbShipmentNbr.Text = dtsShipmentDetail.Rows(0)("ShipNbr").ToString

@@ -95,7 +95,7 @@ Public Class frmShip3
                         ' the next line.
                         cbLocations.SelectedValue = myDT.Rows(0)(0)
                         cbLocations.Enabled = False
-                        cbShipments.SelectedValue = txtBarcodeNbr.Text.Remove(0, 3)
+                        cbShipments.SelectedValue = CLng(txtBarcodeNbr.Text.Remove(0, 3))
                         cbShipments.Enabled = False
                     Else
                         cbLocations.Enabled = True
@@ -561,7 +561,7 @@ Public Class frmShip3
                         If myDT.Rows.Count = 1 Then
                             cbLocations.SelectedValue = myDT.Rows(0)(0)
                             cbLocations.Enabled = False
-                            cbShipments.SelectedValue = strScanData.Remove(0, 3)
+                            cbShipments.SelectedValue = CLng(strScanData.Remove(0, 3))
                             cbShipments.Enabled = False
                         Else
                             cbLocations.Enabled = True
