@@ -33,6 +33,14 @@ touch scanfeed.txt
 # The program checks the config file under its literal name, backslash included, but reads it
 # through a URI, where the backslash separates a folder: the literal name links to the file.
 mkdir -p "$dir"
+# View File (frmCompliance) shell-executes "$dir\WAVEReusables_compliance_log.txt". Mono 6.8 runs that
+# name with the backslash turned into a slash and never falls back to xdg-open, so the slash name is
+# a launcher that shows the log in a text viewer.
+cat > "$dir/WAVEReusables_compliance_log.txt" <<'SH'
+#!/bin/sh
+exec xmessage -title "Compliance log" -file "${0%/*}\WAVEReusables_compliance_log.txt"
+SH
+chmod +x "$dir/WAVEReusables_compliance_log.txt"
 cfg="$dir/WAVEReusables_appconfig.xml"
 ln -sfn "$(pwd)/$cfg" "$dir\\WAVEReusables_appconfig.xml"
 url="http://127.0.0.1:$port"

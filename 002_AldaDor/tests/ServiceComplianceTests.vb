@@ -1,0 +1,339 @@
+Imports System.Reflection
+
+''' <summary>
+''' The screens of the workbook's third page: Service, Service Ticket and Compliance, each opened
+''' from its tile, with Compliance's View File opening the compliance log.
+''' </summary>
+Public Class ServiceComplianceTests
+
+    ''' <summary>Logs in as demo and walks the workbook's More tiles to its third page.</summary>
+    Private Shared Function MorePage() As frmWorkbook3
+        Login()
+        Tap(OpenForm(Of frmWorkbook)().pbMore)
+        Tap(OpenForm(Of frmWorkbook2)().pbMore)
+        Return OpenForm(Of frmWorkbook3)()
+    End Function
+
+    ''' <summary>Taps a tile (a PictureBox) through its Click handler.</summary>
+    Private Shared Sub Tap(tile As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tile, {EventArgs.Empty})
+        Pump(100)
+    End Sub
+
+    ''' <summary>Presses a key on the control through the message loop, as the keyboard does.</summary>
+    Private Shared Sub Press(c As Control, key As Keys)
+        Dim ui As Assembly = GetType(Form).Assembly
+        Dim msg As Type = ui.GetType("System.Windows.Forms.Msg")
+        Dim post As MethodInfo = ui.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H100), New IntPtr(key), IntPtr.Zero})
+        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H101), New IntPtr(key), IntPtr.Zero})
+        Pump(300)
+    End Sub
+
+    ''' <summary>Selects the row whose ID (column 0) is id.</summary>
+    Private Shared Sub Pick(cb As ComboBox, id As Long)
+        For i As Integer = 0 To cb.Items.Count - 1
+            If CLng(CType(cb.Items(i), DataRowView)(0)) = id Then
+                cb.SelectedIndex = i
+                Pump(100)
+                Return
+            End If
+        Next
+        Throw New ArgumentException("No row " & id & " in " & cb.Name)
+    End Sub
+
+    ''' <summary>A new RTI of SKU 1 at Main DC, so that each test has one no other test used.</summary>
+    Private Shared Function NewRTI(barcode As String) As String
+        ReusablesService.Store.AddRow(Service.Data.Tables("RTIs"), barcode, 1L, "", 100L, "Available")
+        Return barcode
+    End Function
+
+    Private Shared Function OpenService() As frmService
+        Tap(MorePage().pbServiceEnabled)
+        Return OpenForm(Of frmService)()
+    End Function
+
+    <Fact>
+    Public Sub Service_is_recorded_and_a_created_ticket_number_comes_back()
+        OnUi(Sub()
+                 Dim f As frmService = OpenService()
+                 Pick(f.cbCategories, 3)
+                 Assert.Equal("Safety inspection", f.cbServices.Text)
+                 Assert.True(f.txtBarcodeNbr.Visible)
+                 NewRTI("SVC0001")
+                 Scan("SVC-0001")
+
+                 Dim ticket As DataRow = Rows("Tickets", "Description='Safety inspection SVC0001'").Single()
+                 Assert.Equal({"Ticket # " & CStr(ticket("TicketID")) & " was created successfully"}, Messages)
+                 Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
+                 Assert.Equal("1", f.btnCounter.Text)
+                 Assert.Equal("", f.txtBarcodeNbr.Text)
+                 Assert.Single(Rows("ServiceRecords", "ServiceID=4 AND Barcode='SVC0001' AND TicketID=" & CStr(ticket("TicketID"))))
+                 Assert.Single(Rows("TicketRTIs", "Barcode='SVC0001'"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Service_settings_show_and_require_their_fields()
+        OnUi(Sub()
+                 Dim f As frmService = OpenService()
+                 Dim rti As String = NewRTI("SVC0002")
+                 Scan(rti)
+                 Assert.Equal({"Service field is required."}, Messages)
+
+                 Pick(f.cbCategories, 1)
+                 Assert.Equal("Board replacement", f.cbServices.Text)
+                 Assert.True(f.cbTimeSpent.Visible)
+                 Assert.True(f.txtCost.Visible)
+                 Assert.False(f.txtOccurences.Visible)
+                 f.TabControl1.SelectedIndex = 1
+                 Assert.False(f.txtTicketNbr.Visible)
+                 Assert.True(f.txtNotes.Visible)
+
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal("Cost field is required.", Messages.Last())
+                 f.txtCost.Text = "12"
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal("Time field is required.", Messages.Last())
+                 Pick(f.cbTimeSpent, 30)
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal(3, Messages.Count)
+                 Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
+                 Assert.Single(Rows("ServiceRecords", "ServiceID=1 AND Barcode='" & rti & "' AND TimeValue=30 AND Cost=12 AND TicketID=0"))
+
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal("RTI # field is required.", Messages.Last())
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Bulk_service_is_recorded_on_a_SKU()
+        OnUi(Sub()
+                 Dim f As frmService = OpenService()
+                 Pick(f.cbCategories, 2)
+                 Assert.Equal("Pressure wash", f.cbServices.Text)
+                 Assert.Equal("SKU", f.Label1.Text)
+                 Assert.True(f.cbNSContainerTypes.Visible)
+                 Assert.False(f.txtBarcodeNbr.Visible)
+                 Pick(f.cbNSContainerTypes, 2)
+                 Dim before As Integer = Rows("ServiceRecords", "ServiceID=3 AND SKUID=2").Length
+                 f.btnSubmit.PerformClick()
+                 Assert.Empty(Messages)
+                 Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
+                 Assert.Equal(before + 1, Rows("ServiceRecords", "ServiceID=3 AND SKUID=2 AND Barcode=''").Length)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Service_on_a_ticket_needs_an_open_ticket()
+        OnUi(Sub()
+                 Dim f As frmService = OpenService()
+                 Pick(f.cbCategories, 1)
+                 Pick(f.cbServices, 2)
+                 Assert.True(f.txtOccurences.Visible)
+                 Assert.False(f.txtCost.Visible)
+                 f.TabControl1.SelectedIndex = 1
+                 Assert.True(f.txtTicketNbr.Visible)
+                 Dim rti As String = NewRTI("SVC0003")
+                 f.txtOccurences.Text = "2"
+
+                 Scan(rti)
+                 Assert.Equal({"Ticket # field is required."}, Messages)
+                 f.txtTicketNbr.Text = "1002"
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal("Ticket # 1002 is closed.", Messages.Last())
+                 Assert.Equal(Color.Crimson, f.btnSubmit.BackColor)
+                 f.txtTicketNbr.Text = "1001"
+                 f.txtOccurences.Text = "2"
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal(2, Messages.Count)
+                 Assert.Single(Rows("ServiceRecords", "ServiceID=2 AND Barcode='" & rti & "' AND Occurrences=2 AND TicketID=1001"))
+                 Assert.Single(Rows("TicketRTIs", "TicketID=1001 AND Barcode='" & rti & "'"))
+             End Sub)
+    End Sub
+
+    Private Shared Function OpenTicket() As frmServiceTicket
+        Tap(MorePage().pbServiceTicketEnabled)
+        Return OpenForm(Of frmServiceTicket)()
+    End Function
+
+    <Fact>
+    Public Sub Service_ticket_is_scanned_then_RTIs_are_saved_to_it()
+        OnUi(Sub()
+                 Dim f As frmServiceTicket = OpenTicket()
+                 Scan("TKT1001")
+                 Assert.Equal("1001", f.txtTicketNbr.Text)
+                 Assert.False(f.txtTicketNbr.Enabled)
+                 Assert.Contains("Pallet repair batch", f.txtDisplay.Text)
+
+                 Scan(NewRTI("STK0001"))
+                 Assert.Empty(Messages)
+                 Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
+                 Assert.Equal("1", f.btnCounter.Text)
+                 Assert.Equal("", f.txtBarcodeNbr.Text)
+                 Assert.Single(Rows("TicketRTIs", "TicketID=1001 AND Barcode='STK0001'"))
+                 Assert.Contains("STK0001", f.txtDisplay.Text)
+
+                 f.txtBarcodeNbr.Text = NewRTI("STK0003")
+                 Press(f.txtBarcodeNbr, Keys.Enter)
+                 Assert.Empty(Messages)
+                 Assert.Equal("2", f.btnCounter.Text)
+                 Assert.Single(Rows("TicketRTIs", "TicketID=1001 AND Barcode='STK0003'"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Service_ticket_needs_a_known_open_ticket()
+        OnUi(Sub()
+                 Dim f As frmServiceTicket = OpenTicket()
+                 Dim rti As String = NewRTI("STK0002")
+                 Scan(rti)
+                 Assert.Equal({"Ticket # is required field"}, Messages)
+
+                 Scan("TKT9999")
+                 Assert.Equal("There is no information for this Ticket #", Messages.Last())
+                 Assert.True(f.txtTicketNbr.Enabled)
+
+                 Scan("TKT1002")
+                 Assert.Contains("Closed", f.txtDisplay.Text)
+                 Scan(rti)
+                 Assert.Equal("Ticket # 1002 is closed.", Messages.Last())
+                 Assert.Equal(Color.Crimson, f.btnSubmit.BackColor)
+                 Assert.Equal(rti, f.txtBarcodeNbr.Text)
+                 Assert.Empty(Rows("TicketRTIs", "Barcode='" & rti & "'"))
+             End Sub)
+    End Sub
+
+    Private Shared Function OpenCompliance() As frmCompliance
+        Tap(MorePage().pbComplianceEnabled)
+        Return OpenForm(Of frmCompliance)()
+    End Function
+
+    <Fact>
+    Public Sub Compliance_observation_is_recorded_and_logged()
+        OnUi(Sub()
+                 Dim f As frmCompliance = OpenCompliance()
+                 Pick(f.cbIssues, 2)
+                 NewRTI("CMP0001")
+                 Scan("PN-100")
+                 Scan("Q5")
+                 Scan("rCMP0001")
+                 Assert.Empty(Messages)
+                 Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
+                 Assert.Equal("1", f.btnCounter.Text)
+                 Assert.Equal("", f.txtPartNbr.Text)
+                 Assert.Single(Rows("ComplianceRecords", "Barcode='CMP0001' AND PartNumber='PN100' AND Quantity=5 AND PercentFull='0%' AND IssueID=2 AND LocationID=100"))
+                 Assert.StartsWith("5,,CMP0001,PN100,0%,,,,,Overfilled,", File.ReadAllLines(m_sComplianceLog).Single())
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Compliance_needs_its_fields_and_a_known_container()
+        OnUi(Sub()
+                 Dim f As frmCompliance = OpenCompliance()
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal("Part Nbr is required field", Messages.Last())
+                 f.txtPartNbr.Text = "PN200"
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal("Quantity is required field", Messages.Last())
+                 f.txtQuantity.Text = "3"
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal("RTI # or Non-Barcode is required field", Messages.Last())
+
+                 f.txtBarcodeNbr.Text = "NOSUCH1"
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal("Barcode NOSUCH1 not found.", Messages.Last())
+                 Assert.Equal(Color.Crimson, f.btnSubmit.BackColor)
+                 Assert.Equal("PN200", f.txtPartNbr.Text)
+                 Assert.False(File.Exists(m_sComplianceLog))
+
+                 Pick(f.cbNonBarcode, 5)
+                 Assert.Equal("", f.txtBarcodeNbr.Text)
+                 Assert.True(f.txtLength.Visible)
+                 f.btnSubmit.PerformClick()
+                 Assert.Equal(4, Messages.Count)
+                 Assert.Single(Rows("ComplianceRecords", "Barcode='NSC001' AND PartNumber='PN200' AND Quantity=3 AND SKUID=5"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Compliance_offline_is_saved_then_uploaded_when_back_online()
+        OnUi(Sub()
+                 Dim more As frmWorkbook3 = MorePage()
+                 more.miOfflineMode.PerformClick()
+                 Tap(more.pbComplianceEnabled)
+                 Dim f As frmCompliance = OpenForm(Of frmCompliance)()
+                 Pick(f.cbNonBarcode, 4)
+                 Scan("POFF1")
+                 Scan("Q7")
+                 Assert.Empty(Messages)
+                 Assert.Equal(Color.Gold, f.btnSubmit.BackColor)
+                 Assert.Empty(Rows("ComplianceRecords", "PartNumber='POFF1'"))
+                 Assert.StartsWith("COMPLIANCE,DEMO,4,NST001,POFF1,100,", File.ReadAllLines(m_sOfflineLog).Single())
+
+                 f.miExit.PerformClick()
+                 more.miOfflineMode.PerformClick()
+                 Assert.Single(Rows("ComplianceRecords", "Barcode='NST001' AND PartNumber='POFF1' AND Quantity=7 AND SKUID=4"))
+                 Assert.False(File.Exists(m_sOfflineLog))
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' What the start command lays in the device folder for View File. Mono 6.8 shell-executes the
+    ''' log by running its name with the backslash turned into a slash (its xdg-open fallback never
+    ''' runs), so that name is a launcher that shows the log in a text viewer (xmessage).
+    ''' </summary>
+    Private Shared Sub LogViewer()
+        Dim launcher As String = DeviceFolder("HONEYWELL") & "/WAVEReusables_compliance_log.txt"
+        File.WriteAllText(launcher, "#!/bin/sh" & vbLf & "exec xmessage -title ""Compliance log"" -file ""${0%/*}\WAVEReusables_compliance_log.txt""" & vbLf)
+        Process.Start("chmod", "+x " & launcher).WaitForExit()
+    End Sub
+
+    <Fact>
+    Public Sub Compliance_view_file_opens_the_log_in_a_viewer()
+        OnUi(Sub()
+                 Dim f As frmCompliance = OpenCompliance()
+                 f.miViewFile.PerformClick()
+                 Assert.Equal({"No file exists on the handheld scanner."}, Messages)
+
+                 LogViewer()
+                 Pick(f.cbNonBarcode, 4)
+                 Scan("pVIEW1")
+                 Scan("Q1")
+                 Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
+                 Dim log As String = Path.Combine(Environment.CurrentDirectory, m_sComplianceLog)
+                 Dim before() As Integer = Showing(log)
+                 f.miViewFile.PerformClick()
+                 Assert.Single(Messages)
+
+                 Dim viewer() As Integer = {}
+                 For i As Integer = 1 To 30
+                     Pump(100)
+                     viewer = Showing(log).Except(before).ToArray()
+                     If viewer.Length > 0 Then Exit For
+                 Next
+                 Assert.Single(viewer)
+                 Assert.Equal("xmessage", File.ReadAllText("/proc/" & viewer(0) & "/comm").Trim())
+                 Pump(300)
+                 Assert.Equal(viewer, Showing(log).Except(before).ToArray())
+                 Process.GetProcessById(viewer(0)).Kill()
+             End Sub)
+    End Sub
+
+    ''' <summary>Ids of the running processes whose command line names the file.</summary>
+    Private Shared Function Showing(file As String) As Integer()
+        Dim ids As New List(Of Integer)
+        For Each d As String In Directory.GetDirectories("/proc")
+            Dim id As Integer
+            If Integer.TryParse(Path.GetFileName(d), id) Then
+                Try
+                    If IO.File.ReadAllText(d & "/cmdline").Contains(file) Then ids.Add(id)
+                Catch ex As IOException
+                Catch ex As UnauthorizedAccessException
+                End Try
+            End If
+        Next
+        Return ids.ToArray()
+    End Function
+
+End Class
