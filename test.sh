@@ -9,5 +9,5 @@ run=(dotnet test AldaDor.slnx --no-build -nologo)
 "${run[@]}" 2>&1 | tee /tmp/aldador-test.log
 rc=${PIPESTATUS[0]}
 grep -Eo '(Passed|Failed)!.*Failed: +[0-9]+, Passed: +[0-9]+' /tmp/aldador-test.log |
-  awk -F'[:,]' '{f+=$3; p+=$5} END {printf "%d passed, %d failed\n", p, f}'
+  awk -F'[:,]' '{f+=$2; p+=$4} END {printf "%d passed, %d failed\n", p, f}'
 exit $rc
