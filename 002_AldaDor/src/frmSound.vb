@@ -120,11 +120,10 @@ Public Class frmSound
 
     ''' <summary>
     ''' Plays the good sound with the duration and frequency in the boxes, before they are saved.
-    ''' PlayGoodSound takes the duration first.
     ''' </summary>
     Private Sub btnTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTest.Click
         Try
-            Helper.PlayGoodSound(CInt(nudDuration.Value), CInt(nudFrequency.Value))
+            Helper.PlayGoodSound(CInt(nudFrequency.Value), CInt(nudDuration.Value))
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EXCEPTION")
             AppXML.ErrorLog("frmSound_btnTest_Click", ex.Message)

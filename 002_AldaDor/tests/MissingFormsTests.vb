@@ -93,6 +93,7 @@ Public Class MissingFormsTests
                  ' Three tones each for good and bad, then the test tone with the values in the boxes.
                  Dim beeps As String() = out.ToString().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.StartsWith("BEEP HONEYWELL")).ToArray()
                  Assert.Equal(7, beeps.Length)
+                 Assert.Equal("BEEP HONEYWELL:Good 1500 100", beeps(0).Trim())
                  Assert.Equal("BEEP HONEYWELL:Good 2000 300", beeps(6).Trim())
                  snd.miSave.PerformClick()
                  ' A restart reads the saved values back.
