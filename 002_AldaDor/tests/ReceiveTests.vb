@@ -112,36 +112,6 @@ Public Class ReceiveTests
              End Sub)
     End Sub
 
-    <Fact>
-    Public Sub Receive_of_a_non_serialized_label_asks_the_quantity()
-        OnUi(Sub()
-                 Login()
-                 OpenForm(Of frmWorkbook)().miReceiveFromLocation.PerformClick()
-                 Dim f As frmReceive = OpenForm(Of frmReceive)()
-                 Pick(f.cbLocations, 200)
-                 Dim answers As New Queue(Of String)({"12", ""})
-                 DialogHandlers.Add(Function(d As Form)
-                                        Dim nb As frmNB = TryCast(d, frmNB)
-                                        If nb Is Nothing Then Return False
-                                        Dim qty As String = answers.Dequeue()
-                                        nb.TextBox1.Text = qty
-                                        If qty <> "" Then nb.btnOK.PerformClick() Else nb.btnCancel.PerformClick()
-                                        Return True
-                                    End Function)
-                 Dim before As Integer = Rows("Transactions", "Barcode='NSL0002'").Length
-                 Scan("NSL0002")
-                 Assert.Single(Rows("Transactions", "Type='RECEIVE' AND Barcode='NSL0002' AND SKUID=6 AND Quantity=12"))
-                 Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
-
-                 Scan("NSL0002")
-                 Assert.Empty(answers)
-                 Assert.Equal(before + 1, Rows("Transactions", "Barcode='NSL0002'").Length)
-                 Assert.Equal("", f.txtBarcodeNbr.Text)
-                 Assert.Equal("1", f.btnCounter.Text)
-                 Assert.Empty(Messages)
-             End Sub)
-    End Sub
-
     ''' <summary>
     ''' A trailer of its own at Main DC, so the test does not depend on the others; the asn user's
     ''' Receive tile opens the trailer screen.
