@@ -7,12 +7,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class LoginWorkbookTests
 
-    ''' <summary>Taps a tile (a PictureBox) through its Click handler.</summary>
-    Private Shared Sub Tap(tile As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tile, {EventArgs.Empty})
-        Pump(100)
-    End Sub
-
     ''' <summary>The tiles of a workbook page that the user can tap (Disabled twin hidden).</summary>
     Private Shared Function Tiles(page As Form) As String
         Dim open = page.Controls.OfType(Of PictureBox)().Where(Function(p) p.Name.EndsWith("Enabled") AndAlso
@@ -116,12 +110,12 @@ Public Class LoginWorkbookTests
         OnUi(Sub()
                  Try
                      Dim login As frmLogin = LoginScreen()
-                     For Each pick In {(login.miSpanishLanguage, "Conexión"), (login.miGermanLanguage, "Anmeldung"),
+                     For Each choice In {(login.miSpanishLanguage, "Conexión"), (login.miGermanLanguage, "Anmeldung"),
                                        (login.miFrenchLanguage, "Entrer"), (login.miPortugueseLanguage, "Entrar"),
                                        (login.miEnglishLanguage, "Login")}
-                         pick.Item1.PerformClick()
-                         Assert.Equal(pick.Item2, login.btnLogin.Text)
-                         Assert.True(pick.Item1.Checked)
+                         choice.Item1.PerformClick()
+                         Assert.Equal(choice.Item2, login.btnLogin.Text)
+                         Assert.True(choice.Item1.Checked)
                      Next
                      login.miGermanLanguage.PerformClick()
                      login.txtUsername.Text = "wrong"

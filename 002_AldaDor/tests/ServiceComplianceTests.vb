@@ -14,12 +14,6 @@ Public Class ServiceComplianceTests
         Return OpenForm(Of frmWorkbook3)()
     End Function
 
-    ''' <summary>Taps a tile (a PictureBox) through its Click handler.</summary>
-    Private Shared Sub Tap(tile As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tile, {EventArgs.Empty})
-        Pump(100)
-    End Sub
-
     ''' <summary>Presses a key on the control through the message loop, as the keyboard does.</summary>
     Private Shared Sub Press(c As Control, key As Keys)
         Dim ui As Assembly = GetType(Form).Assembly
@@ -28,18 +22,6 @@ Public Class ServiceComplianceTests
         post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H100), New IntPtr(key), IntPtr.Zero})
         post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H101), New IntPtr(key), IntPtr.Zero})
         Pump(300)
-    End Sub
-
-    ''' <summary>Selects the row whose ID (column 0) is id.</summary>
-    Private Shared Sub Pick(cb As ComboBox, id As Long)
-        For i As Integer = 0 To cb.Items.Count - 1
-            If CLng(CType(cb.Items(i), DataRowView)(0)) = id Then
-                cb.SelectedIndex = i
-                Pump(100)
-                Return
-            End If
-        Next
-        Throw New ArgumentException("No row " & id & " in " & cb.Name)
     End Sub
 
     ''' <summary>A new RTI of SKU 1 at Main DC, so that each test has one no other test used.</summary>

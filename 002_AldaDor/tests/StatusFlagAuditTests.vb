@@ -15,8 +15,7 @@ Public Class StatusFlagAuditTests
         If tile.Name.EndsWith("Enabled") Then
             Assert.False(tile.Parent.Controls.Find(tile.Name.Replace("Enabled", "Disabled"), False)(0).Visible, tile.Name & " is covered")
         End If
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tile, {EventArgs.Empty})
-        Pump(100)
+        TestHost.Tap(tile)
     End Sub
 
     Private Shared Sub SetOffline(offline As Boolean)

@@ -113,6 +113,24 @@ Public Module TestHost
         Loop While DateTime.Now < until
     End Sub
 
+    ''' <summary>Taps a tile (a PictureBox) as the user does.</summary>
+    Public Sub Tap(tile As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tile, {EventArgs.Empty})
+        Pump(100)
+    End Sub
+
+    ''' <summary>Picks the row of a bound combo box whose first column is the id.</summary>
+    Public Sub Pick(cb As ComboBox, id As Long)
+        For i As Integer = 0 To cb.Items.Count - 1
+            If CLng(CType(cb.Items(i), DataRowView)(0)) = id Then
+                cb.SelectedIndex = i
+                Pump(100)
+                Return
+            End If
+        Next
+        Throw New ArgumentException("No row " & id & " in " & cb.Name)
+    End Sub
+
     ''' <summary>Feeds a barcode to the scanner stand-in and lets the form handle it.</summary>
     Public Sub Scan(barcode As String)
         File.AppendAllText(ScanFeed, barcode & vbLf)

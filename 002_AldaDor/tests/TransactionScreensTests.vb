@@ -8,23 +8,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class TransactionScreensTests
 
-    ''' <summary>Taps a workbook tile (a PictureBox) through its Click handler.</summary>
-    Private Shared Sub Tap(tile As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tile, {EventArgs.Empty})
-        Pump(100)
-    End Sub
-
-    ''' <summary>Selects the row whose ID (column 0) is id.</summary>
-    Private Shared Sub Pick(cb As ComboBox, id As Long)
-        For i As Integer = 0 To cb.Items.Count - 1
-            If CLng(CType(cb.Items(i), DataRowView)(0)) = id Then
-                cb.SelectedIndex = i
-                Return
-            End If
-        Next
-        Throw New ArgumentException("No row " & id & " in " & cb.Name)
-    End Sub
-
     ''' <summary>An RTI of SKU 2 at Main DC (100) for the screens that change one.</summary>
     Private Shared Sub NewRTI(barcode As String)
         ReusablesService.Store.AddRow(Service.Data.Tables("RTIs"), barcode, 2L, "", 100L, "Available")
