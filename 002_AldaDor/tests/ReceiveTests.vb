@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The four receive screens, opened from the workbook's Receive tile or menu as a user does: from a
 ''' location (frmReceive), from a trailer and complete it (frmReceive2), against a shipment
@@ -10,12 +8,6 @@ Public Class ReceiveTests
 
     Private Shared Sub NewRTI(barcode As String, location As Long, Optional status As String = "Available")
         ReusablesService.Store.AddRow(Service.Data.Tables("RTIs"), barcode, 1L, "", location, status)
-    End Sub
-
-    Private Shared Sub SetOffline(offline As Boolean)
-        Dim wb As frmWorkbook = OpenForm(Of frmWorkbook)()
-        If wb.miOfflineMode.Checked <> offline Then wb.miOfflineMode.PerformClick()
-        Pump(100)
     End Sub
 
     Private Shared Function Received(barcode As String, type As String) As Boolean

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The screens of the workbook's third page: Service, Service Ticket and Compliance, each opened
 ''' from its tile, with Compliance's View File opening the compliance log.
@@ -13,16 +11,6 @@ Public Class ServiceComplianceTests
         Tap(OpenForm(Of frmWorkbook2)().pbMore)
         Return OpenForm(Of frmWorkbook3)()
     End Function
-
-    ''' <summary>Presses a key on the control through the message loop, as the keyboard does.</summary>
-    Private Shared Sub Press(c As Control, key As Keys)
-        Dim ui As Assembly = GetType(Form).Assembly
-        Dim msg As Type = ui.GetType("System.Windows.Forms.Msg")
-        Dim post As MethodInfo = ui.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
-        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H100), New IntPtr(key), IntPtr.Zero})
-        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H101), New IntPtr(key), IntPtr.Zero})
-        Pump(300)
-    End Sub
 
     ''' <summary>A new RTI of SKU 1 at Main DC, so that each test has one no other test used.</summary>
     Private Shared Function NewRTI(barcode As String) As String

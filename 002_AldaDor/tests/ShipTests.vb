@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The ship screens (to a location, against a supplier BOL, against an open shipment, the ASN
 ''' scanner's New Shipment) and Shipment Audit: each opened from the workbook as a user does,
@@ -13,12 +11,6 @@ Public Class ShipTests
         For Each b As String In barcodes
             ReusablesService.Store.AddRow(Service.Data.Tables("RTIs"), b, sku, "", 100L, "Available")
         Next
-    End Sub
-
-    Private Shared Sub SetOffline(offline As Boolean)
-        Dim wb As frmWorkbook = OpenForm(Of frmWorkbook)()
-        If wb.miOfflineMode.Checked <> offline Then wb.miOfflineMode.PerformClick()
-        Pump(100)
     End Sub
 
     ''' <summary>Logs in as the user (password = name) and taps the workbook's Ship tile.</summary>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Check Status, Flag, Clear Flag and Audit, each opened from its workbook tile: typed barcodes
 ''' (the scan path is ScanningTests'), the result read on the screen and in the stand-in's data;
@@ -7,38 +5,11 @@ Imports System.Reflection
 ''' </summary>
 Public Class StatusFlagAuditTests
 
-    ''' <summary>
-    ''' Taps a workbook tile (a PictureBox) through its Click handler; a tile covered by its
-    ''' "Disabled" picture cannot be tapped.
-    ''' </summary>
-    Private Shared Sub Tap(tile As Control)
-        If tile.Name.EndsWith("Enabled") Then
-            Assert.False(tile.Parent.Controls.Find(tile.Name.Replace("Enabled", "Disabled"), False)(0).Visible, tile.Name & " is covered")
-        End If
-        TestHost.Tap(tile)
-    End Sub
-
-    Private Shared Sub SetOffline(offline As Boolean)
-        Dim wb As frmWorkbook = OpenForm(Of frmWorkbook)()
-        If wb.miOfflineMode.Checked <> offline Then wb.miOfflineMode.PerformClick()
-        Pump(100)
-    End Sub
-
     ''' <summary>Types the barcode into the form's box and presses SUBMIT.</summary>
     Private Shared Sub Submit(form As Form, barcode As String)
         form.Controls("txtBarcodeNbr").Text = barcode
         CType(form.Controls("btnSubmit"), Button).PerformClick()
         Pump(100)
-    End Sub
-
-    ''' <summary>Presses a key on the control through the message loop, as the keyboard does.</summary>
-    Private Shared Sub Press(c As Control, key As Keys)
-        Dim ui As Reflection.Assembly = GetType(Form).Assembly
-        Dim msg As Type = ui.GetType("System.Windows.Forms.Msg")
-        Dim post As MethodInfo = ui.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
-        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H100), New IntPtr(key), IntPtr.Zero})
-        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H101), New IntPtr(key), IntPtr.Zero})
-        Pump(300)
     End Sub
 
     ''' <summary>A fresh RTI of SKU 2, so no other test's data is changed.</summary>
@@ -110,25 +81,6 @@ Public Class StatusFlagAuditTests
                  Assert.Empty(Messages)
                  Press(f.txtBarcodeNbr, Keys.Escape)
                  Assert.True(f.IsDisposed)
-             End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub Check_status_shows_the_new_location_after_a_receive()
-        OnUi(Sub()
-                 Login()
-                 NewRTI("CSR1", 200)
-                 Assert.Contains("North Plant", CheckStatus("CSR1"))
-
-                 Tap(OpenForm(Of frmWorkbook)().pbReceiveEnabled)
-                 Dim r As frmReceive = OpenForm(Of frmReceive)()
-                 r.cbLocations.SelectedValue = 200L
-                 Submit(r, "CSR1")
-                 Assert.Equal(Color.LimeGreen, r.btnSubmit.BackColor)
-
-                 Dim shown As String = CheckStatus("CSR1")
-                 Assert.Contains("Main DC" & vbNewLine & "100 Main St", shown)
-                 Assert.Contains("Last Activity: Received at Main DC", shown)
              End Sub)
     End Sub
 

@@ -113,10 +113,33 @@ Public Module TestHost
         Loop While DateTime.Now < until
     End Sub
 
-    ''' <summary>Taps a tile (a PictureBox) as the user does.</summary>
+    ''' <summary>
+    ''' Taps a tile (a PictureBox) as the user does; a tile covered by its "Disabled" picture
+    ''' cannot be tapped, since the tap lands on the cover.
+    ''' </summary>
     Public Sub Tap(tile As Control)
+        If tile.Name.EndsWith("Enabled") Then
+            Assert.False(tile.Parent.Controls.Find(tile.Name.Replace("Enabled", "Disabled"), False)(0).Visible, tile.Name & " is covered")
+        End If
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tile, {EventArgs.Empty})
         Pump(100)
+    End Sub
+
+    ''' <summary>Sets the workbook's Offline Mode through its menu item, as the user does.</summary>
+    Public Sub SetOffline(offline As Boolean)
+        Dim wb As frmWorkbook = OpenForm(Of frmWorkbook)()
+        If wb.miOfflineMode.Checked <> offline Then wb.miOfflineMode.PerformClick()
+        Pump(100)
+    End Sub
+
+    ''' <summary>Presses a key on the control through the message loop, as the keyboard does.</summary>
+    Public Sub Press(c As Control, key As Keys)
+        Dim ui As Assembly = GetType(Form).Assembly
+        Dim msg As Type = ui.GetType("System.Windows.Forms.Msg")
+        Dim post As MethodInfo = ui.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H100), New IntPtr(key), IntPtr.Zero})
+        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H101), New IntPtr(key), IntPtr.Zero})
+        Pump(300)
     End Sub
 
     ''' <summary>Picks the row of a bound combo box whose first column is the id.</summary>

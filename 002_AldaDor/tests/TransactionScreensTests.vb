@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The six transaction screens the workbooks open (Commission by SKU and by location, Change RTI,
 ''' Change SKU by SKU and by location, Associate RTI): each opened from its tile or menu, a submit
@@ -11,12 +9,6 @@ Public Class TransactionScreensTests
     ''' <summary>An RTI of SKU 2 at Main DC (100) for the screens that change one.</summary>
     Private Shared Sub NewRTI(barcode As String)
         ReusablesService.Store.AddRow(Service.Data.Tables("RTIs"), barcode, 2L, "", 100L, "Available")
-    End Sub
-
-    Private Shared Sub SetOffline(offline As Boolean)
-        Dim wb As frmWorkbook = OpenForm(Of frmWorkbook)()
-        If wb.miOfflineMode.Checked <> offline Then wb.miOfflineMode.PerformClick()
-        Pump(100)
     End Sub
 
     ''' <summary>
