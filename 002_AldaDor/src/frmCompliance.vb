@@ -852,6 +852,7 @@ Public Class frmCompliance
 
         If e.KeyCode = Keys.Return Then
             btnSubmit_Click(Me, EventArgs.Empty)
+            e.Handled = True
         ElseIf e.KeyCode = Keys.Escape Then
             miExit_Click(Me, EventArgs.Empty)
         End If

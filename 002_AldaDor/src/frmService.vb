@@ -820,6 +820,7 @@ Public Class frmService
         ' included. Escape closes the form.
         If e.KeyCode = Windows.Forms.Keys.Enter Then
             Call btnSubmit_Click(Me, System.EventArgs.Empty)
+            e.Handled = True
         ElseIf e.KeyCode = Windows.Forms.Keys.Escape Then
             Call miExit_Click(Me, System.EventArgs.Empty)
         End If

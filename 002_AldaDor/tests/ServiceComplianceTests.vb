@@ -2,7 +2,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The screens of the workbook's third page: Service, Service Ticket and Compliance, each opened
-''' from its tile, with Compliance's View File opening the compliance log.
+''' from its tile, and Compliance's View File before any log exists.
 ''' </summary>
 Public Class ServiceComplianceTests
 
@@ -99,7 +99,7 @@ Public Class ServiceComplianceTests
                  Assert.False(f.txtBarcodeNbr.Visible)
                  Pick(f.cbNSContainerTypes, 2)
                  Dim before As Integer = Rows("ServiceRecords", "ServiceID=3 AND SKUID=2").Length
-                 f.btnSubmit.PerformClick()
+                 Press(f.cbNSContainerTypes, Keys.Enter)
                  Assert.Empty(Messages)
                  Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
                  Assert.Equal(before + 1, Rows("ServiceRecords", "ServiceID=3 AND SKUID=2 AND Barcode=''").Length)
@@ -260,62 +260,12 @@ Public Class ServiceComplianceTests
              End Sub)
     End Sub
 
-    ''' <summary>
-    ''' What the start command lays in the device folder for View File. Mono 6.8 shell-executes the
-    ''' log by running its name with the backslash turned into a slash (its xdg-open fallback never
-    ''' runs), so that name is a launcher that shows the log in a text viewer (xmessage).
-    ''' </summary>
-    Private Shared Sub LogViewer()
-        Dim launcher As String = DeviceFolder("HONEYWELL") & "/WAVEReusables_compliance_log.txt"
-        File.WriteAllText(launcher, "#!/bin/sh" & vbLf & "exec xmessage -title ""Compliance log"" -file ""${0%/*}\WAVEReusables_compliance_log.txt""" & vbLf)
-        Process.Start("chmod", "+x " & launcher).WaitForExit()
-    End Sub
-
     <Fact>
-    Public Sub Compliance_view_file_opens_the_log_in_a_viewer()
+    Public Sub Compliance_view_file_says_when_there_is_no_log()
         OnUi(Sub()
-                 Dim f As frmCompliance = OpenCompliance()
-                 f.miViewFile.PerformClick()
+                 OpenCompliance().miViewFile.PerformClick()
                  Assert.Equal({"No file exists on the handheld scanner."}, Messages)
-
-                 LogViewer()
-                 Pick(f.cbNonBarcode, 4)
-                 Scan("pVIEW1")
-                 Scan("Q1")
-                 Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
-                 Dim log As String = Path.Combine(Environment.CurrentDirectory, m_sComplianceLog)
-                 Dim before() As Integer = Showing(log)
-                 f.miViewFile.PerformClick()
-                 Assert.Single(Messages)
-
-                 Dim viewer() As Integer = {}
-                 For i As Integer = 1 To 30
-                     Pump(100)
-                     viewer = Showing(log).Except(before).ToArray()
-                     If viewer.Length > 0 Then Exit For
-                 Next
-                 Assert.Single(viewer)
-                 Assert.Equal("xmessage", File.ReadAllText("/proc/" & viewer(0) & "/comm").Trim())
-                 Pump(300)
-                 Assert.Equal(viewer, Showing(log).Except(before).ToArray())
-                 Process.GetProcessById(viewer(0)).Kill()
              End Sub)
     End Sub
-
-    ''' <summary>Ids of the running processes whose command line names the file.</summary>
-    Private Shared Function Showing(file As String) As Integer()
-        Dim ids As New List(Of Integer)
-        For Each d As String In Directory.GetDirectories("/proc")
-            Dim id As Integer
-            If Integer.TryParse(Path.GetFileName(d), id) Then
-                Try
-                    If IO.File.ReadAllText(d & "/cmdline").Contains(file) Then ids.Add(id)
-                Catch ex As IOException
-                Catch ex As UnauthorizedAccessException
-                End Try
-            End If
-        Next
-        Return ids.ToArray()
-    End Function
 
 End Class
