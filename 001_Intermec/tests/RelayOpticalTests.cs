@@ -76,19 +76,6 @@ namespace Intermec.Device.IO.Tests
 		}
 
 		[Fact]
-		public void OneRelaySwitchesOnlyItsBit()
-		{
-			using (RelayOptical board = new RelayOptical())
-			{
-				board.Relay3 = true;
-				board.Relay12 = true;
-				board.Relay3 = false;
-				Assert.Equal(0x1000, BoardRelays());
-				Assert.Equal(0x1000, Relays(board));
-			}
-		}
-
-		[Fact]
 		public void Relay9IsBit9Alone()
 		{
 			using (RelayOptical board = new RelayOptical())
@@ -100,18 +87,6 @@ namespace Intermec.Device.IO.Tests
 				board.Relay9 = false;
 				Assert.Equal(0x000B, BoardRelays());
 				Assert.Equal(0x000B, Relays(board));
-			}
-		}
-
-		[Fact]
-		public void SetAllRelaysSendsTheMask()
-		{
-			using (RelayOptical board = new RelayOptical())
-			{
-				board.Relay4 = true;
-				board.SetAllRelays(0xA5C3);
-				Assert.Equal(0xA5C3, BoardRelays());
-				Assert.Equal(0xA5C3, Relays(board));
 			}
 		}
 

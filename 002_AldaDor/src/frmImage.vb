@@ -1,8 +1,7 @@
 Imports System.IO
 Imports System.Net
 ''' <summary>
-''' Shows the picture of the last RTI found by Check Status. m_sRTIImagePath holds a web address
-''' or a file path.
+''' Shows the picture of the last RTI found by Check Status. m_sRTIImagePath holds its web address.
 ''' </summary>
 Public Class frmImage
 
@@ -41,27 +40,21 @@ Public Class frmImage
             Cursor.Current = Cursors.WaitCursor
             ChangeLanguage(m_sLanguage)
 
-            ' The bytes are copied into memory first, so neither the file nor the response stays
-            ' open while the picture is shown.
+            ' The bytes are copied into memory first, so the response doesn't stay open while the
+            ' picture is shown.
             Dim ms As New MemoryStream
             Dim inStream As Stream
-            If m_sRTIImagePath.StartsWith("http://", StringComparison.OrdinalIgnoreCase) Or m_sRTIImagePath.StartsWith("https://", StringComparison.OrdinalIgnoreCase) Then
-                Dim request As HttpWebRequest = WebRequest.Create(m_sRTIImagePath)
-                If m_bUseProxy = True Then
-                    Dim proxyObject As System.Net.IWebProxy
-                    proxyObject = New System.Net.WebProxy(m_strProxyURL, True)
-                    proxyObject.Credentials = System.Net.CredentialCache.DefaultCredentials
-                    request.Proxy = proxyObject
-                End If
-                Dim response As HttpWebResponse = request.GetResponse()
-                inStream = response.GetResponseStream()
-                inStream.CopyTo(ms)
-                response.Close()
-            Else
-                inStream = File.OpenRead(m_sRTIImagePath)
-                inStream.CopyTo(ms)
-                inStream.Close()
+            Dim request As HttpWebRequest = WebRequest.Create(m_sRTIImagePath)
+            If m_bUseProxy = True Then
+                Dim proxyObject As System.Net.IWebProxy
+                proxyObject = New System.Net.WebProxy(m_strProxyURL, True)
+                proxyObject.Credentials = System.Net.CredentialCache.DefaultCredentials
+                request.Proxy = proxyObject
             End If
+            Dim response As HttpWebResponse = request.GetResponse()
+            inStream = response.GetResponseStream()
+            inStream.CopyTo(ms)
+            response.Close()
             ms.Position = 0
             PictureBox1.Image = New Bitmap(ms)
         Catch ex As Exception

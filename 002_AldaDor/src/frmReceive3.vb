@@ -463,10 +463,9 @@ Public Class frmReceive3
                 strScanData = r.Replace(strScanData, "")
 
                 ' A BOL prefix selects a shipment rather than an item. "BOL12345" sets the
-                ' shipment value to "12345" and clears the RTI field. The number takes the type of
-                ' the list's ID column, as Mono matches SelectedValue by type.
+                ' shipment value to 12345 and clears the RTI field.
                 If strScanData.StartsWith("BOL") Then
-                    cbShipments.SelectedValue = Convert.ChangeType(strScanData.Remove(0, 3), CType(cbShipments.DataSource, DataTable).Columns(0).DataType)
+                    cbShipments.SelectedValue = CLng(strScanData.Remove(0, 3))
                     txtBarcodeNbr.Text = ""
                     txtBarcodeNbr.Focus()
                 Else

@@ -97,9 +97,9 @@ Public Class frmSystemCheck
         Dim req2 As System.Net.HttpWebRequest
         ' The test-mode flag decides which server's web service is checked.
         If gboolTestMode = True Then
-            req2 = System.Net.WebRequest.Create(New DRASADEX_DEV.ReusablesWS().Url)
+            req2 = System.Net.WebRequest.Create("http://test-server.example/webservice/reusables.asmx")
         Else
-            req2 = System.Net.WebRequest.Create(New DRASADEX.ReusablesWS().Url)
+            req2 = System.Net.WebRequest.Create("http://live-server.example/webservice/reusables.asmx")
         End If
         If m_bUseProxy = True Then req2.Proxy = New System.Net.WebProxy(m_strProxyURL, True)
         Dim resp2 As System.Net.HttpWebResponse

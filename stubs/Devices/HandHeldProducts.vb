@@ -23,8 +23,6 @@ Namespace HandHeldProducts.Embedded.Decoding
             Toggle
         End Enum
 
-        Private ReadOnly m_enabled As New HashSet(Of SymbologyConfigurator.Symbologies)
-
         Public Event DecodeEvent(ByVal sender As Object, ByVal e As DecodeAssembly.DecodeEventArgs)
 
         Public Property AimerDelay As Integer
@@ -38,19 +36,8 @@ Namespace HandHeldProducts.Embedded.Decoding
             ScanFeed.Start(Me)
         End Sub
 
-        ''' <summary>Switches one symbology, or with All every one, on or off.</summary>
+        ''' <summary>Does nothing: every scan-feed line is delivered, whatever its symbology.</summary>
         Public Sub EnableSymbology(ByVal symbology As SymbologyConfigurator.Symbologies, ByVal enable As Boolean)
-            Dim targets As New List(Of SymbologyConfigurator.Symbologies)
-            If symbology = SymbologyConfigurator.Symbologies.All Then
-                For Each s As SymbologyConfigurator.Symbologies In [Enum].GetValues(GetType(SymbologyConfigurator.Symbologies))
-                    If s <> SymbologyConfigurator.Symbologies.All Then targets.Add(s)
-                Next
-            Else
-                targets.Add(symbology)
-            End If
-            For Each s In targets
-                If enable Then m_enabled.Add(s) Else m_enabled.Remove(s)
-            Next
         End Sub
 
         Private Sub Deliver(ByVal text As String) Implements IScanSink.Deliver

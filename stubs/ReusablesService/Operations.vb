@@ -142,6 +142,7 @@ Partial Public Class Operations
             dev = D.Tables("Devices").NewRow()
             dev.ItemArray = mine(0).ItemArray
             dev("DeviceID") = NextId("Devices", "DeviceID")
+            dev("HardwareID") = ""
             D.Tables("Devices").Rows.Add(dev)
         End If
         If CStr(dev("HardwareID")) = "" Then

@@ -1,7 +1,8 @@
 ' Stand-in for the ReusablesWS SOAP web service: the HTTP side. An HttpListener on every address of
 ' the port takes SOAP 1.1 posts (document/literal/wrapped, namespace http://tempuri.org/), also when
 ' they arrive as proxy requests for the proxies' own URL, and answers them from Operations. GET
-' /images/<file> returns an RTI picture from the images folder beside the seed.
+' /images/<file> returns an RTI picture from the images folder beside the seed; any other GET (the
+' Internet Connection Check's request for the service address) gets an empty 200.
 Imports System.IO
 Imports System.Net
 Imports System.Reflection
@@ -80,7 +81,7 @@ Public Class ServiceHost
 
     Private Sub Serve(ctx As HttpListenerContext)
         Dim status As Integer = 200
-        Dim body() As Byte
+        Dim body() As Byte = {}
         Dim image As String = Path.Combine(m_imageFolder, Path.GetFileName(ctx.Request.Url.AbsolutePath))
         If ctx.Request.HttpMethod = "POST" Then
             body = Answer(ctx.Request.InputStream, status)
@@ -94,21 +95,12 @@ Public Class ServiceHost
                 status = 404
                 body = Encoding.UTF8.GetBytes("Not found")
             End If
-        Else
-            body = Encoding.UTF8.GetBytes("<html><body>ReusablesWS stand-in. Operations: " &
-                String.Join(", ", OperationNames()) & "</body></html>")
-            ctx.Response.ContentType = "text/html; charset=utf-8"
         End If
         ctx.Response.StatusCode = status
         ctx.Response.ContentLength64 = body.Length
         ctx.Response.OutputStream.Write(body, 0, body.Length)
         ctx.Response.OutputStream.Close()
     End Sub
-
-    Private Shared Function OperationNames() As String()
-        Return GetType(Operations).GetMethods(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).
-            Select(Function(m) m.Name).OrderBy(Function(n) n).ToArray()
-    End Function
 
     ''' <summary>
     ''' One SOAP exchange: the operation is the body's first element; each parameter is read from
