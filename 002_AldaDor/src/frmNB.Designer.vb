@@ -38,7 +38,6 @@ Partial Class frmNB
         '
         Me.TextBox1.Font = New System.Drawing.Font("Tahoma", 16.0!, System.Drawing.FontStyle.Bold)
         Me.TextBox1.Location = New System.Drawing.Point(4, 48)
-        Me.TextBox1.MaxLength = 9
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(233, 33)
         Me.TextBox1.TabIndex = 0

@@ -1,4 +1,3 @@
-Imports System.Text.RegularExpressions
 ''' <summary>
 ''' Modal number entry. Callers open it with ShowDialog when a barcode is in dtNSRTIList, stop on
 ''' DialogResult.Cancel and otherwise CInt TextBox1.Text.
@@ -6,17 +5,7 @@ Imports System.Text.RegularExpressions
 Public Class frmNB
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Try
-            ' Only a whole number closes with OK; MaxLength 9 keeps it within an Integer.
-            If Not Regex.IsMatch(TextBox1.Text, "^[0-9]+$") Then
-                MessageBox.Show(Label1.Text, m_sLanguageWarning, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
-                TextBox1.Focus()
-                Exit Sub
-            End If
-            Me.DialogResult = DialogResult.OK
-        Catch ex As Exception
-            AppXML.ErrorLog("frmNB_btnOK_Click", ex.Message)
-        End Try
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
@@ -61,15 +50,6 @@ Public Class frmNB
             MessageBox.Show(ex.Message, "EXCEPTION")
             AppXML.ErrorLog("frmNB_Load", ex.Message)
         End Try
-    End Sub
-
-    ''' <summary>
-    ''' Digits and editing keys only.
-    ''' </summary>
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
-            e.Handled = True
-        End If
     End Sub
 
     ''' <summary>

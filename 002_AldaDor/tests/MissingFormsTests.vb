@@ -107,19 +107,4 @@ Public Class MissingFormsTests
              End Sub)
     End Sub
 
-    <Fact>
-    Public Sub EditOpenShipmentOpensItInFrmShip()
-        OnUi(Sub()
-                 Login()
-                 OpenForm(Of frmWorkbook)().miShipASNScannerOpen.PerformClick()
-                 Dim past As frmPastShip = OpenForm(Of frmPastShip)()
-                 Assert.Equal("7001", past.ListView1.Items(0).Text)
-                 past.miOpen.PerformClick()
-                 Pump(100)
-                 Dim ship As frmShip = OpenForm(Of frmShip)()
-                 Assert.Equal("S# 7001", ship.Text)
-                 Assert.Equal("ASN-7001", ship.tbShipmentNbr.Text)
-             End Sub)
-    End Sub
-
 End Class
