@@ -170,6 +170,7 @@ Public Class clsScanner
                     MyController = New SimulatedAudio(MyDevice)
                 Case Else
                     MessageBox.Show("Unknown Device Type", "WAVE reusables")
+                    Exit Sub
             End Select
 
             Dim myAudioTInfo As TerminalInfo = Nothing
