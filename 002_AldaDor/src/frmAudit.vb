@@ -122,7 +122,7 @@ Public Class frmAudit
                 Dim iReturnCode As Integer
                 ' DefaultButton2 makes No the default, so a stray Enter does not open the system
                 ' check form.
-                Dim msgStyle As Integer = MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question
+                Dim msgStyle As Integer = MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question
                 iReturnCode = MsgBox(m_sLanguageCheckInternet, msgStyle, "WAVE reusables")
                 If iReturnCode = MsgBoxResult.Yes Then
                     Dim objfrm As New frmSystemCheck
