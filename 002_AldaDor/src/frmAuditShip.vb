@@ -133,9 +133,11 @@ Public Class frmAuditShip
                     btnSubmit.BackColor = Color.LimeGreen
                 End If
 
-                Call GetSummaryItems()
-                Call GetDetailsItems()
-                Call GetExceptionItems()
+                If m_bWorkOffline = False Then
+                    Call GetSummaryItems()
+                    Call GetDetailsItems()
+                    Call GetExceptionItems()
+                End If
 
                 ' Text is a String and 1 is numeric, so + converts the text to a number and adds.
                 ' For example, "3" becomes 4. This only works while the text holds a number, which
@@ -266,11 +268,13 @@ Public Class frmAuditShip
                     btnSubmit.BackColor = Color.LimeGreen
                 End If
 
-                ' The lists are refreshed while m_lShipmentID still holds the completed shipment.
+                ' When online, the lists are refreshed while m_lShipmentID still holds the completed shipment.
                 ' They are not cleared after the reset below.
-                Call GetSummaryItems()
-                Call GetDetailsItems()
-                Call GetExceptionItems()
+                If m_bWorkOffline = False Then
+                    Call GetSummaryItems()
+                    Call GetDetailsItems()
+                    Call GetExceptionItems()
+                End If
 
                 ' These resets return the form to the no-shipment state, so the next scan is read
                 ' as a new shipment number. The caption is set in English whatever language is
