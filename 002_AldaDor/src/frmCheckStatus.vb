@@ -117,6 +117,7 @@ Public Class frmCheckStatus
             Else
                 btnSubmit.BackColor = System.Drawing.Color.Crimson
                 txtDisplay.Text = ""
+                m_sRTIImagePath = ""
                 If m_strDeviceSupport = "HONEYWELL" Then
                     clsScanner.myBeep(1)
                 ElseIf m_strDeviceSupport = "INTERMEC" Then
@@ -129,13 +130,14 @@ Public Class frmCheckStatus
             End If
         Catch ex As Exception
             btnSubmit.BackColor = System.Drawing.Color.Crimson
+            m_sRTIImagePath = ""
             ' Only these exact message texts count as connection failures and offer the system
             ' check. Any other wording shows the raw message.
             If ex.Message = "Unable to read data from the transport connection." Or ex.Message = "Unable to connect to the remote server" Or ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
                 Dim ResponseDialog As Integer
                 ' DefaultButton2 makes No the default answer, so an accidental Enter does not open
                 ' the system check.
-                Dim iStyle As Integer = MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
+                Dim iStyle As Integer = MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
                 Const strTitle As String = "WAVE reusables"
                 ResponseDialog = MsgBox(m_sLanguageCheckInternet, iStyle, strTitle)
                 If ResponseDialog = MsgBoxResult.Yes Then
@@ -147,8 +149,8 @@ Public Class frmCheckStatus
             End If
             AppXML.ErrorLog("frmCheckStatus_btnSubmit_Click", ex.Message)
         Finally
-            ' m_sRTIImagePath is set only in the branches above. When an exception skips them, the
-            ' value from the previous submit decides whether View Image is enabled.
+            ' m_sRTIImagePath is set in the branches above and cleared in the Catch block. Its
+            ' value decides whether View Image is enabled.
             If m_sRTIImagePath = "" Then
                 miViewImage.Enabled = False
             Else
@@ -244,6 +246,8 @@ Public Class frmCheckStatus
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EXCEPTION")
             AppXML.ErrorLog("frmCheckStatus_Load", ex.Message)
+        Finally
+            Cursor.Current = Cursors.Default
         End Try
     End Sub
 
