@@ -458,9 +458,11 @@ Public Class frmCompliance
             If Trim(strScanData) > "" Then
 
                 Dim r2 As Regex = New Regex("[^a-zA-Z0-9]")
-                ' Everything except ASCII letters and digits is removed before any prefix test. A
+                ' Everything except ASCII letters and digits is removed before the prefix tests;
+                ' only the (P), (K) and % checks look at the original text. A
                 ' scan such as "p-123 45" therefore arrives as "p12345", and the p rule below sets
                 ' Part Nbr to "12345".
+                Dim strRawData As String = Trim(strScanData)
                 strScanData = r2.Replace(strScanData, "")
 
                 ' Handled lets the first matching rule win. Prefix rules are tried before the
@@ -469,8 +471,8 @@ Public Class frmCompliance
                 Dim Handled As Boolean = False
 
                 'Check for Part Nbr
-                If strScanData.StartsWith("(P)") And Handled = False Then
-                    strScanData = strScanData.Remove(0, 3)
+                If strRawData.StartsWith("(P)") And Handled = False Then
+                    strScanData = strScanData.Remove(0, 1)
                     txtPartNbr.Text = Trim(strScanData)
                     txtQuantity.Focus()
                     Handled = True
@@ -489,7 +491,7 @@ Public Class frmCompliance
                     cbPercentFull.Focus()
                     Handled = True
                 End If
-                If strScanData.StartsWith("q") Or strScanData.StartsWith("Q") And Handled = False Then
+                If (strScanData.StartsWith("q") Or strScanData.StartsWith("Q")) And Handled = False Then
                     strScanData = strScanData.Remove(0, 1)
                     txtQuantity.Text = Trim(strScanData)
                     cbPercentFull.Focus()
@@ -497,8 +499,8 @@ Public Class frmCompliance
                 End If
 
                 'Check for % Full
-                If strScanData.EndsWith("%") And Handled = False Then
-                    cbPercentFull.Text = Trim(strScanData)
+                If strRawData.EndsWith("%") And Handled = False Then
+                    cbPercentFull.Text = Trim(strScanData) & "%"
                     txtBarcodeNbr.Focus()
                     Handled = True
                 End If
@@ -511,8 +513,8 @@ Public Class frmCompliance
                 End If
 
                 'Check for PO Nbr
-                If strScanData.StartsWith("(K)") And Handled = False Then
-                    strScanData = strScanData.Remove(0, 3)
+                If strRawData.StartsWith("(K)") And Handled = False Then
+                    strScanData = strScanData.Remove(0, 1)
                     txtPONbr.Text = Trim(strScanData)
                     Handled = True
                 End If

@@ -194,6 +194,14 @@ Public Class ServiceComplianceTests
                  Assert.Equal("", f.txtPartNbr.Text)
                  Assert.Single(Rows("ComplianceRecords", "Barcode='CMP0001' AND PartNumber='PN100' AND Quantity=5 AND PercentFull='0%' AND IssueID=2 AND LocationID=100"))
                  Assert.StartsWith("5,,CMP0001,PN100,0%,,,,,Overfilled,", File.ReadAllLines(m_sComplianceLog).Single())
+                 ' Prefixed scans fill their own field whatever has focus.
+                 Scan("(P)PN-7")
+                 Assert.Equal("PN7", f.txtPartNbr.Text)
+                 Scan("pq8")
+                 Assert.Equal("q8", f.txtPartNbr.Text)
+                 Assert.Equal("", f.txtQuantity.Text)
+                 Scan("75%")
+                 Assert.Equal("75%", f.cbPercentFull.Text)
              End Sub)
     End Sub
 
