@@ -683,7 +683,7 @@ Exit_Click:
             'Get device name from SOTI file
             If System.IO.File.Exists(m_sSOTIFilePath) Then
 
-                Dim sReader As New StreamReader(m_sSOTIFilePath) 'reads SOTI device file
+                Using sReader As New StreamReader(m_sSOTIFilePath) 'reads SOTI device file
                 Dim strLine As String
 
                 Do While sReader.Peek <> -1 'read entire file
@@ -698,6 +698,7 @@ Exit_Click:
 
                     End If
                 Loop
+                End Using
             End If
 
             CheckBox2.Visible = False
