@@ -51,7 +51,7 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
             ' A barcode listed in dtNSRTIList needs an extra number from frmNB, and column 1 of
             ' the matching row becomes intRTI. For any other barcode both values are sent as 0.
             If filteredValues.Length > 0 Then
-                Dim myNB As New frmNB
+                Using myNB As New frmNB
                 myNB.ShowDialog()
 
                 If myNB.DialogResult = Windows.Forms.DialogResult.Cancel Then
@@ -63,6 +63,7 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
                 ' A non-numeric entry makes CInt throw, which is handled by the Catch below.
                 intNB = CInt(myNB.TextBox1.Text)
                 intRTI = CInt(filteredValues(0).Item(1).ToString)
+                End Using
 
             End If
 
