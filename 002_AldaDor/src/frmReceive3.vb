@@ -85,7 +85,7 @@ Public Class frmReceive3
             ' case count has to be asked for before submitting.
             rowsList = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'")
             If rowsList.Length > 0 Then
-                Dim frmQty As New frmNB
+                Using frmQty As New frmNB
                 frmQty.ShowDialog()
                 If frmQty.DialogResult = DialogResult.Cancel Then
                     txtBarcodeNbr.Text = ""
@@ -98,6 +98,7 @@ Public Class frmReceive3
                     iCases = CInt(frmQty.TextBox1.Text)
                     iUnits = CInt(rowsList(0)(1).ToString)
                 End If
+                End Using
             End If
 
             If m_bWorkOffline Then
@@ -176,9 +177,11 @@ Public Class frmReceive3
                 cbShipments.Enabled = False
 
                 ' The lists are refreshed after each submit so Scanned counts and exceptions
-                ' include this item. Both calls go to the web service even in offline mode.
-                GetDetailsItems(cbShipments.SelectedValue)
-                GetExceptionItems(cbShipments.SelectedValue)
+                ' include this item. Both calls go to the web service, so they are skipped in offline mode.
+                If Not m_bWorkOffline Then
+                    GetDetailsItems(cbShipments.SelectedValue)
+                    GetExceptionItems(cbShipments.SelectedValue)
+                End If
                 txtBarcodeNbr.Text = ""
                 txtBarcodeNbr.Focus()
 
@@ -363,8 +366,8 @@ Public Class frmReceive3
     End Sub
 
     ''' <summary>
-    ''' GetShipments runs first because it creates the shipment list. Picking a preselected shipment
-    ''' there raises SelectedIndexChanged, which loads that shipment's details.
+    ''' GetShipments runs after the lookup lists are bound. Picking a preselected shipment
+    ''' there raises SelectedIndexChanged, which loads that shipment's details into those lists.
     ''' </summary>
     Private Sub frmReceive3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -372,12 +375,12 @@ Public Class frmReceive3
 
             Cursor.Current = Cursors.WaitCursor
 
-            GetShipments()
             GetDockDoors()
             GetCarriers()
             GetShipMethods()
             GetFreightTerms()
             GetTrailerSizes()
+            GetShipments()
 
             btnCounter.Text = 0
 
