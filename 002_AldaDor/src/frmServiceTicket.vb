@@ -536,6 +536,8 @@ Public Class frmServiceTicket
             End If
 
         Catch ex As Exception
+            m_lTicketID = 0
+            txtTicketNbr.Enabled = True
             MessageBox.Show(ex.Message, "EXCEPTION")
             AppXML.ErrorLog("frmServiceTicket_GetInfo", ex.Message)
 
