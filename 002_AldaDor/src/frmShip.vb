@@ -180,7 +180,12 @@ Public Class frmShip
                 miComplete.Enabled = False
             Else
                 Me.Text = "S# " + m_lShippingID.ToString()
-                GetItems()
+                Try
+                    GetItems()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "EXCEPTION")
+                    ErrorLog("frmShip4_Load", ex.Message)
+                End Try
                 miComplete.Enabled = True
             End If
 
@@ -409,7 +414,7 @@ Public Class frmShip
                 End If
             End If
             'addshipmentitem.asp
-            If tbPartNbr.Text <> "" And tbPartQty.Text <> "" And tbContainerBarcode.Text <> "" And cbLocations.SelectedValue <> 0 Then
+            If tbPartNbr.Text <> "" And tbPartQty.Text <> "" And tbContainerBarcode.Text <> "" Then
                 If cbLocations.SelectedValue = 0 Then
                     MessageBox.Show("Ship To location field is required.", m_sLanguageWarning, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
 
@@ -466,8 +471,10 @@ Public Class frmShip
                         ' The first save goes out with ID 0. The ShippingID returned is kept, so
                         ' every later scan on this form joins the same shipment until Complete
                         ' sets it back to 0.
-                        m_lShippingID = dtsShipmentAddBarcode.Rows(0)("ShippingID").ToString()
-                        Me.Text = "S# " + m_lShippingID.ToString()
+                        If Not dtsShipmentAddBarcode Is Nothing Then
+                            m_lShippingID = dtsShipmentAddBarcode.Rows(0)("ShippingID").ToString()
+                            Me.Text = "S# " + m_lShippingID.ToString()
+                        End If
 
                         ' Text plus a number is added as numbers here. For example "3" + 1 gives
                         ' 4.
@@ -484,8 +491,11 @@ Public Class frmShip
 
                         tbPartNbr.Focus()
                         ' GetItems ends on the Summary tab when it finds rows, so focus is set
-                        ' again after it.
-                        GetItems()
+                        ' again after it. It calls the web service, so it is skipped in offline
+                        ' mode.
+                        If m_bWorkOffline = False Then
+                            GetItems()
+                        End If
 
                         tbContainerBarcode.Focus()
 

@@ -232,13 +232,14 @@ Public Class ShipTests
                  Dim f As frmShip = OpenForm(Of frmShip)()
                  f.TabControl1.SelectedIndex = 1
                  Pump(100)
-                 Pick(f.cbLocations, 300)
                  Scan("PPN-2")
                  Scan("Q1")
                  Scan("NOPE1")
+                 Pick(f.cbLocations, 300)
+                 Scan("NOPE1")
                  f.tbShipmentNbr.Text = "ASN-9002"
                  f.btnSubmit.PerformClick()
-                 Assert.Equal({"Shipping # field is required.", "RTI NOPE1 not found."}, Messages.ToArray())
+                 Assert.Equal({"Ship To location field is required.", "Shipping # field is required.", "RTI NOPE1 not found."}, Messages.ToArray())
                  Assert.Equal(Color.Crimson, f.btnSubmit.BackColor)
                  Assert.False(f.miComplete.Enabled)
                  Assert.Empty(Rows("Shipments", "ShipNbr='ASN-9002'"))
