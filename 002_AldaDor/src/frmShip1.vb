@@ -86,13 +86,15 @@ Public Class frmShip1
 
                 If foundRows.Length > 0 Then
                     Dim objNB As New frmNB
-                    objNB.ShowDialog()
-                    If objNB.DialogResult = Windows.Forms.DialogResult.Cancel Then
+                    Dim nbResult As Windows.Forms.DialogResult = objNB.ShowDialog()
+                    Dim strNBQty As String = objNB.TextBox1.Text
+                    objNB.Dispose()
+                    If nbResult = Windows.Forms.DialogResult.Cancel Then
                         txtBarcodeNbr.Text = ""
                         txtBarcodeNbr.Focus()
                         Exit Sub
                     Else
-                        iAdjQty = CType(objNB.TextBox1.Text, Integer)
+                        iAdjQty = CType(strNBQty, Integer)
                         iSKUNbr = CType(foundRows(0).Item(1).ToString(), Integer)
                     End If
                 End If
