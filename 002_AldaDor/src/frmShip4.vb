@@ -73,7 +73,7 @@ Public Class frmShip4
                         'Label is TR-OUT do popup and ask for quantity.
                         If iRowsFound.Length > 0 Then
                             'Popup quantity
-                            Dim frmNB As New frmNB
+                            Using frmNB As New frmNB
                             frmNB.ShowDialog()
                             If frmNB.DialogResult = DialogResult.Cancel Then
                                 txtBarcodeNbr.Text = ""
@@ -81,6 +81,7 @@ Public Class frmShip4
                                 Return : End If
 
                             iQuantity = CInt(frmNB.TextBox1.Text)
+                            End Using
                             ' Column 1 of the matching dtNSRTIList row holds the SKU id. CInt
                             ' throws on a non-numeric popup entry, and the Catch block below
                             ' reports it.
@@ -167,7 +168,7 @@ Public Class frmShip4
                                         ex.Message = "The remote name could not be resolved" Or _
                                         ex.Message = "Could not establish connection to network." Then
                 Dim Style As Object, Response As Object
-                Style = vbYesNo + vbCritical + vbQuestion + vbDefaultButton2    ' Define buttons.
+                Style = vbYesNo + vbQuestion + vbDefaultButton2    ' Define buttons.
                 Response = MsgBox(m_sLanguageCheckInternet, Style, "WAVE reusables")
                 If Response = vbYes Then    ' Evaluate response.
                     Dim frm As frmSystemCheck = New frmSystemCheck()
@@ -337,7 +338,7 @@ Public Class frmShip4
             ' With no remembered location, index 0 is selected. The submit check rejects a
             ' selected value of 0.
             If m_lShipLocationID = 0 Then
-                cbLocations.SelectedIndex = 0 'default to select a location first
+                If cbLocations.Items.Count > 0 Then cbLocations.SelectedIndex = 0 'default to select a location first
             Else
                 cbLocations.SelectedValue = m_lShipLocationID
             End If
