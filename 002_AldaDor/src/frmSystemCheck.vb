@@ -4,8 +4,8 @@
 ''' </summary>
 Public Class frmSystemCheck
 
-    Dim strNoConnection As String = ""
-    Dim strReady As String = ""
+    Dim strNoConnection As String = "No Connection"
+    Dim strReady As String = "Ready"
 
     Private Sub miExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miExit.Click
         Me.Close()
