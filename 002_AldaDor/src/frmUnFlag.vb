@@ -60,7 +60,7 @@ Public Class frmUnFlag
             foundRows = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'")
 
             If foundRows.Length > 0 Then
-                Dim frmNBObj As New frmNB
+                Using frmNBObj As New frmNB
                 frmNBObj.ShowDialog()
 
                 ' On Cancel the field is cleared and nothing is logged or sent.
@@ -72,6 +72,7 @@ Public Class frmUnFlag
 
                 intFrom = CInt(frmNBObj.TextBox1.Text)
                 intTo = CInt(foundRows(0).Item(1).ToString)
+                End Using
             End If
 
             ' The clear is logged before the offline or online branch. It is therefore recorded
