@@ -4,7 +4,7 @@ Public Class frmWorkbook
         Dim result As New MsgBoxResult
         ' The dialog text, title and buttons come from the language globals, so they follow the
         ' current language.
-        result = MsgBox(m_sLanguageExistApplication, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, m_sLanguageWarning)
+        result = MsgBox(m_sLanguageExistApplication, MsgBoxStyle.YesNo + MsgBoxStyle.Question, m_sLanguageWarning)
         If result = MsgBoxResult.Yes Then
             ' The task bar is only given back if this session locked it; otherwise it is already
             ' enabled.
@@ -16,6 +16,7 @@ Public Class frmWorkbook
                 Dim OBJMENU As New frmLogin
                 OBJMENU.Show()
             End If
+            Me.Close()
         End If
     End Sub
 
@@ -177,7 +178,7 @@ Public Class frmWorkbook
         Try
             If m_bWorkOffline Then
                 pbReceiveDisabled.Visible = Not (gboolReceive)
-                pbShipDisabled.Visible = Not (gboolShip) And Not (gboolShipASN) And Not (gboolShipByLocation)
+                pbShipDisabled.Visible = Not (gboolShip)
                 ' Offline, Check Status is always covered, and Audit is also covered whenever
                 ' shipment audit is on.
                 pbCheckStatusDisabled.Visible = True
