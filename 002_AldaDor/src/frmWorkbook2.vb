@@ -27,6 +27,7 @@ Public Class frmWorkbook2
                 Dim fLogin As New frmLogin()
                 fLogin.Show()
             End If
+            Me.Close()
         End If
     End Sub
 
