@@ -3,8 +3,8 @@ Public Class frmWorkbook3
 #Region "Menu functions"
 
     ''' <summary>
-    ''' On Yes, a locked device gets its taskbar back. When online, the login screen opens, and this
-    ''' form is not closed here.
+    ''' On Yes, a locked device gets its taskbar back, the login screen opens when online, and this
+    ''' form closes.
     ''' </summary>
     Private Sub miExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miExit.Click
         Dim Response As MsgBoxResult
@@ -17,6 +17,7 @@ Public Class frmWorkbook3
                 Dim frm As New frmLogin
                 frm.Show()
             End If
+            Me.Close()
         End If
     End Sub
 
