@@ -100,7 +100,7 @@ Public Class frmAssociateRTI
                ex.Message = "The remote name could not be resolved" Or _
                ex.Message = "Could not establish connection to network." Then
                 Dim iAns As Object
-                iAns = MsgBox(m_sLanguageCheckInternet, MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "WAVE reusables")
+                iAns = MsgBox(m_sLanguageCheckInternet, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "WAVE reusables")
                 If iAns = vbYes Then
                     Dim myTesting As New frmSystemCheck
                     myTesting.Show()

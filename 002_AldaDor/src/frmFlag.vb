@@ -155,7 +155,7 @@ Public Class frmFlag
                 sMessage = m_sLanguageCheckInternet
                 ' DefaultButton2 makes No the default answer, so an accidental Enter does not open
                 ' the system check.
-                iAns = MsgBox(sMessage, MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "WAVE reusables")
+                iAns = MsgBox(sMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "WAVE reusables")
                 If iAns = vbYes Then
                     Dim myTesting As New frmSystemCheck
                     myTesting.Show()

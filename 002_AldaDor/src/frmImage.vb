@@ -60,7 +60,7 @@ Public Class frmImage
         Catch ex As Exception
             If ex.Message = "Unable to read data from the transport connection." Or ex.Message = "Unable to connect to the remote server" Or ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
                 Dim ResponseDialog As Integer
-                Dim iStyle As Integer = MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
+                Dim iStyle As Integer = MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
                 Const strTitle As String = "WAVE reusables"
                 ResponseDialog = MsgBox(m_sLanguageCheckInternet, iStyle, strTitle)
                 If ResponseDialog = MsgBoxResult.Yes Then

@@ -74,7 +74,7 @@ Public Class frmLogin
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Dim iResponse As MsgBoxResult
  
-        iResponse = MsgBox(m_sLanguageExistApplication, MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, m_sLanguageWarning)
+        iResponse = MsgBox(m_sLanguageExistApplication, MsgBoxStyle.Question + MsgBoxStyle.YesNo, m_sLanguageWarning)
         If iResponse = MsgBoxResult.Yes Then
             ' Load disables the task bar when gboolLocked is set, so it is re-enabled before the
             ' application exits.

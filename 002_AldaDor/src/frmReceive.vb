@@ -187,7 +187,7 @@ Public Class frmReceive
                 Dim response As Object
                 Dim myStyle As MsgBoxStyle
                 ' DefaultButton2 makes No the default answer.
-                myStyle = MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
+                myStyle = MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
                 response = MsgBox(m_sLanguageCheckInternet, myStyle, "WAVE reusables")
                 If response = MsgBoxResult.Yes Then    ' User chose Yes.
                     Dim frmSysCheck As New frmSystemCheck

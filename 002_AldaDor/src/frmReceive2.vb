@@ -196,7 +196,7 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
             ' Network failures are recognised by exact message text. Any other wording, including
             ' translated messages, falls through to the generic box.
             If ex.Message = "Unable to read data from the transport connection." Or ex.Message = "Unable to connect to the remote server" Or ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
-                Dim vbStyle = MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
+                Dim vbStyle = MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
                 If MsgBox(m_sLanguageCheckInternet, vbStyle, "WAVE reusables") = MsgBoxResult.Yes Then
                     Dim frmSystemCheck As New frmSystemCheck
                     frmSystemCheck.Show()
@@ -574,7 +574,7 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
             btnSubmit.BackColor = Color.Crimson
 
             If ex.Message = "Unable to read data from the transport connection." Or ex.Message = "Unable to connect to the remote server" Or ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
-                Dim vbStyle = MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
+                Dim vbStyle = MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
                 If MsgBox(m_sLanguageCheckInternet, vbStyle, "WAVE reusables") = MsgBoxResult.Yes Then
                     Dim frmSystemCheck As New frmSystemCheck
                     frmSystemCheck.Show()

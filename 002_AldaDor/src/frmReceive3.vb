@@ -214,7 +214,7 @@ Public Class frmReceive3
             ' falls to the generic message box.
             If ex.Message = "Unable to read data from the transport connection." Or ex.Message = "Unable to connect to the remote server" Or ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
                 Dim intAns
-                Dim bttns = MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
+                Dim bttns = MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
 
                 intAns = MsgBox(m_sLanguageCheckInternet, bttns, "WAVE reusables")
 

@@ -300,7 +300,7 @@ Public Class frmService
                ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
                 Dim response
                 Dim style
-                style = vbYesNo + vbCritical + vbQuestion + vbDefaultButton2    ' Define buttons.
+                style = vbYesNo + vbQuestion + vbDefaultButton2    ' Define buttons.
                 response = MsgBox(m_sLanguageCheckInternet, style, "WAVE reusables")
 
                 If response = vbYes Then

@@ -856,7 +856,7 @@ Public Class frmShip
             Or ex.Message = "Unable to connect to the remote server" _
             Or ex.Message = "The remote name could not be resolved" _
             Or ex.Message = "Could not establish connection to network." Then
-                Dim msgresult = MsgBox(m_sLanguageCheckInternet, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "WAVE reusables")
+                Dim msgresult = MsgBox(m_sLanguageCheckInternet, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "WAVE reusables")
                 If msgresult = MsgBoxResult.Yes Then
                     Dim sys As New frmSystemCheck
                     sys.Show()

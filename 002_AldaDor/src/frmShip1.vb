@@ -179,7 +179,7 @@ Public Class frmShip1
                 Dim message As Object
                 ' DefaultButton2 makes No the default answer. Yes opens the system check without
                 ' blocking this form.
-                message = MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
+                message = MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
                 responseD = MsgBox(m_sLanguageCheckInternet, message, "WAVE reusables")
 
                 If responseD = MsgBoxResult.Yes Then

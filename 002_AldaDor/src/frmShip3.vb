@@ -285,7 +285,7 @@ Public Class frmShip3
             ' falls through to the plain message box and does not offer the system check form.
             If ex.Message = "Unable to read data from the transport connection." Or ex.Message = "Unable to connect to the remote server" Or ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
                 Dim Msgtext As Object
-                Dim style1 As Object = MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2
+                Dim style1 As Object = MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2
                 Msgtext = MsgBox(m_sLanguageCheckInternet, style1, "WAVE reusables")
                 If Msgtext = vbYes Then
                     Dim myForm As New frmSystemCheck
@@ -1227,7 +1227,7 @@ Public Class frmShip3
             btnSubmit.BackColor = Color.Crimson
             If ex.Message = "Unable to read data from the transport connection." Or ex.Message = "Unable to connect to the remote server" Or ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
                 Dim Msgtext As Object
-                Dim style1 As Object = MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2
+                Dim style1 As Object = MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2
                 Msgtext = MsgBox(m_sLanguageCheckInternet, style1, "WAVE reusables")
                 If Msgtext = vbYes Then
                     Dim myForm As New frmSystemCheck

@@ -160,7 +160,7 @@ Public Class frmUnFlag
             ' translated message, falls through to the plain error box.
             If ex.Message = "Unable to read data from the transport connection." Or ex.Message = "Unable to connect to the remote server" Or ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
                 Dim sAns As Object
-                sAns = MsgBox(m_sLanguageCheckInternet, MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "WAVE reusables")
+                sAns = MsgBox(m_sLanguageCheckInternet, MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "WAVE reusables")
                 If sAns = MsgBoxResult.Yes Then
                     Dim frmSystemCheckObj As New frmSystemCheck
                     frmSystemCheckObj.Show()

@@ -14,7 +14,7 @@ Public Class frmWorkbook2
         Dim vbExitApplication As MsgBoxResult
 
         ' The answer decides whether the taskbar is released and the login form shown.
-        vbExitApplication = MsgBox(m_sLanguageExistApplication, MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, m_sLanguageWarning)
+        vbExitApplication = MsgBox(m_sLanguageExistApplication, MsgBoxStyle.Question + MsgBoxStyle.YesNo, m_sLanguageWarning)
         If vbExitApplication = MsgBoxResult.Yes Then
             ' if taskbar was locked, enable it
             If gboolLocked Then
