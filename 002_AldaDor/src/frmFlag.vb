@@ -47,7 +47,7 @@ Public Class frmFlag
                 ' Barcodes listed in dtNSRTIList need a box size before they can be submitted.
                 ' Cancelling clears the field and aborts before anything is logged or sent.
                 If rowNS.Length > 0 Then
-                    Dim frmGetBoxSize As New frmNB
+                    Using frmGetBoxSize As New frmNB
                     frmGetBoxSize.ShowDialog()
                     If frmGetBoxSize.DialogResult = DialogResult.Cancel Then
                         txtBarcodeNbr.Text = ""
@@ -59,6 +59,7 @@ Public Class frmFlag
                         BoxSize = CInt(frmGetBoxSize.TextBox1.Text)
                         BoxOHH = CInt(rowNS(0).Item(1).ToString)
                     End If
+                    End Using
                 End If
             End If
 

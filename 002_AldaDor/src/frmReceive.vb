@@ -50,7 +50,7 @@ Public Class frmReceive
             findRows = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'") 'v6.0.0.0 retrieval
             If findRows.Length > 0 Then 'v6.0.0.0
 
-                Dim frmNBcode As New frmNB
+                Using frmNBcode As New frmNB
                 frmNBcode.ShowDialog()
 
                 If frmNBcode.DialogResult = Windows.Forms.DialogResult.Cancel Then
@@ -63,6 +63,7 @@ Public Class frmReceive
                 ' is used as lSubLocID.
                 lISNB = CInt(frmNBcode.TextBox1.Text)
                 lSubLocID = CInt(findRows(0).Item(1).ToString)
+                End Using
             End If 'v6.0.0.0
 
 

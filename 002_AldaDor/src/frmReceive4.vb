@@ -82,7 +82,7 @@ Public Class frmReceive4
             ' frmNB before anything is logged or sent.
             Dim drResults As Data.DataRow() = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'")
             If drResults.Length > 0 Then
-                Dim fent As New frmNB
+                Using fent As New frmNB
                 fent.ShowDialog()
                 If fent.DialogResult = DialogResult.Cancel Then
                     txtBarcodeNbr.Text = ""
@@ -95,6 +95,7 @@ Public Class frmReceive4
                     bIsBundle = CInt(fent.TextBox1.Text)
                     bIsNotBundle = CInt(drResults(0).Item(1).ToString)
                 End If
+                End Using
             End If
 
             ' The local log is written before the online/offline split, so every validated attempt

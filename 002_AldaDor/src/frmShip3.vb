@@ -158,7 +158,7 @@ Public Class frmShip3
                 slcItem = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'")
                 If slcItem.Length > 0 Then
 
-                    Dim myForm As New frmNB
+                    Using myForm As New frmNB
 
                     myForm.ShowDialog()
                     If myForm.DialogResult = Windows.Forms.DialogResult.Cancel Then
@@ -170,6 +170,7 @@ Public Class frmShip3
                     ' CInt throws on an empty or non-numeric entry. The Catch below then reports
                     ' it, and the scan is neither logged nor posted.
                     lBillNbr = CInt(myForm.TextBox1.Text)
+                    End Using
 
                     ' Column 1 of the matching row holds the pallet quantity sent with the scan.
                     lPalletQty = CInt(slcItem(0)(1).ToString)
