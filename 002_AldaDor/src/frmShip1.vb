@@ -362,7 +362,7 @@ Public Class frmShip1
             ' 0 means no location is remembered yet, so the first row is selected. Otherwise the
             ' last location chosen is restored.
             If m_lShipLocationID = 0 Then
-                cbLocations.SelectedIndex = 0
+                If cbLocations.Items.Count > 0 Then cbLocations.SelectedIndex = 0
             Else
                 cbLocations.SelectedValue = m_lShipLocationID
             End If
