@@ -545,10 +545,12 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
                 Else
                     btnSubmit.BackColor = Color.LimeGreen
                 End If
-                ' After completion the trailer list is reloaded and the scan counter starts again
-                ' from 0. Unlike submit, the scanner is not paused during completion, and Motorola
-                ' devices get no beep here.
-                GetTrailers()
+                ' After completion the trailer list is reloaded (online only, as it calls the web
+                ' service) and the scan counter starts again from 0. Unlike submit, the scanner is
+                ' not paused during completion, and Motorola devices get no beep here.
+                If Not m_bWorkOffline Then
+                    GetTrailers()
+                End If
 
                 btnCounter.Text = 0
                 txtBarcodeNbr.Text = ""
