@@ -235,6 +235,8 @@ Public Class frmAudit
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EXCEPTION")
             ErrorLog("frmAudit_Load", ex.Message)
+        Finally
+            Cursor.Current = Cursors.Default
         End Try
     End Sub
 
