@@ -307,6 +307,8 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EXCEPTION")
             AppXML.ErrorLog("frmReceive2_Load", ex.Message)
+        Finally
+            Cursor.Current = Cursors.Default
         End Try
     End Sub
 
