@@ -419,6 +419,7 @@ Public Class frmReceive3
             MessageBox.Show(ex.Message, "EXCEPTION")
             AppXML.ErrorLog("frmReceive3_Load", ex.Message)
         Finally
+            Cursor.Current = Cursors.Default
 
         End Try
 
