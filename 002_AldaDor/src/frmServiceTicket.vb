@@ -297,6 +297,8 @@ Public Class frmServiceTicket
             MessageBox.Show(ex.Message, "EXCEPTION")
             AppXML.ErrorLog("frmServiceTicket_Load", ex.Message)
 
+        Finally
+            Cursor.Current = Cursors.Default
         End Try
     End Sub
 
