@@ -264,6 +264,8 @@ Public Class frmUnFlag
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EXCEPTION")
             ErrorLog("frmUnFlag_Load", ex.Message)
+        Finally
+            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         End Try
     End Sub
 
