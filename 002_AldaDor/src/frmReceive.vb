@@ -21,8 +21,8 @@ Public Class frmReceive
             btnSubmit.BackColor = Color.Transparent
             Dim strScanERR As String = ""
             Dim strERR As String = ""
-            Dim lISNB As Integer = 0
-            Dim lSubLocID As Integer = 0
+            Dim lQuantity As Integer = 0
+            Dim lSKUID As Integer = 0
             'v6.0.0.0 Retrieval of NB from  RTI file 
             Dim findRows() As Data.DataRow
 
@@ -50,31 +50,31 @@ Public Class frmReceive
             findRows = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'") 'v6.0.0.0 retrieval
             If findRows.Length > 0 Then 'v6.0.0.0
 
-                Using frmNBcode As New frmNB
-                frmNBcode.ShowDialog()
+                Using frmQty As New frmNB
+                frmQty.ShowDialog()
 
-                If frmNBcode.DialogResult = Windows.Forms.DialogResult.Cancel Then
+                If frmQty.DialogResult = Windows.Forms.DialogResult.Cancel Then
                     txtBarcodeNbr.Text = ""
                     txtBarcodeNbr.Focus()
                     Exit Sub
                 End If
                 ' A non-numeric entry makes CInt throw, which ends in the Catch below with a
                 ' Crimson button. With duplicate barcodes, only the first matching row's column 1
-                ' is used as lSubLocID.
-                lISNB = CInt(frmNBcode.TextBox1.Text)
-                lSubLocID = CInt(findRows(0).Item(1).ToString)
+                ' is used as lSKUID.
+                lQuantity = CInt(frmQty.TextBox1.Text)
+                lSKUID = CInt(findRows(0).Item(1).ToString)
                 End Using
             End If 'v6.0.0.0
 
 
 
             '.Net version start
-            'v6.0.0.0  add parameters subLocID
-            AppXML.SaveLog("RECEIVE", m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, lSubLocID, m_lLocationID, m_lDeviceID, m_strUsername, lISNB, "", "", "", "", "", "", 0, 0, "", 0)
+            'v6.0.0.0  add parameters lSKUID
+            AppXML.SaveLog("RECEIVE", m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, lSKUID, m_lLocationID, m_lDeviceID, m_strUsername, lQuantity, "", "", "", "", "", "", 0, 0, "", 0)
             ' SaveLog runs on every submit, both online and offline. Offline, success depends only
             ' on SaveOfflineLog, and no web call is made.
             If m_bWorkOffline Then
-                If AppXML.SaveOfflineLog("RECEIVE", m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, lSubLocID, m_lLocationID, m_lDeviceID, m_strUsername, lISNB, "", "", "", "", "", "", 0, 0, "", 0) = True Then
+                If AppXML.SaveOfflineLog("RECEIVE", m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, lSKUID, m_lLocationID, m_lDeviceID, m_strUsername, lQuantity, "", "", "", "", "", "", 0, 0, "", 0) = True Then
                     strScanErr = ""
                 Else
                     strScanErr = m_sLanguageCannotSaveToOfflineMode
@@ -89,7 +89,7 @@ Public Class frmReceive
                 End If
                 ' The result is judged afterwards from strScanErr and strERR. An empty strScanErr
                 ' counts as accepted.
-                ws1.ReceiveRTILocationScanner(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, lSubLocID, lISNB, m_lLocationID, m_lDeviceID, strERR, strScanErr, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "") 'v6.0.0.0 replace 0 with lSubLocID
+                ws1.ReceiveRTILocationScanner(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, lSKUID, lQuantity, m_lLocationID, m_lDeviceID, strERR, strScanErr, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "") 'v6.0.0.0 replace 0 with lSKUID
             Else
                 Dim ws As New DRASADEX.ReusablesWS
                 If m_bUseProxy Then
@@ -98,7 +98,7 @@ Public Class frmReceive
                     myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
                     ws.Proxy = myProxy
                 End If
-                ws.ReceiveRTILocationScanner(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, lSubLocID, lISNB, m_lLocationID, m_lDeviceID, strERR, strScanErr, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "") 'v6.0.0.0 replace 0 with lSubLocID
+                ws.ReceiveRTILocationScanner(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, lSKUID, lQuantity, m_lLocationID, m_lDeviceID, strERR, strScanErr, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "") 'v6.0.0.0 replace 0 with lSKUID
             End If
             '.Net version end
 
@@ -327,10 +327,10 @@ Public Class frmReceive
             ' The string comparison is true for any non-blank input. Blank input only gets a beep,
             ' with code 1.
             If Trim(strScanData) > "" Then
-                Dim PItem As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex("[^a-zA-Z0-9]")
+                Dim reg As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex("[^a-zA-Z0-9]")
                 ' Every character that is not an ASCII letter or digit is dropped, so "AB-12 3"
                 ' becomes "AB123".
-                strScanData = PItem.Replace(strScanData, "")
+                strScanData = reg.Replace(strScanData, "")
                 txtBarcodeNbr.Text = Trim(strScanData)
                 btnSubmit.Focus()
                 ' Without auto-submit, the operator confirms with Enter, which Form_KeyDown routes
