@@ -13,7 +13,7 @@ Public Class frmReceive2
     Private m_bLoading As Boolean = False
 
     Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubmit.Click
-Dim intNB As Integer = 0, intRTI As Integer = 0
+Dim intQuantity As Integer = 0, intSKUID As Integer = 0
 
         Try
             Cursor.Current = Cursors.WaitCursor
@@ -48,8 +48,8 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
             ' the DataTable.Select filter expression. Scanned values are already reduced to
             ' letters and digits by ExecuteScan.
             Dim filteredValues As DataRow() = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'")
-            ' A barcode listed in dtNSRTIList needs an extra number from frmNB, and column 1 of
-            ' the matching row becomes intRTI. For any other barcode both values are sent as 0.
+            ' A barcode listed in dtNSRTIList needs a quantity from frmNB, and column 1 of
+            ' the matching row becomes intSKUID. For any other barcode both values are sent as 0.
             If filteredValues.Length > 0 Then
                 Using myNB As New frmNB
                 myNB.ShowDialog()
@@ -61,18 +61,18 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
                 End If
 
                 ' A non-numeric entry makes CInt throw, which is handled by the Catch below.
-                intNB = CInt(myNB.TextBox1.Text)
-                intRTI = CInt(filteredValues(0).Item(1).ToString)
+                intQuantity = CInt(myNB.TextBox1.Text)
+                intSKUID = CInt(filteredValues(0).Item(1).ToString)
                 End Using
 
             End If
 
             ' The local log is written before the online or offline save, so it records every
             ' attempt, including ones that later fail.
-            AppXML.SaveLog("RECEIVETRAILER", m_strAccessID, cbTrailers.SelectedValue, txtBarcodeNbr.Text, intRTI, m_lLocationID, m_lDeviceID, m_strUsername, intNB, "", "", "", "", "", "", 0, 0, "", 0)
+            AppXML.SaveLog("RECEIVETRAILER", m_strAccessID, cbTrailers.SelectedValue, txtBarcodeNbr.Text, intSKUID, m_lLocationID, m_lDeviceID, m_strUsername, intQuantity, "", "", "", "", "", "", 0, 0, "", 0)
 
             If m_bWorkOffline Then
-                If AppXML.SaveOfflineLog("RECEIVETRAILER", m_strAccessID, cbTrailers.SelectedValue, txtBarcodeNbr.Text, intRTI, m_lLocationID, m_lDeviceID, m_strUsername, intNB, "", "", "", "", "", "", 0, 0, "", 0) Then
+                If AppXML.SaveOfflineLog("RECEIVETRAILER", m_strAccessID, cbTrailers.SelectedValue, txtBarcodeNbr.Text, intSKUID, m_lLocationID, m_lDeviceID, m_strUsername, intQuantity, "", "", "", "", "", "", 0, 0, "", 0) Then
                     sResult = ""
                 Else
                     sResult = m_sLanguageCannotSaveToOfflineMode
@@ -89,7 +89,7 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
                     RTIService.Proxy = myProxy
                 End If
 
-                RTIService.ReceiveRTITrailer(m_strAccessID, cbTrailers.SelectedValue, txtBarcodeNbr.Text, intRTI, intNB, m_lLocationID, m_lDeviceID, sError, sResult, "ReceiveRTITrailer_Scanner", "ReceiveTrailer_Scanner", m_strUsername)
+                RTIService.ReceiveRTITrailer(m_strAccessID, cbTrailers.SelectedValue, txtBarcodeNbr.Text, intSKUID, intQuantity, m_lLocationID, m_lDeviceID, sError, sResult, "ReceiveRTITrailer_Scanner", "ReceiveTrailer_Scanner", m_strUsername)
             Else
                 Dim RTIService As New DRASADEX.ReusablesWS
 
@@ -99,7 +99,7 @@ Dim intNB As Integer = 0, intRTI As Integer = 0
                     RTIService.Proxy = myProxy
                 End If
 
-                RTIService.ReceiveRTITrailer(m_strAccessID, cbTrailers.SelectedValue, txtBarcodeNbr.Text, intRTI, intNB, m_lLocationID, m_lDeviceID, sError, sResult, "ReceiveRTITrailer_Scanner", "ReceiveTrailer_Scanner", m_strUsername)
+                RTIService.ReceiveRTITrailer(m_strAccessID, cbTrailers.SelectedValue, txtBarcodeNbr.Text, intSKUID, intQuantity, m_lLocationID, m_lDeviceID, sError, sResult, "ReceiveRTITrailer_Scanner", "ReceiveTrailer_Scanner", m_strUsername)
             End If
 
 
