@@ -54,8 +54,8 @@ Public Class frmReceive3
 
             Dim rowsList() As DataRow
 
-            Dim iCases As Integer = 0
-            Dim iUnits As Integer = 0
+            Dim iQuantity As Integer = 0
+            Dim iSKUID As Integer = 0
 
             ' The scanner is paused while the submit runs and restarted in Finally. Intermec has
             ' no pause branch here.
@@ -82,7 +82,7 @@ Public Class frmReceive3
 
             ' Single quotes are doubled so a barcode containing ' still forms a valid
             ' DataTable.Select filter. A match means the barcode is listed in dtNSRTIList, and the
-            ' case count has to be asked for before submitting.
+            ' quantity has to be asked for before submitting.
             rowsList = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'")
             If rowsList.Length > 0 Then
                 Using frmQty As New frmNB
@@ -93,10 +93,10 @@ Public Class frmReceive3
                     Exit Sub
                 Else
                     ' A non-numeric entry in the quantity box throws here and is handled by the
-                    ' Catch below, which turns the button crimson. Units come from column 1 of the
-                    ' first matching row; for barcodes not in the list, both counts stay 0.
-                    iCases = CInt(frmQty.TextBox1.Text)
-                    iUnits = CInt(rowsList(0)(1).ToString)
+                    ' Catch below, which turns the button crimson. The SKU id comes from column 1
+                    ' of the first matching row; for barcodes not in the list, both values stay 0.
+                    iQuantity = CInt(frmQty.TextBox1.Text)
+                    iSKUID = CInt(rowsList(0)(1).ToString)
                 End If
                 End Using
             End If
@@ -127,7 +127,7 @@ Public Class frmReceive3
                     ' means the receive was accepted, and a non-empty strSilentErr is only a
                     ' warning. The test and live branches must stay argument-for-argument
                     ' identical.
-                    ws.ReceiveRTI(m_strAccessID, cbShipments.SelectedValue, m_lShipToID, cbDockdoors.SelectedValue, cbTrailerSizes.SelectedValue, cbCarriers.SelectedValue, cbShipmentMethod.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, iUnits, iCases, m_lLocationID, m_lDeviceID, strSilentErr, strErr, "ReceiveRTI_Scanner", "ReceiveShipment_Scanner", m_strUsername)
+                    ws.ReceiveRTI(m_strAccessID, cbShipments.SelectedValue, m_lShipToID, cbDockdoors.SelectedValue, cbTrailerSizes.SelectedValue, cbCarriers.SelectedValue, cbShipmentMethod.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, iSKUID, iQuantity, m_lLocationID, m_lDeviceID, strSilentErr, strErr, "ReceiveRTI_Scanner", "ReceiveShipment_Scanner", m_strUsername)
 
                 Else
 
@@ -139,7 +139,7 @@ Public Class frmReceive3
                         ws.Proxy = myProxy
                     End If
 
-                    ws.ReceiveRTI(m_strAccessID, cbShipments.SelectedValue, m_lShipToID, cbDockdoors.SelectedValue, cbTrailerSizes.SelectedValue, cbCarriers.SelectedValue, cbShipmentMethod.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, iUnits, iCases, m_lLocationID, m_lDeviceID, strSilentErr, strErr, "ReceiveRTI_Scanner", "ReceiveShipment_Scanner", m_strUsername)
+                    ws.ReceiveRTI(m_strAccessID, cbShipments.SelectedValue, m_lShipToID, cbDockdoors.SelectedValue, cbTrailerSizes.SelectedValue, cbCarriers.SelectedValue, cbShipmentMethod.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, iSKUID, iQuantity, m_lLocationID, m_lDeviceID, strSilentErr, strErr, "ReceiveRTI_Scanner", "ReceiveShipment_Scanner", m_strUsername)
 
                 End If
 
