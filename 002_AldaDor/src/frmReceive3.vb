@@ -930,16 +930,16 @@ Public Class frmReceive3
         Else
             If dt.Rows.Count Then
 
-                Dim lvtem As ListViewItem
-                Dim strArrExceptions() As String
+                Dim lvItem As ListViewItem
+                Dim strArrDetails() As String
 
                 For Each dr As DataRow In dt.Rows
 
                     ' The SKU column joins columns 1 and 2 with " - ". Columns 3 and 4 become
                     ' Requested and Scanned, and column 0 is the hidden ID.
-                    strArrExceptions = New String() {dr(0), dr.Item(1).ToString + " - " + dr.Item(2).ToString, dr.Item(3).ToString, dr.Item(4).ToString}
-                    lvtem = New ListViewItem(strArrExceptions)
-                    ListView2.Items.Add(lvtem)
+                    strArrDetails = New String() {dr(0), dr.Item(1).ToString + " - " + dr.Item(2).ToString, dr.Item(3).ToString, dr.Item(4).ToString}
+                    lvItem = New ListViewItem(strArrDetails)
+                    ListView2.Items.Add(lvItem)
 
                 Next
 
