@@ -29,8 +29,8 @@ Public Class frmReceive4
 
             Dim sErrMsg As String = ""
             Dim sWarningMsg As String = ""
-            Dim bIsNotBundle As Integer = 0
-            Dim bIsBundle As Integer = 0
+            Dim iSKUID As Integer = 0
+            Dim iQuantity As Integer = 0
 
             ' The scanner is paused while a submit runs so a new read cannot start another submit
             ' mid-call. The Finally block turns it back on for every exit path, including the
@@ -82,52 +82,52 @@ Public Class frmReceive4
             ' frmNB before anything is logged or sent.
             Dim drResults As Data.DataRow() = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'")
             If drResults.Length > 0 Then
-                Using fent As New frmNB
-                fent.ShowDialog()
-                If fent.DialogResult = DialogResult.Cancel Then
+                Using frmQty As New frmNB
+                frmQty.ShowDialog()
+                If frmQty.DialogResult = DialogResult.Cancel Then
                     txtBarcodeNbr.Text = ""
                     txtBarcodeNbr.Focus()
                     Return
                 Else
                     ' CInt throws on a non-numeric entry, which lands in the Catch block and turns
-                    ' the button red without logging. bIsNotBundle comes from column 1 of the
+                    ' the button red without logging. iSKUID comes from column 1 of the
                     ' first matching row.
-                    bIsBundle = CInt(fent.TextBox1.Text)
-                    bIsNotBundle = CInt(drResults(0).Item(1).ToString)
+                    iQuantity = CInt(frmQty.TextBox1.Text)
+                    iSKUID = CInt(drResults(0).Item(1).ToString)
                 End If
                 End Using
             End If
 
             ' The local log is written before the online/offline split, so every validated attempt
             ' is recorded even if the offline save or the service call then fails.
-            AppXML.SaveLog("RECEIVEDOCK", m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, bIsNotBundle, m_lLocationID, m_lDeviceID, m_strUsername, bIsBundle, txTrailer.Text, , , , , , cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
+            AppXML.SaveLog("RECEIVEDOCK", m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, iSKUID, m_lLocationID, m_lDeviceID, m_strUsername, iQuantity, txTrailer.Text, , , , , , cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
 
             If m_bWorkOffline = True Then
-                If AppXML.SaveOfflineLog("RECEIVEDOCK", m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, bIsNotBundle, m_lLocationID, m_lDeviceID, m_strUsername, bIsBundle, txTrailer.Text, , , , , , cbDockdoors.SelectedValue, cbCarriers.SelectedValue) Then
+                If AppXML.SaveOfflineLog("RECEIVEDOCK", m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, iSKUID, m_lLocationID, m_lDeviceID, m_strUsername, iQuantity, txTrailer.Text, , , , , , cbDockdoors.SelectedValue, cbCarriers.SelectedValue) Then
                     sErrMsg = ""
                 Else
                     sErrMsg = m_sLanguageCannotSaveToOfflineMode
                 End If
             Else
                 If gboolTestMode Then
-                    Dim prod As New DRASADEX_DEV.ReusablesWS
+                    Dim ws As New DRASADEX_DEV.ReusablesWS
 
                     If m_bUseProxy = True Then
                         Dim wp As System.Net.WebProxy = New System.Net.WebProxy(m_strProxyURL, True)
                         wp.Credentials = System.Net.CredentialCache.DefaultCredentials
-                        prod.Proxy = wp
+                        ws.Proxy = wp
                     End If
 
-                    prod.ReceiveRTILocationWithDockScanner(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, bIsNotBundle, bIsBundle, m_lLocationID, m_lDeviceID, sWarningMsg, sErrMsg, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "", txTrailer.Text, cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
+                    ws.ReceiveRTILocationWithDockScanner(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, iSKUID, iQuantity, m_lLocationID, m_lDeviceID, sWarningMsg, sErrMsg, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "", txTrailer.Text, cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
                 Else
-                    Dim prod As New DRASADEX.ReusablesWS
+                    Dim ws As New DRASADEX.ReusablesWS
 
                     If m_bUseProxy = True Then
                         Dim wp As System.Net.WebProxy = New System.Net.WebProxy(m_strProxyURL, True)
                         wp.Credentials = System.Net.CredentialCache.DefaultCredentials
-                        prod.Proxy = wp
+                        ws.Proxy = wp
                     End If
-                    prod.ReceiveRTILocationWithDockScanner(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, bIsNotBundle, bIsBundle, m_lLocationID, m_lDeviceID, sWarningMsg, sErrMsg, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "", txTrailer.Text, cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
+                    ws.ReceiveRTILocationWithDockScanner(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, iSKUID, iQuantity, m_lLocationID, m_lDeviceID, sWarningMsg, sErrMsg, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "", txTrailer.Text, cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
                 End If
             End If
             ' An empty sErrMsg counts as success even when the service returned a warning. The
@@ -149,23 +149,23 @@ Public Class frmReceive4
                 Else
                     Dim dt As Data.DataTable
                     If gboolTestMode Then
-                        Dim prod As New DRASADEX_DEV.ReusablesWS
+                        Dim ws As New DRASADEX_DEV.ReusablesWS
                         If m_bUseProxy = True Then
                             Dim wp As System.Net.WebProxy = New System.Net.WebProxy(m_strProxyURL, True)
                             wp.Credentials = System.Net.CredentialCache.DefaultCredentials
-                            prod.Proxy = wp
+                            ws.Proxy = wp
                         End If
 
-                        dt = prod.CheckStatus(m_strAccessID, txtBarcodeNbr.Text, m_lDeviceID, sErrMsg, "CheckStatus_Scanner", "CheckStatus_Scanner", m_strUsername)
+                        dt = ws.CheckStatus(m_strAccessID, txtBarcodeNbr.Text, m_lDeviceID, sErrMsg, "CheckStatus_Scanner", "CheckStatus_Scanner", m_strUsername)
                     Else
-                        Dim prod As New DRASADEX.ReusablesWS
+                        Dim ws As New DRASADEX.ReusablesWS
 
                         If m_bUseProxy = True Then
                             Dim wp As System.Net.WebProxy = New System.Net.WebProxy(m_strProxyURL, True)
                             wp.Credentials = System.Net.CredentialCache.DefaultCredentials
-                            prod.Proxy = wp
+                            ws.Proxy = wp
                         End If
-                        dt = prod.CheckStatus(m_strAccessID, txtBarcodeNbr.Text, m_lDeviceID, sErrMsg, "CheckStatus_Scanner", "CheckStatus_Scanner", m_strUsername)
+                        dt = ws.CheckStatus(m_strAccessID, txtBarcodeNbr.Text, m_lDeviceID, sErrMsg, "CheckStatus_Scanner", "CheckStatus_Scanner", m_strUsername)
                     End If
                     If dt.Rows.Count <> 0 Then
                         ' Cells are read by position from the CheckStatus result (columns 0 to 9
@@ -218,8 +218,8 @@ Public Class frmReceive4
                     MsgBoxStyle.DefaultButton2
                 myResponse = MsgBox(m_sLanguageCheckInternet, myStyle, "WAVE reusables")
                 If myResponse = MsgBoxResult.Yes Then        ' User chose Yes.
-                    Dim mainMenu = New frmSystemCheck
-                    mainMenu.Show()
+                    Dim frmSysCheck = New frmSystemCheck
+                    frmSysCheck.Show()
                 End If
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "WAWE reusables")
@@ -591,22 +591,22 @@ ReadFailed:
                 End If
             Else
                 If gboolTestMode Then
-                    Dim prod As New DRASADEX_DEV.ReusablesWS
+                    Dim ws As New DRASADEX_DEV.ReusablesWS
                     If m_bUseProxy = True Then
                         Dim wp As System.Net.WebProxy = New System.Net.WebProxy(m_strProxyURL, True)
                         wp.Credentials = System.Net.CredentialCache.DefaultCredentials
-                        prod.Proxy = wp
+                        ws.Proxy = wp
                     End If
-                    prod.ReceiveRTILocationWithDockScannerComplete(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, 0, 0, m_lLocationID, m_lDeviceID, "", sErrMsg, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "", txTrailer.Text, cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
+                    ws.ReceiveRTILocationWithDockScannerComplete(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, 0, 0, m_lLocationID, m_lDeviceID, "", sErrMsg, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "", txTrailer.Text, cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
                 Else
 
-                    Dim prod As New DRASADEX.ReusablesWS
+                    Dim ws As New DRASADEX.ReusablesWS
                     If m_bUseProxy = True Then
                         Dim wp As System.Net.WebProxy = New System.Net.WebProxy(m_strProxyURL, True)
                         wp.Credentials = System.Net.CredentialCache.DefaultCredentials
-                        prod.Proxy = wp
+                        ws.Proxy = wp
                     End If
-                    prod.ReceiveRTILocationWithDockScannerComplete(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, 0, 0, m_lLocationID, m_lDeviceID, "", sErrMsg, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "", txTrailer.Text, cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
+                    ws.ReceiveRTILocationWithDockScannerComplete(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, 0, 0, m_lLocationID, m_lDeviceID, "", sErrMsg, "ReceiveRTILocation_Scanner", "ReceiveRTI_Scanner", m_strUsername, "", txTrailer.Text, cbDockdoors.SelectedValue, cbCarriers.SelectedValue)
                 End If
 
             End If
@@ -653,8 +653,8 @@ ReadFailed:
                     MsgBoxStyle.DefaultButton2
                 myResponse = MsgBox(m_sLanguageCheckInternet, myStyle, "WAVE reusables")
                 If myResponse = MsgBoxResult.Yes Then        ' User chose Yes.
-                    Dim mainMenu = New frmSystemCheck
-                    mainMenu.Show()
+                    Dim frmSysCheck = New frmSystemCheck
+                    frmSysCheck.Show()
                 End If
             Else
 
