@@ -42,11 +42,11 @@ Public Class frmShip3
             Cursor.Current = Cursors.WaitCursor
             btnSubmit.BackColor = Color.Transparent
             Dim slcItem As DataRow()
-            Dim lBillNbr As Integer
-            Dim lPalletQty As Integer
+            Dim lQuantity As Integer
+            Dim lSKUID As Integer
             Dim lResult As String = ""
-            lBillNbr = 0
-            lPalletQty = 0
+            lQuantity = 0
+            lSKUID = 0
 
 
             'Turn off scanner so that if rti scanned, will give chance to user to process item
@@ -154,7 +154,7 @@ Public Class frmShip3
 
                 ' Single quotes are doubled because DataTable.Select takes a filter expression.
                 ' Without that, a quote in the barcode would break the filter. A match means the
-                ' item needs a bill number and pallet quantity. Without a match both stay 0.
+                ' item needs a quantity and SKU id. Without a match both stay 0.
                 slcItem = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'")
                 If slcItem.Length > 0 Then
 
@@ -169,16 +169,16 @@ Public Class frmShip3
 
                     ' CInt throws on an empty or non-numeric entry. The Catch below then reports
                     ' it, and the scan is neither logged nor posted.
-                    lBillNbr = CInt(myForm.TextBox1.Text)
+                    lQuantity = CInt(myForm.TextBox1.Text)
                     End Using
 
-                    ' Column 1 of the matching row holds the pallet quantity sent with the scan.
-                    lPalletQty = CInt(slcItem(0)(1).ToString)
+                    ' Column 1 of the matching row holds the SKU id sent with the scan.
+                    lSKUID = CInt(slcItem(0)(1).ToString)
 
                 End If
 
                 'Save to table first and then post
-                SaveLog("SHIPSHIPMENT", m_strAccessID, cbShipments.SelectedValue, txtBarcodeNbr.Text, txTrailer.Text, m_lLocationID, m_lDeviceID, m_strUsername, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, m_sDriver, lPalletQty, lBillNbr, cbShipmentMethod.SelectedValue, cbLocations.SelectedValue, cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue)
+                SaveLog("SHIPSHIPMENT", m_strAccessID, cbShipments.SelectedValue, txtBarcodeNbr.Text, txTrailer.Text, m_lLocationID, m_lDeviceID, m_strUsername, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, m_sDriver, lSKUID, lQuantity, cbShipmentMethod.SelectedValue, cbLocations.SelectedValue, cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue)
 
 
                 ' Offline mode only writes the scan to the offline store. An empty lResult means
@@ -186,7 +186,7 @@ Public Class frmShip3
                 ' path as a web service error.
                 If m_bWorkOffline Then
 
-                    If SaveOfflineLog("SHIPSHIPMENT", m_strAccessID, cbShipments.SelectedValue, txtBarcodeNbr.Text, txTrailer.Text, m_lLocationID, m_lDeviceID, m_strUsername, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, m_sDriver, lPalletQty, lBillNbr, cbShipmentMethod.SelectedValue, cbLocations.SelectedValue, cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue) Then
+                    If SaveOfflineLog("SHIPSHIPMENT", m_strAccessID, cbShipments.SelectedValue, txtBarcodeNbr.Text, txTrailer.Text, m_lLocationID, m_lDeviceID, m_strUsername, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, m_sDriver, lSKUID, lQuantity, cbShipmentMethod.SelectedValue, cbLocations.SelectedValue, cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue) Then
                         lResult = ""
                     Else
                         lResult = m_sLanguageCannotSaveToOfflineMode
@@ -204,7 +204,7 @@ Public Class frmShip3
                         ' lResult is passed ByRef and comes back empty on success. The False
                         ' argument is changed to True in the retry below, after the user confirms
                         ' that the error was handled.
-                        myWS.ShipRTINoTrailerScanner(m_strAccessID, CLng(cbShipments.SelectedValue), cbLocations.SelectedValue, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, lPalletQty, lBillNbr, m_lLocationID, m_lDeviceID, lResult, "ShipRTINoTrailer_Scanner", "ShipRTI_Scanner", m_strUsername, False, cbShipmentMethod.SelectedValue, "", cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue, txtStopNbr.Text)
+                        myWS.ShipRTINoTrailerScanner(m_strAccessID, CLng(cbShipments.SelectedValue), cbLocations.SelectedValue, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, lSKUID, lQuantity, m_lLocationID, m_lDeviceID, lResult, "ShipRTINoTrailer_Scanner", "ShipRTI_Scanner", m_strUsername, False, cbShipmentMethod.SelectedValue, "", cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue, txtStopNbr.Text)
                     Else
                         Dim myWS As New DRASADEX.ReusablesWS
                         If m_bUseProxy Then
@@ -212,7 +212,7 @@ Public Class frmShip3
                             myWebProxy.Credentials = CredentialCache.DefaultCredentials
                             myWS.Proxy = myWebProxy
                         End If
-                        myWS.ShipRTINoTrailerScanner(m_strAccessID, CLng(cbShipments.SelectedValue), cbLocations.SelectedValue, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, lPalletQty, lBillNbr, m_lLocationID, m_lDeviceID, lResult, "ShipRTINoTrailer_Scanner", "ShipRTI_Scanner", m_strUsername, False, cbShipmentMethod.SelectedValue, "", cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue, txtStopNbr.Text)
+                        myWS.ShipRTINoTrailerScanner(m_strAccessID, CLng(cbShipments.SelectedValue), cbLocations.SelectedValue, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, lSKUID, lQuantity, m_lLocationID, m_lDeviceID, lResult, "ShipRTINoTrailer_Scanner", "ShipRTI_Scanner", m_strUsername, False, cbShipmentMethod.SelectedValue, "", cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue, txtStopNbr.Text)
                     End If
 
                 End If
@@ -262,7 +262,7 @@ Public Class frmShip3
                                 myWebProxy.Credentials = CredentialCache.DefaultCredentials
                                 myWS.Proxy = myWebProxy
                             End If
-                            myWS.ShipRTINoTrailerScanner(m_strAccessID, CLng(cbShipments.SelectedValue), cbLocations.SelectedValue, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, lPalletQty, lBillNbr, m_lLocationID, m_lDeviceID, lResult, "ShipRTINoTrailer_Scanner", "ShipRTI_Scanner", m_strUsername, True, cbShipmentMethod.SelectedValue, "", cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue, txtStopNbr.Text)
+                            myWS.ShipRTINoTrailerScanner(m_strAccessID, CLng(cbShipments.SelectedValue), cbLocations.SelectedValue, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, lSKUID, lQuantity, m_lLocationID, m_lDeviceID, lResult, "ShipRTINoTrailer_Scanner", "ShipRTI_Scanner", m_strUsername, True, cbShipmentMethod.SelectedValue, "", cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue, txtStopNbr.Text)
                         Else
 
                             Dim myWS As New DRASADEX.ReusablesWS
@@ -271,7 +271,7 @@ Public Class frmShip3
                                 myWebProxy.Credentials = CredentialCache.DefaultCredentials
                                 myWS.Proxy = myWebProxy
                             End If
-                            myWS.ShipRTINoTrailerScanner(m_strAccessID, CLng(cbShipments.SelectedValue), cbLocations.SelectedValue, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, lPalletQty, lBillNbr, m_lLocationID, m_lDeviceID, lResult, "ShipRTINoTrailer_Scanner", "ShipRTI_Scanner", m_strUsername, True, cbShipmentMethod.SelectedValue, "", cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue, txtStopNbr.Text)
+                            myWS.ShipRTINoTrailerScanner(m_strAccessID, CLng(cbShipments.SelectedValue), cbLocations.SelectedValue, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, lSKUID, lQuantity, m_lLocationID, m_lDeviceID, lResult, "ShipRTINoTrailer_Scanner", "ShipRTI_Scanner", m_strUsername, True, cbShipmentMethod.SelectedValue, "", cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue, txtStopNbr.Text)
                         End If
                         txtBarcodeNbr.Text = ""
                         txtBarcodeNbr.Focus()
@@ -754,15 +754,15 @@ Public Class frmShip3
             If Not cbShipments.SelectedValue Is DBNull.Value And Not cbShipments.SelectedValue Is Nothing Then
                 ' Index 0 is the blank placeholder row, so choosing it does not refresh anything.
                 If CType(Me.cbShipments.SelectedItem, DataRowView).Row(0) <> 0 Then
-                    Dim lCargoItemID As Integer
+                    Dim lShipmentID As Integer
 
                     'must use selectedvalue for handhelds, for windows we must use selectedItem.row
-                    lCargoItemID = CInt(CType(cbShipments.SelectedItem, DataRowView).Row(0))
+                    lShipmentID = CInt(CType(cbShipments.SelectedItem, DataRowView).Row(0))
                     ' Trailer details, SKU summary and exceptions are all reloaded whenever the
                     ' shipment changes, including when it is set from a BOL scan.
-                    GetShipmentDetail(lCargoItemID)
-                    GetDetailsItems(lCargoItemID)
-                    GetExceptionItems(lCargoItemID)
+                    GetShipmentDetail(lShipmentID)
+                    GetDetailsItems(lShipmentID)
+                    GetExceptionItems(lShipmentID)
                 End If
             End If
 
