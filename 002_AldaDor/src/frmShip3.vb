@@ -285,10 +285,10 @@ Public Class frmShip3
             ' Network failures are recognised only by these exact message texts. Any other wording
             ' falls through to the plain message box and does not offer the system check form.
             If ex.Message = "Unable to read data from the transport connection." Or ex.Message = "Unable to connect to the remote server" Or ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
-                Dim Msgtext As Object
+                Dim response As Object
                 Dim style1 As Object = MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2
-                Msgtext = MsgBox(m_sLanguageCheckInternet, style1, "WAVE reusables")
-                If Msgtext = vbYes Then
+                response = MsgBox(m_sLanguageCheckInternet, style1, "WAVE reusables")
+                If response = vbYes Then
                     Dim myForm As New frmSystemCheck
                     myForm.Show()
                 End If
@@ -1227,10 +1227,10 @@ Public Class frmShip3
         Catch ex As Exception
             btnSubmit.BackColor = Color.Crimson
             If ex.Message = "Unable to read data from the transport connection." Or ex.Message = "Unable to connect to the remote server" Or ex.Message = "The remote name could not be resolved" Or ex.Message = "Could not establish connection to network." Then
-                Dim Msgtext As Object
+                Dim response As Object
                 Dim style1 As Object = MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2
-                Msgtext = MsgBox(m_sLanguageCheckInternet, style1, "WAVE reusables")
-                If Msgtext = vbYes Then
+                response = MsgBox(m_sLanguageCheckInternet, style1, "WAVE reusables")
+                If response = vbYes Then
                     Dim myForm As New frmSystemCheck
                     myForm.Show()
                 End If
