@@ -14,10 +14,10 @@ Public Class frmFlag
             Dim rowNS() As DataRow
             Dim strErrMessage As String = ""
 
-            Dim BoxSize As Integer = 0, BoxOHH As Integer = 0
+            Dim iQuantity As Integer = 0, iSKUID As Integer = 0
 
-            BoxSize = 0
-            BoxOHH = 0
+            iQuantity = 0
+            iSKUID = 0
 
             ' Honeywell and Motorola reads are paused while a submission runs. The Finally block
             ' turns them back on, so every exit path restores scanning, including each Exit Sub
@@ -44,20 +44,20 @@ Public Class frmFlag
                 ' Quotes are doubled so a barcode containing an apostrophe cannot break the
                 ' DataTable.Select filter expression.
                 rowNS = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'")
-                ' Barcodes listed in dtNSRTIList need a box size before they can be submitted.
+                ' Barcodes listed in dtNSRTIList need a quantity before they can be submitted.
                 ' Cancelling clears the field and aborts before anything is logged or sent.
                 If rowNS.Length > 0 Then
-                    Using frmGetBoxSize As New frmNB
-                    frmGetBoxSize.ShowDialog()
-                    If frmGetBoxSize.DialogResult = DialogResult.Cancel Then
+                    Using frmQty As New frmNB
+                    frmQty.ShowDialog()
+                    If frmQty.DialogResult = DialogResult.Cancel Then
                         txtBarcodeNbr.Text = ""
                         txtBarcodeNbr.Focus()
                         Exit Sub
                     Else
                         ' A non-numeric entry makes CInt throw. That lands in the Catch below, so
                         ' nothing is submitted.
-                        BoxSize = CInt(frmGetBoxSize.TextBox1.Text)
-                        BoxOHH = CInt(rowNS(0).Item(1).ToString)
+                        iQuantity = CInt(frmQty.TextBox1.Text)
+                        iSKUID = CInt(rowNS(0).Item(1).ToString)
                     End If
                     End Using
                 End If
@@ -158,8 +158,8 @@ Public Class frmFlag
                 ' the system check.
                 iAns = MsgBox(sMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "WAVE reusables")
                 If iAns = vbYes Then
-                    Dim myTesting As New frmSystemCheck
-                    myTesting.Show()
+                    Dim frmSysCheck As New frmSystemCheck
+                    frmSysCheck.Show()
                 End If
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "WAWE reusables")
