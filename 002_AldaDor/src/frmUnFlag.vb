@@ -32,8 +32,8 @@ Public Class frmUnFlag
             Dim strError As String = ""
             Dim foundRows() As System.Data.DataRow
 
-            Dim intFrom As Integer = 0
-            Dim intTo As Integer = 0
+            Dim intQuantity As Integer = 0
+            Dim intSKUID As Integer = 0
 
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
@@ -70,8 +70,8 @@ Public Class frmUnFlag
                     Exit Sub
                 End If
 
-                intFrom = CInt(frmNBObj.TextBox1.Text)
-                intTo = CInt(foundRows(0).Item(1).ToString)
+                intQuantity = CInt(frmNBObj.TextBox1.Text)
+                intSKUID = CInt(foundRows(0).Item(1).ToString)
                 End Using
             End If
 
@@ -93,26 +93,26 @@ Public Class frmUnFlag
                 ' Test mode sends to the development service instead of the live one. The two
                 ' branches are otherwise the same.
                 If gboolTestMode Then
-                    Dim RTIRTIWS As New DRASADEX_DEV.ReusablesWS
+                    Dim rtiWS As New DRASADEX_DEV.ReusablesWS
                     If m_bUseProxy Then
                         Dim wbProxy As System.Net.IWebProxy
                         ' The second argument bypasses the proxy for local addresses.
                         wbProxy = New System.Net.WebProxy(m_strProxyURL, True)
                         wbProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                        RTIRTIWS.Proxy = wbProxy
+                        rtiWS.Proxy = wbProxy
                     End If
 
-                    RTIRTIWS.FlagClear(m_strAccessID, txtBarcodeNbr.Text, m_lLocationID, m_lDeviceID, strError, "FlagClear_Scanner", "ClearRTIFlag_Scanner", m_strUsername)
+                    rtiWS.FlagClear(m_strAccessID, txtBarcodeNbr.Text, m_lLocationID, m_lDeviceID, strError, "FlagClear_Scanner", "ClearRTIFlag_Scanner", m_strUsername)
                 Else
-                    Dim RTIRTIWS As New DRASADEX.ReusablesWS
+                    Dim rtiWS As New DRASADEX.ReusablesWS
                     If m_bUseProxy Then
                         Dim wbProxy As System.Net.IWebProxy
                         wbProxy = New System.Net.WebProxy(m_strProxyURL, True)
                         wbProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                        RTIRTIWS.Proxy = wbProxy
+                        rtiWS.Proxy = wbProxy
                     End If
 
-                    RTIRTIWS.FlagClear(m_strAccessID, txtBarcodeNbr.Text, m_lLocationID, m_lDeviceID, strError, "FlagClear_Scanner", "ClearRTIFlag_Scanner", m_strUsername)
+                    rtiWS.FlagClear(m_strAccessID, txtBarcodeNbr.Text, m_lLocationID, m_lDeviceID, strError, "FlagClear_Scanner", "ClearRTIFlag_Scanner", m_strUsername)
                 End If
             End If
 
