@@ -101,8 +101,8 @@ Public Class frmChangeSKU
                 Dim iAns As Object
                 iAns = MsgBox(m_sLanguageCheckInternet, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "WAVE reusables")
                 If iAns = vbYes Then
-                    Dim myTesting As New frmSystemCheck
-                    myTesting.Show()
+                    Dim frmSysCheck As New frmSystemCheck
+                    frmSysCheck.Show()
                 End If
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "WAWE reusables")
