@@ -210,31 +210,31 @@ Public Class frmService
             Else
                 'save entry on server
                 If gboolTestMode Then
-                    Dim DRASADEX_DEV As New DRASADEX_DEV.ReusablesWS
+                    Dim ws As New DRASADEX_DEV.ReusablesWS
                     If m_bUseProxy = True Then
                         ' The second argument bypasses the proxy for local addresses. The device's
                         ' default credentials are passed to the proxy.
                         Dim myProxy As New System.Net.WebProxy(m_strProxyURL, True)
                         myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                        DRASADEX_DEV.Proxy = myProxy
+                        ws.Proxy = myProxy
                     End If
                     ' "0" is put in front so blank text converts to 0. For example, "12" becomes
                     ' "012", which is 12. Text that is not a whole number is rounded: "12.5" gives
                     ' 12. Text that is not numeric, such as a ticket number with letters, throws
                     ' and ends up in the Catch below. sResult and sTicketNumber are read back
                     ' after the call.
-                    DRASADEX_DEV.ServiceRTINoPO(m_strAccessID, m_lLocationID, m_lDeviceID, _
+                    ws.ServiceRTINoPO(m_strAccessID, m_lLocationID, m_lDeviceID, _
                                        cbServices.SelectedValue, txtBarcodeNbr.Text, cbNSContainerTypes.SelectedValue, 0, _
                                        cbTimeSpent.SelectedValue, CInt("0" & Trim(txtCost.Text)), CInt("0" & Trim(txtOccurences.Text)), CInt("0" & Trim(txtTicketNbr.Text)), txtNotes.Text, sResult, "ServiceRTINoPO_Scanner", m_strUsername, sTicketNumber)
                 Else
-                    Dim DRASADEX As New DRASADEX.ReusablesWS
+                    Dim ws As New DRASADEX.ReusablesWS
                     If m_bUseProxy = True Then
                         Dim myProxy As New System.Net.WebProxy(m_strProxyURL, True)
                         myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                        DRASADEX.Proxy = myProxy
+                        ws.Proxy = myProxy
                     End If
 
-                    DRASADEX.ServiceRTINoPO(m_strAccessID, m_lLocationID, m_lDeviceID, _
+                    ws.ServiceRTINoPO(m_strAccessID, m_lLocationID, m_lDeviceID, _
                                        cbServices.SelectedValue, txtBarcodeNbr.Text, cbNSContainerTypes.SelectedValue, 0, _
                                        cbTimeSpent.SelectedValue, CInt("0" & Trim(txtCost.Text)), CInt("0" & Trim(txtOccurences.Text)), CInt("0" & Trim(txtTicketNbr.Text)), txtNotes.Text, sResult, "ServiceRTINoPO_Scanner", m_strUsername, sTicketNumber)
                 End If
@@ -623,21 +623,21 @@ Public Class frmService
                     Dim sResult As String = ""
 
                     If gboolTestMode Then
-                        Dim DRASADEX_DEV As New DRASADEX_DEV.ReusablesWS
+                        Dim ws As New DRASADEX_DEV.ReusablesWS
                         If m_bUseProxy = True Then
                             Dim myProxy As New System.Net.WebProxy(m_strProxyURL, True)
                             myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                            DRASADEX_DEV.Proxy = myProxy
+                            ws.Proxy = myProxy
                         End If
-                        dt = DRASADEX_DEV.ServiceSettings(m_strAccessID, lServices, m_lLocationID, m_lDeviceID, sResult, "ServiceSettings_Scanner", m_strUsername, "ServiceRTI_Scanner")
+                        dt = ws.ServiceSettings(m_strAccessID, lServices, m_lLocationID, m_lDeviceID, sResult, "ServiceSettings_Scanner", m_strUsername, "ServiceRTI_Scanner")
                     Else
-                        Dim DRASADEX As New DRASADEX.ReusablesWS
+                        Dim ws As New DRASADEX.ReusablesWS
                         If m_bUseProxy = True Then
                             Dim myProxy As New System.Net.WebProxy(m_strProxyURL, True)
                             myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                            DRASADEX.Proxy = myProxy
+                            ws.Proxy = myProxy
                         End If
-                        dt = DRASADEX.ServiceSettings(m_strAccessID, lServices, m_lLocationID, m_lDeviceID, sResult, "ServiceSettings_Scanner", m_strUsername, "ServiceRTI_Scanner")
+                        dt = ws.ServiceSettings(m_strAccessID, lServices, m_lLocationID, m_lDeviceID, sResult, "ServiceSettings_Scanner", m_strUsername, "ServiceRTI_Scanner")
                     End If
 
                     ' When the server reports an error, the flags keep their previous values, but
@@ -758,21 +758,21 @@ Public Class frmService
             Dim dt As DataTable
 
             If gboolTestMode Then
-                Dim DRASADEX_DEV As New DRASADEX_DEV.ReusablesWS
+                Dim ws As New DRASADEX_DEV.ReusablesWS
                 If m_bUseProxy = True Then
                     Dim myProxy As New System.Net.WebProxy(m_strProxyURL, True)
                     myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                    DRASADEX_DEV.Proxy = myProxy
+                    ws.Proxy = myProxy
                 End If
-                dt = DRASADEX_DEV.POServiceListByCategory(m_strAccessID, lID, m_lLocationID, m_lDeviceID, sResult, "POServiceListByCategory_Scanner", m_strUsername, "ServiceRTI_Scanner")
+                dt = ws.POServiceListByCategory(m_strAccessID, lID, m_lLocationID, m_lDeviceID, sResult, "POServiceListByCategory_Scanner", m_strUsername, "ServiceRTI_Scanner")
             Else
-                Dim DRASADEX As New DRASADEX.ReusablesWS
+                Dim ws As New DRASADEX.ReusablesWS
                 If m_bUseProxy = True Then
                     Dim myProxy As New System.Net.WebProxy(m_strProxyURL, True)
                     myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                    DRASADEX.Proxy = myProxy
+                    ws.Proxy = myProxy
                 End If
-                dt = DRASADEX.POServiceListByCategory(m_strAccessID, lID, m_lLocationID, m_lDeviceID, sResult, "POServiceListByCategory_Scanner", m_strUsername, "ServiceRTI_Scanner")
+                dt = ws.POServiceListByCategory(m_strAccessID, lID, m_lLocationID, m_lDeviceID, sResult, "POServiceListByCategory_Scanner", m_strUsername, "ServiceRTI_Scanner")
             End If
 
             If Not sResult = "" Then

@@ -75,24 +75,24 @@ Public Class frmServiceTicket
             Else
 
                 If gboolTestMode = True Then
-                    Dim DRASADEX As New DRASADEX_DEV.ReusablesWS
+                    Dim ws As New DRASADEX_DEV.ReusablesWS
                     If m_bUseProxy Then
                         ' True bypasses the proxy for local addresses; the default credentials are
                         ' those of the current user.
                         Dim objProxy As Net.WebProxy = New Net.WebProxy(m_strProxyURL, True)
                         objProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                        DRASADEX.Proxy = objProxy
+                        ws.Proxy = objProxy
                     End If
                     ' Success below is judged only by strErrorMessage staying empty.
-                    DRASADEX.TicketSaveRTI(m_strAccessID, m_lTicketID, txtBarcodeNbr.Text, m_lDeviceID, strErrorMessage, "TicketSaveRTI_Scanner", "TicketSaveRTI_Scanner", m_strUsername)
+                    ws.TicketSaveRTI(m_strAccessID, m_lTicketID, txtBarcodeNbr.Text, m_lDeviceID, strErrorMessage, "TicketSaveRTI_Scanner", "TicketSaveRTI_Scanner", m_strUsername)
                 Else
-                    Dim DRASADEX As New DRASADEX.ReusablesWS
+                    Dim ws As New DRASADEX.ReusablesWS
                     If m_bUseProxy Then
                         Dim objProxy As Net.WebProxy = New Net.WebProxy(m_strProxyURL, True)
                         objProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                        DRASADEX.Proxy = objProxy
+                        ws.Proxy = objProxy
                     End If
-                    DRASADEX.TicketSaveRTI(m_strAccessID, m_lTicketID, txtBarcodeNbr.Text, m_lDeviceID, strErrorMessage, "TicketSaveRTI_Scanner", "TicketSaveRTI_Scanner", m_strUsername)
+                    ws.TicketSaveRTI(m_strAccessID, m_lTicketID, txtBarcodeNbr.Text, m_lDeviceID, strErrorMessage, "TicketSaveRTI_Scanner", "TicketSaveRTI_Scanner", m_strUsername)
                 End If
 
             End If
@@ -470,24 +470,24 @@ Public Class frmServiceTicket
             Dim DataSet As DataTable
 
             If gboolTestMode = True Then
-                Dim aws As New DRASADEX_DEV.ReusablesWS
+                Dim ws As New DRASADEX_DEV.ReusablesWS
                 If m_bUseProxy Then
                     Dim objProxy As Net.WebProxy = New Net.WebProxy(m_strProxyURL, True)
                     objProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                    aws.Proxy = objProxy
+                    ws.Proxy = objProxy
                 End If
 
-                DataSet = aws.TicketSTatus(m_strAccessID, m_lTicketID, m_lDeviceID, strErrorMessage, "TicketStatus_Scanner", "ServiceTicket_Scanner", m_strUsername)
+                DataSet = ws.TicketSTatus(m_strAccessID, m_lTicketID, m_lDeviceID, strErrorMessage, "TicketStatus_Scanner", "ServiceTicket_Scanner", m_strUsername)
 
             Else
-                Dim aws As New DRASADEX.ReusablesWS
+                Dim ws As New DRASADEX.ReusablesWS
                 If m_bUseProxy Then
                     Dim objProxy As Net.WebProxy = New Net.WebProxy(m_strProxyURL, True)
                     objProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-                    aws.Proxy = objProxy
+                    ws.Proxy = objProxy
                 End If
 
-                DataSet = aws.TicketSTatus(m_strAccessID, m_lTicketID, m_lDeviceID, strErrorMessage, "TicketStatus_Scanner", "ServiceTicket_Scanner", m_strUsername)
+                DataSet = ws.TicketSTatus(m_strAccessID, m_lTicketID, m_lDeviceID, strErrorMessage, "TicketStatus_Scanner", "ServiceTicket_Scanner", m_strUsername)
             End If
 
             If strErrorMessage = "" Then
