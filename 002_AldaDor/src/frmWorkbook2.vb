@@ -11,11 +11,11 @@ Public Class frmWorkbook2
 
     ' NOTE: WM 5.0 VB does not suppor the ESC key to exit the form
     Private Sub miExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miExit.Click
-        Dim vbExitApplication As MsgBoxResult
+        Dim iResponse As MsgBoxResult
 
         ' The answer decides whether the taskbar is released and the login form shown.
-        vbExitApplication = MsgBox(m_sLanguageExistApplication, MsgBoxStyle.Question + MsgBoxStyle.YesNo, m_sLanguageWarning)
-        If vbExitApplication = MsgBoxResult.Yes Then
+        iResponse = MsgBox(m_sLanguageExistApplication, MsgBoxStyle.Question + MsgBoxStyle.YesNo, m_sLanguageWarning)
+        If iResponse = MsgBoxResult.Yes Then
             ' if taskbar was locked, enable it
             If gboolLocked Then
                 ' Re-enables the taskbar before leaving so the device is not left locked.
