@@ -605,8 +605,8 @@ Public Class frmAuditShip
 
                 For Each row As DataRow In ShipmentAuditSummaryTable.Rows
                     'Add Current Items to Summary
-                    Dim ShipmentComponetsListView As String() = New String(3) {row(0).ToString, row(1).ToString, row(2).ToString, row(3).ToString}
-                    ListView1.Items.Add(New ListViewItem(ShipmentComponetsListView))
+                    Dim aryItemData As String() = New String(3) {row(0).ToString, row(1).ToString, row(2).ToString, row(3).ToString}
+                    ListView1.Items.Add(New ListViewItem(aryItemData))
 
                     ' Every row overwrites the menu state, so only the last row decides. For
                     ' example, rows with "0" then "1" leave Complete disabled. An empty table
@@ -661,8 +661,8 @@ Public Class frmAuditShip
 
                 For Each row As DataRow In ShipmentAuditExceptionTable.Rows
                     'Add Current Items to Exceptions
-                    Dim ShipmentComponetsListView As String() = New String(2) {row(0).ToString, row(1).ToString, row(2).ToString}
-                    ListView3.Items.Add(New ListViewItem(ShipmentComponetsListView))
+                    Dim aryItemData As String() = New String(2) {row(0).ToString, row(1).ToString, row(2).ToString}
+                    ListView3.Items.Add(New ListViewItem(aryItemData))
                 Next
 
             End If
@@ -707,9 +707,9 @@ Public Class frmAuditShip
 
                 For Each row As DataRow In ShipmentAuditDetailTable.Rows
                     'Add Current Items to Details
-                    Dim ShipmentComponetsListView As String() = New String(2) {row(0).ToString, row(1).ToString, row(2).ToString}
+                    Dim aryItemData As String() = New String(2) {row(0).ToString, row(1).ToString, row(2).ToString}
 
-                    Dim item As New ListViewItem(ShipmentComponetsListView)
+                    Dim item As New ListViewItem(aryItemData)
 
                     ' A value of "1" in column 3 marks the row green. Any other value keeps the
                     ' default colour.
