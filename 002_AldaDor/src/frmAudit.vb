@@ -332,9 +332,9 @@ Public Class frmAudit
             Scanning.StartRead()
 
         ElseIf MyReaderData.Result = Symbol.Results.E_SCN_READINCOMPATIBLE Then
-            Dim code As String = "Read Failed" & vbCrLf & "Result = " & MyReaderData.Result.ToString()
+            Dim msg As String = "Read Failed" & vbCrLf & "Result = " & MyReaderData.Result.ToString()
 
-            MessageBox.Show(code, "ReadNotify")
+            MessageBox.Show(msg, "ReadNotify")
             MessageBox.Show("The application will now exit.")
 
             Me.Close()
