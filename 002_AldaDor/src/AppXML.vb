@@ -9,13 +9,13 @@ Public Class AppXML
     ''' Appends one transaction line. A failure is written to the error log, shown to the user and
     ''' returned as False rather than thrown.
     ''' </summary>
-    Public Shared Function SaveLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal lSKUID As Long, ByVal sBarcode As String, ByVal sHumanReadable As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal m_strUsername As String, Optional ByVal sQuantity As String = "", Optional ByVal sPercentFull As String = "", Optional ByVal sPONbr As String = "", Optional ByVal sComments As String = "", Optional ByVal sLength As String = "", Optional ByVal sWidth As String = "", Optional ByVal sHeight As String = "", Optional ByVal lIssueID As Long = 0, Optional ByVal lShipTypeID As Long = 0, Optional ByVal sReferenceNbr As String = "", Optional ByVal lPickUpLocationID As Long = 0) As Boolean
+    Public Shared Function SaveLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal lSKUID As Long, ByVal sBarcode As String, ByVal sHumanReadable As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal sUsername As String, Optional ByVal sQuantity As String = "", Optional ByVal sPercentFull As String = "", Optional ByVal sPONbr As String = "", Optional ByVal sComments As String = "", Optional ByVal sLength As String = "", Optional ByVal sWidth As String = "", Optional ByVal sHeight As String = "", Optional ByVal lIssueID As Long = 0, Optional ByVal lShipTypeID As Long = 0, Optional ByVal sReferenceNbr As String = "", Optional ByVal lPickUpLocationID As Long = 0) As Boolean
         Dim sb As System.IO.StreamWriter
         Try
             sb = New System.IO.StreamWriter(m_sLogPath, True)
             ' Same 20-field layout as SaveOfflineLog, written to m_sLogPath. UploadLogFile reads
             ' only the audit and offline files, never this one.
-            sb.WriteLine(sTransactionType & "," & AccessID & "," & lSKUID.ToString & "," & sBarcode & "," & sHumanReadable & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & m_strUsername & "," & DateTime.Now.ToString & "," & sQuantity & "," & sPercentFull & "," & sPONbr & "," & sComments & "," & sLength & "," & sWidth & "," & sHeight & "," & lIssueID.ToString & "," & lShipTypeID.ToString & "," & sReferenceNbr & "," & lPickUpLocationID.ToString)
+            sb.WriteLine(sTransactionType & "," & AccessID & "," & lSKUID.ToString & "," & sBarcode & "," & sHumanReadable & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & sUsername & "," & DateTime.Now.ToString & "," & sQuantity & "," & sPercentFull & "," & sPONbr & "," & sComments & "," & sLength & "," & sWidth & "," & sHeight & "," & lIssueID.ToString & "," & lShipTypeID.ToString & "," & sReferenceNbr & "," & lPickUpLocationID.ToString)
             sb.Flush()
             sb.Close()
             Return True
@@ -29,13 +29,13 @@ Public Class AppXML
     ''' Appends one audit record. Like SaveLog, it reports a failure and returns False rather than
     ''' throwing.
     ''' </summary>
-    Public Shared Function SaveAuditLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal sFlag As String, ByVal sBarcode As String, ByVal sReference As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal m_strUsername As String) As Boolean
+    Public Shared Function SaveAuditLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal sFlag As String, ByVal sBarcode As String, ByVal sReference As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal sUsername As String) As Boolean
         Dim sb As System.IO.StreamWriter
         Try
             sb = New System.IO.StreamWriter(m_sAuditLog, True)
             ' The record is nine fields followed by ~. The audit file goes to the service as one
             ' unsplit string, so the ~ travels with each record.
-            sb.WriteLine(sTransactionType & "," & AccessID & "," & sFlag & "," & sBarcode & "," & sReference & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & m_strUsername & "," & DateTime.Now.ToString & "~")
+            sb.WriteLine(sTransactionType & "," & AccessID & "," & sFlag & "," & sBarcode & "," & sReference & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & sUsername & "," & DateTime.Now.ToString & "~")
             sb.Flush()
             sb.Close()
             Return True
@@ -49,7 +49,7 @@ Public Class AppXML
     ''' Queues a transaction for UploadLogFile to replay when a connection is available. A failure
     ''' is reported and returned as False.
     ''' </summary>
-    Public Shared Function SaveOfflineLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal lSKUID As Long, ByVal sBarcode As String, ByVal sHumanReadable As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal m_strUsername As String, Optional ByVal sQuantity As String = "", Optional ByVal sPercentFull As String = "", Optional ByVal sPONbr As String = "", Optional ByVal sComments As String = "", Optional ByVal sLength As String = "", Optional ByVal sWidth As String = "", Optional ByVal sHeight As String = "", Optional ByVal lIssueID As Long = 0, Optional ByVal lShipTypeID As Long = 0, Optional ByVal sReferenceNbr As String = "", Optional ByVal lPickUpLocationID As Long = 0) As Boolean
+    Public Shared Function SaveOfflineLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal lSKUID As Long, ByVal sBarcode As String, ByVal sHumanReadable As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal sUsername As String, Optional ByVal sQuantity As String = "", Optional ByVal sPercentFull As String = "", Optional ByVal sPONbr As String = "", Optional ByVal sComments As String = "", Optional ByVal sLength As String = "", Optional ByVal sWidth As String = "", Optional ByVal sHeight As String = "", Optional ByVal lIssueID As Long = 0, Optional ByVal lShipTypeID As Long = 0, Optional ByVal sReferenceNbr As String = "", Optional ByVal lPickUpLocationID As Long = 0) As Boolean
         Dim sb As System.IO.StreamWriter
         Try
             sb = New System.IO.StreamWriter(m_sOfflineLog, True)
@@ -59,7 +59,7 @@ Public Class AppXML
             ' height, 16 issue, 17 ship type, 18 reference, 19 pick-up location. No field, the
             ' culture-formatted time included, may contain a comma or line break, because the
             ' reader splits on both.
-            sb.WriteLine(sTransactionType & "," & AccessID & "," & lSKUID.ToString & "," & sBarcode & "," & sHumanReadable & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & m_strUsername & "," & DateTime.Now.ToString & "," & sQuantity & "," & sPercentFull & "," & sPONbr & "," & sComments & "," & sLength & "," & sWidth & "," & sHeight & "," & lIssueID.ToString & "," & lShipTypeID.ToString & "," & sReferenceNbr & "," & lPickUpLocationID.ToString)
+            sb.WriteLine(sTransactionType & "," & AccessID & "," & lSKUID.ToString & "," & sBarcode & "," & sHumanReadable & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & sUsername & "," & DateTime.Now.ToString & "," & sQuantity & "," & sPercentFull & "," & sPONbr & "," & sComments & "," & sLength & "," & sWidth & "," & sHeight & "," & lIssueID.ToString & "," & lShipTypeID.ToString & "," & sReferenceNbr & "," & lPickUpLocationID.ToString)
             sb.Flush()
             sb.Close()
             Return True
