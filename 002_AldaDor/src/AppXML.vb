@@ -71,14 +71,14 @@ Public Class AppXML
     End Function
 
     ''' <summary>
-    ''' Sends the audit file whole, then replays the offline file line by line, updating l, p and g
+    ''' Sends the audit file whole, then replays the offline file line by line, updating lblStatus, pnlUpload and pbProgress
     ''' as it goes. It runs on the calling UI thread and blocks it during each web call and during
     ''' the final pause.
     ''' </summary>
-    Public Shared Function UploadLogFile(ByRef l As System.Windows.Forms.Label, ByRef p As System.Windows.Forms.Panel, ByRef g As System.Windows.Forms.ProgressBar) As Boolean
+    Public Shared Function UploadLogFile(ByRef lblStatus As System.Windows.Forms.Label, ByRef pnlUpload As System.Windows.Forms.Panel, ByRef pbProgress As System.Windows.Forms.ProgressBar) As Boolean
         If System.IO.File.Exists(m_sAuditLog) Then
-            ' Progress starts at 1, so g.Value = iStep is in range from the first counted line.
-            g.Minimum = 1
+            ' Progress starts at 1, so pbProgress.Value = iStep is in range from the first counted line.
+            pbProgress.Minimum = 1
             Dim sr As IO.StreamReader = New IO.StreamReader(m_sAuditLog)
             ' ReadToEnd consumes the whole stream, so this loop body runs at most once.
             While Not sr.EndOfStream
@@ -110,12 +110,12 @@ Public Class AppXML
                 ' An empty strstatus is taken as success and fills the bar. Any other text is
                 ' shown as it came back.
                 If strstatus <> "" Then
-                    l.Text = strstatus
-                    p.Refresh()
+                    lblStatus.Text = strstatus
+                    pnlUpload.Refresh()
                 Else
-                    g.Value = g.Maximum
-                    l.Text = "Audit Upload complete"
-                    p.Refresh()
+                    pbProgress.Value = pbProgress.Maximum
+                    lblStatus.Text = "Audit Upload complete"
+                    pnlUpload.Refresh()
                 End If
             End While
             sr.Close()
@@ -126,7 +126,7 @@ Public Class AppXML
 
         ' Offline replay runs after the audit upload, and only if the offline file exists.
         If System.IO.File.Exists(m_sOfflineLog) Then
-            g.Minimum = 1
+            pbProgress.Minimum = 1
             Dim sr As IO.StreamReader = New IO.StreamReader(m_sOfflineLog)
             Dim sa() As String
             Dim s As String
@@ -137,9 +137,9 @@ Public Class AppXML
             While Not sr.EndOfStream
                 ' WriteLine ends each record with a line end (vbCrLf or a bare vbLf), so the text
                 ' ends with an empty element. Three records split into four elements, and
-                ' g.Maximum becomes 3.
+                ' pbProgress.Maximum becomes 3.
                 sa = Split(Replace(sr.ReadToEnd, vbCrLf, vbLf), vbLf)
-                g.Maximum = sa.Length - 1
+                pbProgress.Maximum = sa.Length - 1
                 For Each s In sa
                     sa2 = Split(s, ",")
                     ' An empty element, or one without a comma, yields a single field. It is
@@ -492,12 +492,12 @@ Public Class AppXML
                             End Select
 skip:
                             ' Progress counts only lines that were sent or skipped without error,
-                            ' so after failures the bar stops short of g.Maximum. With 5 lines and
+                            ' so after failures the bar stops short of pbProgress.Maximum. With 5 lines and
                             ' 1 failing, the label ends at 4 of 5.
                             iStep += 1
-                            g.Value = iStep
-                            l.Text = iStep & " of " & CStr(sa.Length - 1)
-                            p.Refresh()
+                            pbProgress.Value = iStep
+                            lblStatus.Text = iStep & " of " & CStr(sa.Length - 1)
+                            pnlUpload.Refresh()
                         Catch ex As Exception
                             ' The raw line is kept unchanged, original timestamp included, so a
                             ' retry resends the same values.
@@ -509,8 +509,8 @@ skip:
             sr.Close()
             ' Between this delete and the rewrite below, the failed lines exist only in sl.
             System.IO.File.Delete(m_sOfflineLog)
-            l.Text = "Upload complete"
-            p.Refresh()
+            lblStatus.Text = "Upload complete"
+            pnlUpload.Refresh()
             If sl.Count <> 0 Then
                 For Each ls As String In sl
                     ' Appending recreates the file with only the failed lines, in their original
@@ -520,8 +520,8 @@ skip:
                     sb.Flush()
                     sb.Close()
                 Next
-                l.Text = "Upload complete with errors"
-                p.Refresh()
+                lblStatus.Text = "Upload complete with errors"
+                pnlUpload.Refresh()
             End If
         End If
 
