@@ -128,23 +128,23 @@ Public Class AppXML
         If System.IO.File.Exists(m_sOfflineLog) Then
             pbProgress.Minimum = 1
             Dim sr As IO.StreamReader = New IO.StreamReader(m_sOfflineLog)
-            Dim sa() As String
+            Dim saLines() As String
             Dim s As String
-            Dim sa2() As String
-            Dim sl As New List(Of String)
+            Dim saFields() As String
+            Dim slKept As New List(Of String)
             Dim iStep As Integer = 0
 
             While Not sr.EndOfStream
                 ' WriteLine ends each record with a line end (vbCrLf or a bare vbLf), so the text
                 ' ends with an empty element. Three records split into four elements, and
                 ' pbProgress.Maximum becomes 3.
-                sa = Split(Replace(sr.ReadToEnd, vbCrLf, vbLf), vbLf)
-                pbProgress.Maximum = sa.Length - 1
-                For Each s In sa
-                    sa2 = Split(s, ",")
+                saLines = Split(Replace(sr.ReadToEnd, vbCrLf, vbLf), vbLf)
+                pbProgress.Maximum = saLines.Length - 1
+                For Each s In saLines
+                    saFields = Split(s, ",")
                     ' An empty element, or one without a comma, yields a single field. It is
                     ' skipped and does not count toward progress.
-                    If sa2.Length <> 1 Then
+                    If saFields.Length <> 1 Then
                         ' Each line has its own Try, so one failing line is set aside and the rest
                         ' still go out. A failure can come from CLng or CInt on a non-numeric
                         ' field, from an index past the end of a short line, or from the web call
@@ -153,7 +153,7 @@ Public Class AppXML
                             ' Only an exception keeps a line for retry. A non-empty strstatus
                             ' returned by the service does not, and a type not listed here reaches
                             ' skip with no call made.
-                            Select Case sa2(0)
+                            Select Case saFields(0)
                                 Case "ASSOCIATE"
                                     If gboolTestMode Then
                                         Dim objRti As New DRASADEX_DEV.ReusablesWS()
@@ -163,9 +163,9 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        ' sa2(10) here is the percent-full slot of the
+                                        ' saFields(10) here is the percent-full slot of the
                                         ' SaveOfflineLog layout.
-                                        objRti.AssociateRTI(sa2(1), sa2(3), sa2(4), sa2(10), CLng(sa2(5)), CLng(sa2(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.AssociateRTI(saFields(1), saFields(3), saFields(4), saFields(10), CLng(saFields(5)), CLng(saFields(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -174,7 +174,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.AssociateRTI(sa2(1), sa2(3), sa2(4), sa2(10), CLng(sa2(5)), CLng(sa2(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.AssociateRTI(saFields(1), saFields(3), saFields(4), saFields(10), CLng(saFields(5)), CLng(saFields(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "COMPLIANCE"
                                     If gboolTestMode Then
@@ -185,7 +185,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ComplianceRTI(sa2(1), sa2(3), sa2(4), CLng(sa2(9)), sa2(10), sa2(11), CLng(sa2(2)), sa2(12), sa2(13), sa2(14), sa2(15), CLng(sa2(5)), CLng(sa2(6)), CLng(sa2(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ComplianceRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(9)), saFields(10), saFields(11), CLng(saFields(2)), saFields(12), saFields(13), saFields(14), saFields(15), CLng(saFields(5)), CLng(saFields(6)), CLng(saFields(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -194,7 +194,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ComplianceRTI(sa2(1), sa2(3), sa2(4), CLng(sa2(9)), sa2(10), sa2(11), CLng(sa2(2)), sa2(12), sa2(13), sa2(14), sa2(15), CLng(sa2(5)), CLng(sa2(6)), CLng(sa2(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ComplianceRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(9)), saFields(10), saFields(11), CLng(saFields(2)), saFields(12), saFields(13), saFields(14), saFields(15), CLng(saFields(5)), CLng(saFields(6)), CLng(saFields(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "CHANGERTI"
                                     If gboolTestMode Then
@@ -205,7 +205,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ChangeRTI(sa2(1), sa2(3), sa2(4), CLng(sa2(5)), sa2(7), CLng(sa2(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
+                                        objRti.ChangeRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -214,7 +214,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ChangeRTI(sa2(1), sa2(3), sa2(4), CLng(sa2(5)), sa2(7), CLng(sa2(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
+                                        objRti.ChangeRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
                                     End If
                                 Case "CHANGESKU"
                                     If gboolTestMode Then
@@ -227,7 +227,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         ' CInt on the SKU field overflows above Int32.MaxValue,
                                         ' which sends the line to the retry list.
-                                        objRti.ChangeSKU(sa2(1), sa2(3), CInt(sa2(2)), CLng(sa2(5)), sa2(7), CLng(sa2(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
+                                        objRti.ChangeSKU(saFields(1), saFields(3), CInt(saFields(2)), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -236,7 +236,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ChangeSKU(sa2(1), sa2(3), CInt(sa2(2)), CLng(sa2(5)), sa2(7), CLng(sa2(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
+                                        objRti.ChangeSKU(saFields(1), saFields(3), CInt(saFields(2)), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
                                     End If
                                 Case "COMMISSION"
                                     If gboolTestMode Then
@@ -247,7 +247,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.CommissionRTI(sa2(1), CLng(sa2(2)), sa2(3), sa2(4), CLng(0), CLng(sa2(5)), CLng(sa2(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.CommissionRTI(saFields(1), CLng(saFields(2)), saFields(3), saFields(4), CLng(0), CLng(saFields(5)), CLng(saFields(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -256,7 +256,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.CommissionRTI(sa2(1), CLng(sa2(2)), sa2(3), sa2(4), CLng(0), CLng(sa2(5)), CLng(sa2(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.CommissionRTI(saFields(1), CLng(saFields(2)), saFields(3), saFields(4), CLng(0), CLng(saFields(5)), CLng(saFields(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "FLAG"
                                     If gboolTestMode Then
@@ -267,7 +267,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.Flag(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(5)), CLng(sa2(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.Flag(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -276,7 +276,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.Flag(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(5)), CLng(sa2(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.Flag(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "FLAGCLEAR"
                                     If gboolTestMode Then
@@ -287,7 +287,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.FlagClear(sa2(1), sa2(3), CLng(sa2(5)), CLng(sa2(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.FlagClear(saFields(1), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -296,7 +296,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.FlagClear(sa2(1), sa2(3), CLng(sa2(5)), CLng(sa2(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.FlagClear(saFields(1), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "RECEIVE"
                                     If gboolTestMode Then
@@ -308,7 +308,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
-                                        objRti.ReceiveRTILocationScanner(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", sa2(7), sa2(8))
+                                        objRti.ReceiveRTILocationScanner(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", saFields(7), saFields(8))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -318,10 +318,10 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
-                                        objRti.ReceiveRTILocationScanner(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", sa2(7), sa2(8))
+                                        objRti.ReceiveRTILocationScanner(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", saFields(7), saFields(8))
                                     End If
                                 ' Dock receipts are counted as done but never sent. Because they
-                                ' are not added to sl, they are gone once the file is deleted.
+                                ' are not added to slKept, they are gone once the file is deleted.
                                 Case "RECEIVEDOCK"
                                     GoTo skip
                                 Case "RECEIVEDOCKCOMPLETE"
@@ -336,7 +336,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
-                                        objRti.ReceiveRTITrailer(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ReceiveRTITrailer(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -346,7 +346,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
-                                        objRti.ReceiveRTITrailer(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ReceiveRTITrailer(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "RECEIVETRAILERCOMPLETE"
                                     If gboolTestMode Then
@@ -357,7 +357,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ReceiveRTITrailerComplete(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ReceiveRTITrailerComplete(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -366,7 +366,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ReceiveRTITrailerComplete(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ReceiveRTITrailerComplete(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "SHIPASN"
                                     If gboolTestMode Then
@@ -378,9 +378,9 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         ' Argument order differs for each web method. The indexes
-                                        ' refer to the SaveOfflineLog layout, for example sa2(16)
-                                        ' is the issue ID and sa2(9) the quantity.
-                                        objRti.ShipASN(sa2(1), CLng(sa2(16)), sa2(4), sa2(3), CLng(sa2(2)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        ' refer to the SaveOfflineLog layout, for example saFields(16)
+                                        ' is the issue ID and saFields(9) the quantity.
+                                        objRti.ShipASN(saFields(1), CLng(saFields(16)), saFields(4), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -389,7 +389,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ShipASN(sa2(1), CLng(sa2(16)), sa2(4), sa2(3), CLng(sa2(2)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ShipASN(saFields(1), CLng(saFields(16)), saFields(4), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "SHIPBYLOCATION"
                                     If gboolTestMode Then
@@ -400,7 +400,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ShipRTITransactionOnly(sa2(1), CLng(sa2(16)), sa2(3), CLng(sa2(2)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ShipRTITransactionOnly(saFields(1), CLng(saFields(16)), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -409,7 +409,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ShipRTITransactionOnly(sa2(1), CLng(sa2(16)), sa2(3), CLng(sa2(2)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ShipRTITransactionOnly(saFields(1), CLng(saFields(16)), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "SHIP"
                                     If gboolTestMode Then
@@ -420,10 +420,10 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        ' sa2(10) and sa2(11) go through CLng here. A SHIP line
+                                        ' saFields(10) and saFields(11) go through CLng here. A SHIP line
                                         ' whose percent-full or PO field is empty or not numeric
                                         ' therefore fails and is kept for retry.
-                                        objRti.ShipRTINoTrailerScanner(sa2(1), CLng(0), CLng(sa2(16)), CLng(sa2(9)), CLng(sa2(10)), CLng(0), sa2(4), "", sa2(3), CLng(sa2(2)), CLng(sa2(11)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", sa2(7), False, 1, sa2(8), CLng(0), "", 0, "")
+                                        objRti.ShipRTINoTrailerScanner(saFields(1), CLng(0), CLng(saFields(16)), CLng(saFields(9)), CLng(saFields(10)), CLng(0), saFields(4), "", saFields(3), CLng(saFields(2)), CLng(saFields(11)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", saFields(7), False, 1, saFields(8), CLng(0), "", 0, "")
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -432,7 +432,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ShipRTINoTrailerScanner(sa2(1), CLng(0), CLng(sa2(16)), CLng(sa2(9)), CLng(sa2(10)), CLng(0), sa2(4), "", sa2(3), CLng(sa2(2)), CLng(sa2(11)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", sa2(7), False, 1, sa2(8), CLng(0), "", 0, "")
+                                        objRti.ShipRTINoTrailerScanner(saFields(1), CLng(0), CLng(saFields(16)), CLng(saFields(9)), CLng(saFields(10)), CLng(0), saFields(4), "", saFields(3), CLng(saFields(2)), CLng(saFields(11)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", saFields(7), False, 1, saFields(8), CLng(0), "", 0, "")
                                     End If
                                 Case "SHIPSHIPMENT"
                                     If gboolTestMode Then
@@ -443,26 +443,26 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        ' This call reads up to sa2(19), the last field
+                                        ' This call reads up to saFields(19), the last field
                                         ' SaveOfflineLog writes. A line with fewer than 20 fields
                                         ' throws and is kept.
-                                        objRti.ShipRTINoTrailerScanner(sa2(1), _
-                                                                            CLng(sa2(2)), _
-                                                                            CLng(sa2(16)), _
-                                                                            CLng(sa2(9)), _
-                                                                            CLng(sa2(10)), _
-                                                                            CLng(sa2(11)), _
-                                                                            sa2(4), _
-                                                                            sa2(12), _
-                                                                            sa2(3), _
-                                                                            CLng(sa2(13)), _
-                                                                            CLng(sa2(14)), _
-                                                                            CLng(sa2(5)), _
-                                                                            CLng(sa2(6)), _
+                                        objRti.ShipRTINoTrailerScanner(saFields(1), _
+                                                                            CLng(saFields(2)), _
+                                                                            CLng(saFields(16)), _
+                                                                            CLng(saFields(9)), _
+                                                                            CLng(saFields(10)), _
+                                                                            CLng(saFields(11)), _
+                                                                            saFields(4), _
+                                                                            saFields(12), _
+                                                                            saFields(3), _
+                                                                            CLng(saFields(13)), _
+                                                                            CLng(saFields(14)), _
+                                                                            CLng(saFields(5)), _
+                                                                            CLng(saFields(6)), _
                                                                             strstatus, _
                                                                             "ShipRTINoTrailer_Scanner", _
                                                                             "OfflineMode_Scanner", _
-                                                                            sa2(7), False, CLng(sa2(15)), sa2(8), CLng(sa2(17)), sa2(18), CInt(sa2(19)), "")
+                                                                            saFields(7), False, CLng(saFields(15)), saFields(8), CLng(saFields(17)), saFields(18), CInt(saFields(19)), "")
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -471,23 +471,23 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ShipRTINoTrailerScanner(sa2(1), _
-                                                                            CLng(sa2(2)), _
-                                                                            CLng(sa2(16)), _
-                                                                            CLng(sa2(9)), _
-                                                                            CLng(sa2(10)), _
-                                                                            CLng(sa2(11)), _
-                                                                            sa2(4), _
-                                                                            sa2(12), _
-                                                                            sa2(3), _
-                                                                            CLng(sa2(13)), _
-                                                                            CLng(sa2(14)), _
-                                                                            CLng(sa2(5)), _
-                                                                            CLng(sa2(6)), _
+                                        objRti.ShipRTINoTrailerScanner(saFields(1), _
+                                                                            CLng(saFields(2)), _
+                                                                            CLng(saFields(16)), _
+                                                                            CLng(saFields(9)), _
+                                                                            CLng(saFields(10)), _
+                                                                            CLng(saFields(11)), _
+                                                                            saFields(4), _
+                                                                            saFields(12), _
+                                                                            saFields(3), _
+                                                                            CLng(saFields(13)), _
+                                                                            CLng(saFields(14)), _
+                                                                            CLng(saFields(5)), _
+                                                                            CLng(saFields(6)), _
                                                                             strstatus, _
                                                                             "ShipRTINoTrailer_Scanner", _
                                                                             "OfflineMode_Scanner", _
-                                                                            sa2(7), False, CLng(sa2(15)), sa2(8), CLng(sa2(17)), sa2(18), CInt(sa2(19)), "")
+                                                                            saFields(7), False, CLng(saFields(15)), saFields(8), CLng(saFields(17)), saFields(18), CInt(saFields(19)), "")
                                     End If
                             End Select
 skip:
@@ -496,23 +496,23 @@ skip:
                             ' 1 failing, the label ends at 4 of 5.
                             iStep += 1
                             pbProgress.Value = iStep
-                            lblStatus.Text = iStep & " of " & CStr(sa.Length - 1)
+                            lblStatus.Text = iStep & " of " & CStr(saLines.Length - 1)
                             pnlUpload.Refresh()
                         Catch ex As Exception
                             ' The raw line is kept unchanged, original timestamp included, so a
                             ' retry resends the same values.
-                            sl.Add(s)
+                            slKept.Add(s)
                         End Try
                     End If
                 Next
             End While
             sr.Close()
-            ' Between this delete and the rewrite below, the failed lines exist only in sl.
+            ' Between this delete and the rewrite below, the failed lines exist only in slKept.
             System.IO.File.Delete(m_sOfflineLog)
             lblStatus.Text = "Upload complete"
             pnlUpload.Refresh()
-            If sl.Count <> 0 Then
-                For Each ls As String In sl
+            If slKept.Count <> 0 Then
+                For Each ls As String In slKept
                     ' Appending recreates the file with only the failed lines, in their original
                     ' order.
                     Dim sb As System.IO.StreamWriter = New System.IO.StreamWriter(m_sOfflineLog, True)
