@@ -54,11 +54,11 @@ Public Class AppConfig
     ''' With duplicate keys, the last match wins because the loop does not exit. The file is
     ''' reloaded on every call.
     ''' </summary>
-    Public Shared Function ReadConfig(ByVal m_sFilePath As String, ByVal strSection As String, ByVal strKey As String) As String
+    Public Shared Function ReadConfig(ByVal sFilePath As String, ByVal strSection As String, ByVal strKey As String) As String
         Dim myXmlDocument As New XmlDocument
 
         Try
-            myXmlDocument.Load(m_sFilePath)
+            myXmlDocument.Load(sFilePath)
 
             Dim rootElement As XmlElement = myXmlDocument.DocumentElement
             If rootElement.Name = "Configuration" Then
