@@ -171,15 +171,15 @@ Public Class Helper
 
 
     ''''for windows CE , this method will play good sound
-    Public Shared Sub PlayGoodSound(ByVal f As Integer, ByVal d As Integer)
-        ' A new hardware object is built on every call. f is the success beep frequency and d
-        ' its duration, as the callers pass them.
+    Public Shared Sub PlayGoodSound(ByVal frequency As Integer, ByVal duration As Integer)
+        ' A new hardware object is built on every call. frequency and duration are those of
+        ' the success beep, as the callers pass them.
         Dim hhdevices As New HandHeldProducts.Embedded.Hardware.DeviceHardwareAssembly()
         'Duration and frequency
-        hhdevices.Sound.BeepSuccessDuration() = d  '{50, 300}
+        hhdevices.Sound.BeepSuccessDuration() = duration  '{50, 300}
         ' Both duration and frequency are set before Play so the good-sound beep uses the values
         ' passed in rather than the device's current ones.
-        hhdevices.Sound.BeepSuccessFrequency() = f
+        hhdevices.Sound.BeepSuccessFrequency() = frequency
         hhdevices.[Sound].Play(HandHeldProducts.Embedded.Hardware.Sound.SoundTypes.Good)
 
     End Sub
