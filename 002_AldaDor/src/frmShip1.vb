@@ -103,10 +103,10 @@ Public Class frmShip1
 
             ' The local log is written before the offline save or service call, so a shipment is
             ' logged even when sending it then fails.
-            SaveLog("SHIPBYLOCATION", m_strAccessID, CType(iSKUNbr, Long), txtBarcodeNbr.Text, "", m_lLocationID, m_lDeviceID, m_strUsername, iAdjQty, 0, "", "", "", "", "", cbLocations.SelectedValue, 0, "", 0)
+            SaveLog("SHIPBYLOCATION", m_strAccessID, iSKUNbr, txtBarcodeNbr.Text, "", m_lLocationID, m_lDeviceID, m_strUsername, iAdjQty, 0, "", "", "", "", "", cbLocations.SelectedValue, 0, "", 0)
 
             If m_bWorkOffline = True Then
-                If SaveOfflineLog("SHIPBYLOCATION", m_strAccessID, CType(iSKUNbr, Long), txtBarcodeNbr.Text, "", m_lLocationID, m_lDeviceID, m_strUsername, iAdjQty, 0, "", "", "", "", "", cbLocations.SelectedValue, 0, "", 0) Then
+                If SaveOfflineLog("SHIPBYLOCATION", m_strAccessID, iSKUNbr, txtBarcodeNbr.Text, "", m_lLocationID, m_lDeviceID, m_strUsername, iAdjQty, 0, "", "", "", "", "", cbLocations.SelectedValue, 0, "", 0) Then
                     strErrMsg = ""
                 Else
                     strErrMsg = m_sLanguageCannotSaveToOfflineMode
@@ -118,7 +118,7 @@ Public Class frmShip1
                     myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
                     objReusables.Proxy = myProxy
                 End If
-                objReusables.ShipRTITransactionOnly(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, CType(iSKUNbr, Long), iAdjQty, m_lLocationID, m_lDeviceID, strErrMsg, "ShipRTITransactionOnly_Scanner", "ShipByLocation_Scanner", m_strUsername)
+                objReusables.ShipRTITransactionOnly(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, iSKUNbr, iAdjQty, m_lLocationID, m_lDeviceID, strErrMsg, "ShipRTITransactionOnly_Scanner", "ShipByLocation_Scanner", m_strUsername)
             Else
                 Dim objReusables As New DRASADEX.ReusablesWS
                 If m_bUseProxy Then
@@ -126,7 +126,7 @@ Public Class frmShip1
                     myProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
                     objReusables.Proxy = myProxy
                 End If
-                objReusables.ShipRTITransactionOnly(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, CType(iSKUNbr, Long), iAdjQty, m_lLocationID, m_lDeviceID, strErrMsg, "ShipRTITransactionOnly_Scanner", "ShipByLocation_Scanner", m_strUsername)
+                objReusables.ShipRTITransactionOnly(m_strAccessID, cbLocations.SelectedValue, txtBarcodeNbr.Text, iSKUNbr, iAdjQty, m_lLocationID, m_lDeviceID, strErrMsg, "ShipRTITransactionOnly_Scanner", "ShipByLocation_Scanner", m_strUsername)
             End If
 
             ' Success is judged only by strErrMsg being empty afterwards. Gold marks a shipment
