@@ -155,7 +155,6 @@ Public Class Helper
     ''''for windows mobile , this method will disable/enable whole screen taskbar
     Public Shared Function EnableTaskBar(ByVal enable As Boolean)
         Dim taskbar As IntPtr
-        taskbar = New IntPtr
         ' HHTaskBar is the class name of the Windows Mobile shell taskbar window, so only that
         ' window is disabled or enabled.
         taskbar = FindWindow("HHTaskBar", "")
