@@ -1,7 +1,7 @@
 Public Class frmWorkbook
 
     Private Sub miExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miExit.Click
-        Dim result As New MsgBoxResult
+        Dim result As MsgBoxResult
         ' The dialog text, title and buttons come from the language globals, so they follow the
         ' current language.
         result = MsgBox(m_sLanguageExistApplication, MsgBoxStyle.YesNo + MsgBoxStyle.Question, m_sLanguageWarning)
