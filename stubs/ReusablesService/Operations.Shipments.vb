@@ -168,7 +168,7 @@ Partial Public Class Operations
             If lngFreightTermID <> 0 Then s("FreightTermID") = lngFreightTermID
             If lngShipMethodID <> 0 Then s("ShipMethodID") = lngShipMethodID
             If lngShipmentTypeID <> 0 Then s("ShipmentTypeID") = lngShipmentTypeID
-            If lngPickupLocationID <> 0 Then s("PickUpLocationID") = CLng(lngPickupLocationID)
+            If lngPickupLocationID <> 0 Then s("PickUpLocationID") = lngPickupLocationID
             If Not String.IsNullOrEmpty(strTrailer) Then s("Trailer") = strTrailer
             If Not String.IsNullOrEmpty(strDriver) Then s("Driver") = strDriver
             If Not String.IsNullOrEmpty(strTenderNumber) Then s("Reference") = strTenderNumber
@@ -244,7 +244,7 @@ Partial Public Class Operations
         End If
         s("Status") = "Shipped"
         s("ProNumber") = If(strProNumber, "") : s("SealNumber") = If(strSealNumber, "") : s("RouteID") = If(strRouteID, "")
-        If dblWeight > 0 Then s("Weight") = CDbl(dblWeight)
+        If dblWeight > 0 Then s("Weight") = dblWeight
         Log("SHIPMENTCOMPLETE", "", 0, items.Count, lngScanLocationID, CLng(s("ShipToLocationID")), lngDeviceID, strUsername)("ShipmentID") = lngShipmentID
     End Sub
 
