@@ -49,7 +49,7 @@ Module modMain
     Public gboolAssociate As Boolean = False
     Public gboolService As Boolean = False 'V3 Changes 
     Public gboolAudit As Boolean = False  'V3 Changes 
-    Public gboolAuditShipment As Boolean = False  'V3 Changes  'FIX TFS #736
+    Public gboolAuditShipment As Boolean = False  'V3 Changes 
 
     Public gboolCompliance As Boolean = False 'V3 Changes 
 
@@ -57,8 +57,8 @@ Module modMain
     Public gboolReceiveByLocation As Boolean = False
     Public gboolShipByLocation As Boolean = False
     Public gboolReceiveTrailer As Boolean = False
-    Public gboolReceiveShipment As Boolean = False 'THIN-33 The Restrict receiving to Shipment is checked and user tries to receive against a trailer. 
-    Public gboolReceiveDock As Boolean = False 'THIN-129 Add Dock Door to Receive Home Screen When "Restrict Receiving to Shipment" is set to True
+    Public gboolReceiveShipment As Boolean = False 'The Restrict receiving to Shipment is checked and user tries to receive against a trailer. 
+    Public gboolReceiveDock As Boolean = False 'Add Dock Door to Receive Home Screen When "Restrict Receiving to Shipment" is set to True
 
 
     ''' <summary>
@@ -83,10 +83,10 @@ Module modMain
     ''' </summary>
     Public dtNSRTIList As DataTable = New DataTable() 'Warehouse DB
     Public dtNSContainerTypesList As DataTable = New DataTable() 'Warehouse DB
-    Public dtNSContainerTypesListCompliance As DataTable = New DataTable 'Warehouse DB #901
+    Public dtNSContainerTypesListCompliance As DataTable = New DataTable 'Warehouse DB
     Public dtContainerTypesList As DataTable = New DataTable() 'Transaction DB
     Public dtLocationsList As DataTable = New DataTable()  'Master DB
-    Public dtPickUpLocationsList As DataTable = New DataTable() 'Master DB 'THIN-44 Multiple Pick Up Locations
+    Public dtPickUpLocationsList As DataTable = New DataTable() 'Master DB 'Multiple Pick Up Locations
     Public dtReceiveLocationsList As DataTable = New DataTable() 'Master DB
     Public dtShipLocationsList As DataTable = New DataTable() 'Master DB
     Public dtTypeList As DataTable = New DataTable() 'Master DB
@@ -98,8 +98,8 @@ Module modMain
     Public dtShipMethodList As DataTable = New DataTable() 'Master DB
     Public dtShipTypeList As DataTable = New DataTable() 'Master DB
     Public dtFreightTermsList As DataTable = New DataTable() 'Master DB
-    Public dtDockDoorList As DataTable = New DataTable() 'Master DB THIN-159 Add Dock Door capability in Ships and BOL
-    Public dtIssueList As DataTable = New DataTable 'Warehouse Db #968
+    Public dtDockDoorList As DataTable = New DataTable() 'Master DB Add Dock Door capability in Ships and BOL
+    Public dtIssueList As DataTable = New DataTable 'Warehouse Db
 
     ''' <summary>
     ''' These defaults are only stored here; PlayGoodSound reads none of them, so a caller must pass
