@@ -9,13 +9,13 @@ Public Class AppXML
     ''' Appends one transaction line. A failure is written to the error log, shown to the user and
     ''' returned as False rather than thrown.
     ''' </summary>
-    Public Shared Function SaveLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal lSKUID As Long, ByVal sBarcode As String, ByVal sHumanReadable As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal m_strUsername As String, Optional ByVal sQuantity As String = "", Optional ByVal sPercentFull As String = "", Optional ByVal sPONbr As String = "", Optional ByVal sComments As String = "", Optional ByVal sLength As String = "", Optional ByVal sWidth As String = "", Optional ByVal sHeight As String = "", Optional ByVal lIssueID As Long = 0, Optional ByVal lShipTypeID As Long = 0, Optional ByVal sReferenceNbr As String = "", Optional ByVal lPickUpLocationID As Long = 0) As Boolean
+    Public Shared Function SaveLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal lSKUID As Long, ByVal sBarcode As String, ByVal sHumanReadable As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal sUsername As String, Optional ByVal sQuantity As String = "", Optional ByVal sPercentFull As String = "", Optional ByVal sPONbr As String = "", Optional ByVal sComments As String = "", Optional ByVal sLength As String = "", Optional ByVal sWidth As String = "", Optional ByVal sHeight As String = "", Optional ByVal lIssueID As Long = 0, Optional ByVal lShipTypeID As Long = 0, Optional ByVal sReferenceNbr As String = "", Optional ByVal lPickUpLocationID As Long = 0) As Boolean
         Dim sb As System.IO.StreamWriter
         Try
             sb = New System.IO.StreamWriter(m_sLogPath, True)
             ' Same 20-field layout as SaveOfflineLog, written to m_sLogPath. UploadLogFile reads
             ' only the audit and offline files, never this one.
-            sb.WriteLine(sTransactionType & "," & AccessID & "," & lSKUID.ToString & "," & sBarcode & "," & sHumanReadable & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & m_strUsername & "," & DateTime.Now.ToString & "," & sQuantity & "," & sPercentFull & "," & sPONbr & "," & sComments & "," & sLength & "," & sWidth & "," & sHeight & "," & lIssueID.ToString & "," & lShipTypeID.ToString & "," & sReferenceNbr & "," & lPickUpLocationID.ToString)
+            sb.WriteLine(sTransactionType & "," & AccessID & "," & lSKUID.ToString & "," & sBarcode & "," & sHumanReadable & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & sUsername & "," & DateTime.Now.ToString & "," & sQuantity & "," & sPercentFull & "," & sPONbr & "," & sComments & "," & sLength & "," & sWidth & "," & sHeight & "," & lIssueID.ToString & "," & lShipTypeID.ToString & "," & sReferenceNbr & "," & lPickUpLocationID.ToString)
             sb.Flush()
             sb.Close()
             Return True
@@ -29,13 +29,13 @@ Public Class AppXML
     ''' Appends one audit record. Like SaveLog, it reports a failure and returns False rather than
     ''' throwing.
     ''' </summary>
-    Public Shared Function SaveAuditLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal sFlag As String, ByVal sBarcode As String, ByVal sReference As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal m_strUsername As String) As Boolean
+    Public Shared Function SaveAuditLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal sFlag As String, ByVal sBarcode As String, ByVal sReference As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal sUsername As String) As Boolean
         Dim sb As System.IO.StreamWriter
         Try
             sb = New System.IO.StreamWriter(m_sAuditLog, True)
             ' The record is nine fields followed by ~. The audit file goes to the service as one
             ' unsplit string, so the ~ travels with each record.
-            sb.WriteLine(sTransactionType & "," & AccessID & "," & sFlag & "," & sBarcode & "," & sReference & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & m_strUsername & "," & DateTime.Now.ToString & "~")
+            sb.WriteLine(sTransactionType & "," & AccessID & "," & sFlag & "," & sBarcode & "," & sReference & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & sUsername & "," & DateTime.Now.ToString & "~")
             sb.Flush()
             sb.Close()
             Return True
@@ -49,7 +49,7 @@ Public Class AppXML
     ''' Queues a transaction for UploadLogFile to replay when a connection is available. A failure
     ''' is reported and returned as False.
     ''' </summary>
-    Public Shared Function SaveOfflineLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal lSKUID As Long, ByVal sBarcode As String, ByVal sHumanReadable As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal m_strUsername As String, Optional ByVal sQuantity As String = "", Optional ByVal sPercentFull As String = "", Optional ByVal sPONbr As String = "", Optional ByVal sComments As String = "", Optional ByVal sLength As String = "", Optional ByVal sWidth As String = "", Optional ByVal sHeight As String = "", Optional ByVal lIssueID As Long = 0, Optional ByVal lShipTypeID As Long = 0, Optional ByVal sReferenceNbr As String = "", Optional ByVal lPickUpLocationID As Long = 0) As Boolean
+    Public Shared Function SaveOfflineLog(ByVal sTransactionType As String, ByVal AccessID As String, ByVal lSKUID As Long, ByVal sBarcode As String, ByVal sHumanReadable As String, ByVal lLocationID As Long, ByVal lDeviceID As Long, ByVal sUsername As String, Optional ByVal sQuantity As String = "", Optional ByVal sPercentFull As String = "", Optional ByVal sPONbr As String = "", Optional ByVal sComments As String = "", Optional ByVal sLength As String = "", Optional ByVal sWidth As String = "", Optional ByVal sHeight As String = "", Optional ByVal lIssueID As Long = 0, Optional ByVal lShipTypeID As Long = 0, Optional ByVal sReferenceNbr As String = "", Optional ByVal lPickUpLocationID As Long = 0) As Boolean
         Dim sb As System.IO.StreamWriter
         Try
             sb = New System.IO.StreamWriter(m_sOfflineLog, True)
@@ -59,7 +59,7 @@ Public Class AppXML
             ' height, 16 issue, 17 ship type, 18 reference, 19 pick-up location. No field, the
             ' culture-formatted time included, may contain a comma or line break, because the
             ' reader splits on both.
-            sb.WriteLine(sTransactionType & "," & AccessID & "," & lSKUID.ToString & "," & sBarcode & "," & sHumanReadable & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & m_strUsername & "," & DateTime.Now.ToString & "," & sQuantity & "," & sPercentFull & "," & sPONbr & "," & sComments & "," & sLength & "," & sWidth & "," & sHeight & "," & lIssueID.ToString & "," & lShipTypeID.ToString & "," & sReferenceNbr & "," & lPickUpLocationID.ToString)
+            sb.WriteLine(sTransactionType & "," & AccessID & "," & lSKUID.ToString & "," & sBarcode & "," & sHumanReadable & "," & lLocationID.ToString & "," & lDeviceID.ToString & "," & sUsername & "," & DateTime.Now.ToString & "," & sQuantity & "," & sPercentFull & "," & sPONbr & "," & sComments & "," & sLength & "," & sWidth & "," & sHeight & "," & lIssueID.ToString & "," & lShipTypeID.ToString & "," & sReferenceNbr & "," & lPickUpLocationID.ToString)
             sb.Flush()
             sb.Close()
             Return True
@@ -71,14 +71,14 @@ Public Class AppXML
     End Function
 
     ''' <summary>
-    ''' Sends the audit file whole, then replays the offline file line by line, updating l, p and g
+    ''' Sends the audit file whole, then replays the offline file line by line, updating lblStatus, pnlUpload and pbProgress
     ''' as it goes. It runs on the calling UI thread and blocks it during each web call and during
     ''' the final pause.
     ''' </summary>
-    Public Shared Function UploadLogFile(ByRef l As System.Windows.Forms.Label, ByRef p As System.Windows.Forms.Panel, ByRef g As System.Windows.Forms.ProgressBar) As Boolean
+    Public Shared Function UploadLogFile(ByRef lblStatus As System.Windows.Forms.Label, ByRef pnlUpload As System.Windows.Forms.Panel, ByRef pbProgress As System.Windows.Forms.ProgressBar) As Boolean
         If System.IO.File.Exists(m_sAuditLog) Then
-            ' Progress starts at 1, so g.Value = iStep is in range from the first counted line.
-            g.Minimum = 1
+            ' Progress starts at 1, so pbProgress.Value = iStep is in range from the first counted line.
+            pbProgress.Minimum = 1
             Dim sr As IO.StreamReader = New IO.StreamReader(m_sAuditLog)
             ' ReadToEnd consumes the whole stream, so this loop body runs at most once.
             While Not sr.EndOfStream
@@ -110,12 +110,12 @@ Public Class AppXML
                 ' An empty strstatus is taken as success and fills the bar. Any other text is
                 ' shown as it came back.
                 If strstatus <> "" Then
-                    l.Text = strstatus
-                    p.Refresh()
+                    lblStatus.Text = strstatus
+                    pnlUpload.Refresh()
                 Else
-                    g.Value = g.Maximum
-                    l.Text = "Audit Upload complete"
-                    p.Refresh()
+                    pbProgress.Value = pbProgress.Maximum
+                    lblStatus.Text = "Audit Upload complete"
+                    pnlUpload.Refresh()
                 End If
             End While
             sr.Close()
@@ -126,25 +126,25 @@ Public Class AppXML
 
         ' Offline replay runs after the audit upload, and only if the offline file exists.
         If System.IO.File.Exists(m_sOfflineLog) Then
-            g.Minimum = 1
+            pbProgress.Minimum = 1
             Dim sr As IO.StreamReader = New IO.StreamReader(m_sOfflineLog)
-            Dim sa() As String
+            Dim saLines() As String
             Dim s As String
-            Dim sa2() As String
-            Dim sl As New List(Of String)
+            Dim saFields() As String
+            Dim slKept As New List(Of String)
             Dim iStep As Integer = 0
 
             While Not sr.EndOfStream
                 ' WriteLine ends each record with a line end (vbCrLf or a bare vbLf), so the text
                 ' ends with an empty element. Three records split into four elements, and
-                ' g.Maximum becomes 3.
-                sa = Split(Replace(sr.ReadToEnd, vbCrLf, vbLf), vbLf)
-                g.Maximum = sa.Length - 1
-                For Each s In sa
-                    sa2 = Split(s, ",")
+                ' pbProgress.Maximum becomes 3.
+                saLines = Split(Replace(sr.ReadToEnd, vbCrLf, vbLf), vbLf)
+                pbProgress.Maximum = saLines.Length - 1
+                For Each s In saLines
+                    saFields = Split(s, ",")
                     ' An empty element, or one without a comma, yields a single field. It is
                     ' skipped and does not count toward progress.
-                    If sa2.Length <> 1 Then
+                    If saFields.Length <> 1 Then
                         ' Each line has its own Try, so one failing line is set aside and the rest
                         ' still go out. A failure can come from CLng or CInt on a non-numeric
                         ' field, from an index past the end of a short line, or from the web call
@@ -153,7 +153,7 @@ Public Class AppXML
                             ' Only an exception keeps a line for retry. A non-empty strstatus
                             ' returned by the service does not, and a type not listed here reaches
                             ' skip with no call made.
-                            Select Case sa2(0)
+                            Select Case saFields(0)
                                 Case "ASSOCIATE"
                                     If gboolTestMode Then
                                         Dim objRti As New DRASADEX_DEV.ReusablesWS()
@@ -163,9 +163,9 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        ' sa2(10) here is the percent-full slot of the
+                                        ' saFields(10) here is the percent-full slot of the
                                         ' SaveOfflineLog layout.
-                                        objRti.AssociateRTI(sa2(1), sa2(3), sa2(4), sa2(10), CLng(sa2(5)), CLng(sa2(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.AssociateRTI(saFields(1), saFields(3), saFields(4), saFields(10), CLng(saFields(5)), CLng(saFields(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -174,7 +174,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.AssociateRTI(sa2(1), sa2(3), sa2(4), sa2(10), CLng(sa2(5)), CLng(sa2(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.AssociateRTI(saFields(1), saFields(3), saFields(4), saFields(10), CLng(saFields(5)), CLng(saFields(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "COMPLIANCE"
                                     If gboolTestMode Then
@@ -185,7 +185,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ComplianceRTI(sa2(1), sa2(3), sa2(4), CLng(sa2(9)), sa2(10), sa2(11), CLng(sa2(2)), sa2(12), sa2(13), sa2(14), sa2(15), CLng(sa2(5)), CLng(sa2(6)), CLng(sa2(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ComplianceRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(9)), saFields(10), saFields(11), CLng(saFields(2)), saFields(12), saFields(13), saFields(14), saFields(15), CLng(saFields(5)), CLng(saFields(6)), CLng(saFields(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -194,7 +194,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ComplianceRTI(sa2(1), sa2(3), sa2(4), CLng(sa2(9)), sa2(10), sa2(11), CLng(sa2(2)), sa2(12), sa2(13), sa2(14), sa2(15), CLng(sa2(5)), CLng(sa2(6)), CLng(sa2(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ComplianceRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(9)), saFields(10), saFields(11), CLng(saFields(2)), saFields(12), saFields(13), saFields(14), saFields(15), CLng(saFields(5)), CLng(saFields(6)), CLng(saFields(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "CHANGERTI"
                                     If gboolTestMode Then
@@ -205,7 +205,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ChangeRTI(sa2(1), sa2(3), sa2(4), CLng(sa2(5)), sa2(7), CLng(sa2(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
+                                        objRti.ChangeRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -214,7 +214,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ChangeRTI(sa2(1), sa2(3), sa2(4), CLng(sa2(5)), sa2(7), CLng(sa2(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
+                                        objRti.ChangeRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
                                     End If
                                 Case "CHANGESKU"
                                     If gboolTestMode Then
@@ -227,7 +227,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         ' CInt on the SKU field overflows above Int32.MaxValue,
                                         ' which sends the line to the retry list.
-                                        objRti.ChangeSKU(sa2(1), sa2(3), CInt(sa2(2)), CLng(sa2(5)), sa2(7), CLng(sa2(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
+                                        objRti.ChangeSKU(saFields(1), saFields(3), CInt(saFields(2)), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -236,7 +236,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ChangeSKU(sa2(1), sa2(3), CInt(sa2(2)), CLng(sa2(5)), sa2(7), CLng(sa2(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
+                                        objRti.ChangeSKU(saFields(1), saFields(3), CInt(saFields(2)), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
                                     End If
                                 Case "COMMISSION"
                                     If gboolTestMode Then
@@ -247,7 +247,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.CommissionRTI(sa2(1), CLng(sa2(2)), sa2(3), sa2(4), CLng(0), CLng(sa2(5)), CLng(sa2(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.CommissionRTI(saFields(1), CLng(saFields(2)), saFields(3), saFields(4), CLng(0), CLng(saFields(5)), CLng(saFields(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -256,7 +256,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.CommissionRTI(sa2(1), CLng(sa2(2)), sa2(3), sa2(4), CLng(0), CLng(sa2(5)), CLng(sa2(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.CommissionRTI(saFields(1), CLng(saFields(2)), saFields(3), saFields(4), CLng(0), CLng(saFields(5)), CLng(saFields(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "FLAG"
                                     If gboolTestMode Then
@@ -267,7 +267,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.Flag(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(5)), CLng(sa2(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.Flag(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -276,7 +276,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.Flag(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(5)), CLng(sa2(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.Flag(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "FLAGCLEAR"
                                     If gboolTestMode Then
@@ -287,7 +287,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.FlagClear(sa2(1), sa2(3), CLng(sa2(5)), CLng(sa2(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.FlagClear(saFields(1), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -296,7 +296,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.FlagClear(sa2(1), sa2(3), CLng(sa2(5)), CLng(sa2(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.FlagClear(saFields(1), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "RECEIVE"
                                     If gboolTestMode Then
@@ -308,7 +308,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
-                                        objRti.ReceiveRTILocationScanner(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", sa2(7), sa2(8))
+                                        objRti.ReceiveRTILocationScanner(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", saFields(7), saFields(8))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -318,10 +318,10 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
-                                        objRti.ReceiveRTILocationScanner(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", sa2(7), sa2(8))
+                                        objRti.ReceiveRTILocationScanner(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", saFields(7), saFields(8))
                                     End If
                                 ' Dock receipts are counted as done but never sent. Because they
-                                ' are not added to sl, they are gone once the file is deleted.
+                                ' are not added to slKept, they are gone once the file is deleted.
                                 Case "RECEIVEDOCK"
                                     GoTo skip
                                 Case "RECEIVEDOCKCOMPLETE"
@@ -336,7 +336,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
-                                        objRti.ReceiveRTITrailer(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ReceiveRTITrailer(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -346,7 +346,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
-                                        objRti.ReceiveRTITrailer(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ReceiveRTITrailer(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "RECEIVETRAILERCOMPLETE"
                                     If gboolTestMode Then
@@ -357,7 +357,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ReceiveRTITrailerComplete(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ReceiveRTITrailerComplete(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -366,7 +366,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ReceiveRTITrailerComplete(sa2(1), CLng(sa2(2)), sa2(3), CLng(sa2(4)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ReceiveRTITrailerComplete(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "SHIPASN"
                                     If gboolTestMode Then
@@ -378,9 +378,9 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         ' Argument order differs for each web method. The indexes
-                                        ' refer to the SaveOfflineLog layout, for example sa2(16)
-                                        ' is the issue ID and sa2(9) the quantity.
-                                        objRti.ShipASN(sa2(1), CLng(sa2(16)), sa2(4), sa2(3), CLng(sa2(2)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        ' refer to the SaveOfflineLog layout, for example saFields(16)
+                                        ' is the issue ID and saFields(9) the quantity.
+                                        objRti.ShipASN(saFields(1), CLng(saFields(16)), saFields(4), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -389,7 +389,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ShipASN(sa2(1), CLng(sa2(16)), sa2(4), sa2(3), CLng(sa2(2)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ShipASN(saFields(1), CLng(saFields(16)), saFields(4), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "SHIPBYLOCATION"
                                     If gboolTestMode Then
@@ -400,7 +400,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ShipRTITransactionOnly(sa2(1), CLng(sa2(16)), sa2(3), CLng(sa2(2)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ShipRTITransactionOnly(saFields(1), CLng(saFields(16)), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", saFields(7))
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -409,7 +409,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ShipRTITransactionOnly(sa2(1), CLng(sa2(16)), sa2(3), CLng(sa2(2)), CLng(sa2(9)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", sa2(7))
+                                        objRti.ShipRTITransactionOnly(saFields(1), CLng(saFields(16)), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", saFields(7))
                                     End If
                                 Case "SHIP"
                                     If gboolTestMode Then
@@ -420,10 +420,10 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        ' sa2(10) and sa2(11) go through CLng here. A SHIP line
+                                        ' saFields(10) and saFields(11) go through CLng here. A SHIP line
                                         ' whose percent-full or PO field is empty or not numeric
                                         ' therefore fails and is kept for retry.
-                                        objRti.ShipRTINoTrailerScanner(sa2(1), CLng(0), CLng(sa2(16)), CLng(sa2(9)), CLng(sa2(10)), CLng(0), sa2(4), "", sa2(3), CLng(sa2(2)), CLng(sa2(11)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", sa2(7), False, 1, sa2(8), CLng(0), "", 0, "")
+                                        objRti.ShipRTINoTrailerScanner(saFields(1), CLng(0), CLng(saFields(16)), CLng(saFields(9)), CLng(saFields(10)), CLng(0), saFields(4), "", saFields(3), CLng(saFields(2)), CLng(saFields(11)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", saFields(7), False, 1, saFields(8), CLng(0), "", 0, "")
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -432,7 +432,7 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ShipRTINoTrailerScanner(sa2(1), CLng(0), CLng(sa2(16)), CLng(sa2(9)), CLng(sa2(10)), CLng(0), sa2(4), "", sa2(3), CLng(sa2(2)), CLng(sa2(11)), CLng(sa2(5)), CLng(sa2(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", sa2(7), False, 1, sa2(8), CLng(0), "", 0, "")
+                                        objRti.ShipRTINoTrailerScanner(saFields(1), CLng(0), CLng(saFields(16)), CLng(saFields(9)), CLng(saFields(10)), CLng(0), saFields(4), "", saFields(3), CLng(saFields(2)), CLng(saFields(11)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", saFields(7), False, 1, saFields(8), CLng(0), "", 0, "")
                                     End If
                                 Case "SHIPSHIPMENT"
                                     If gboolTestMode Then
@@ -443,26 +443,26 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        ' This call reads up to sa2(19), the last field
+                                        ' This call reads up to saFields(19), the last field
                                         ' SaveOfflineLog writes. A line with fewer than 20 fields
                                         ' throws and is kept.
-                                        objRti.ShipRTINoTrailerScanner(sa2(1), _
-                                                                            CLng(sa2(2)), _
-                                                                            CLng(sa2(16)), _
-                                                                            CLng(sa2(9)), _
-                                                                            CLng(sa2(10)), _
-                                                                            CLng(sa2(11)), _
-                                                                            sa2(4), _
-                                                                            sa2(12), _
-                                                                            sa2(3), _
-                                                                            CLng(sa2(13)), _
-                                                                            CLng(sa2(14)), _
-                                                                            CLng(sa2(5)), _
-                                                                            CLng(sa2(6)), _
+                                        objRti.ShipRTINoTrailerScanner(saFields(1), _
+                                                                            CLng(saFields(2)), _
+                                                                            CLng(saFields(16)), _
+                                                                            CLng(saFields(9)), _
+                                                                            CLng(saFields(10)), _
+                                                                            CLng(saFields(11)), _
+                                                                            saFields(4), _
+                                                                            saFields(12), _
+                                                                            saFields(3), _
+                                                                            CLng(saFields(13)), _
+                                                                            CLng(saFields(14)), _
+                                                                            CLng(saFields(5)), _
+                                                                            CLng(saFields(6)), _
                                                                             strstatus, _
                                                                             "ShipRTINoTrailer_Scanner", _
                                                                             "OfflineMode_Scanner", _
-                                                                            sa2(7), False, CLng(sa2(15)), sa2(8), CLng(sa2(17)), sa2(18), CInt(sa2(19)), "")
+                                                                            saFields(7), False, CLng(saFields(15)), saFields(8), CLng(saFields(17)), saFields(18), CInt(saFields(19)), "")
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -471,48 +471,48 @@ Public Class AppXML
                                             objRti.Proxy = px
                                         End If
                                         Dim strstatus As String = ""
-                                        objRti.ShipRTINoTrailerScanner(sa2(1), _
-                                                                            CLng(sa2(2)), _
-                                                                            CLng(sa2(16)), _
-                                                                            CLng(sa2(9)), _
-                                                                            CLng(sa2(10)), _
-                                                                            CLng(sa2(11)), _
-                                                                            sa2(4), _
-                                                                            sa2(12), _
-                                                                            sa2(3), _
-                                                                            CLng(sa2(13)), _
-                                                                            CLng(sa2(14)), _
-                                                                            CLng(sa2(5)), _
-                                                                            CLng(sa2(6)), _
+                                        objRti.ShipRTINoTrailerScanner(saFields(1), _
+                                                                            CLng(saFields(2)), _
+                                                                            CLng(saFields(16)), _
+                                                                            CLng(saFields(9)), _
+                                                                            CLng(saFields(10)), _
+                                                                            CLng(saFields(11)), _
+                                                                            saFields(4), _
+                                                                            saFields(12), _
+                                                                            saFields(3), _
+                                                                            CLng(saFields(13)), _
+                                                                            CLng(saFields(14)), _
+                                                                            CLng(saFields(5)), _
+                                                                            CLng(saFields(6)), _
                                                                             strstatus, _
                                                                             "ShipRTINoTrailer_Scanner", _
                                                                             "OfflineMode_Scanner", _
-                                                                            sa2(7), False, CLng(sa2(15)), sa2(8), CLng(sa2(17)), sa2(18), CInt(sa2(19)), "")
+                                                                            saFields(7), False, CLng(saFields(15)), saFields(8), CLng(saFields(17)), saFields(18), CInt(saFields(19)), "")
                                     End If
                             End Select
 skip:
                             ' Progress counts only lines that were sent or skipped without error,
-                            ' so after failures the bar stops short of g.Maximum. With 5 lines and
+                            ' so after failures the bar stops short of pbProgress.Maximum. With 5 lines and
                             ' 1 failing, the label ends at 4 of 5.
                             iStep += 1
-                            g.Value = iStep
-                            l.Text = iStep & " of " & CStr(sa.Length - 1)
-                            p.Refresh()
+                            pbProgress.Value = iStep
+                            lblStatus.Text = iStep & " of " & CStr(saLines.Length - 1)
+                            pnlUpload.Refresh()
                         Catch ex As Exception
                             ' The raw line is kept unchanged, original timestamp included, so a
                             ' retry resends the same values.
-                            sl.Add(s)
+                            slKept.Add(s)
                         End Try
                     End If
                 Next
             End While
             sr.Close()
-            ' Between this delete and the rewrite below, the failed lines exist only in sl.
+            ' Between this delete and the rewrite below, the failed lines exist only in slKept.
             System.IO.File.Delete(m_sOfflineLog)
-            l.Text = "Upload complete"
-            p.Refresh()
-            If sl.Count <> 0 Then
-                For Each ls As String In sl
+            lblStatus.Text = "Upload complete"
+            pnlUpload.Refresh()
+            If slKept.Count <> 0 Then
+                For Each ls As String In slKept
                     ' Appending recreates the file with only the failed lines, in their original
                     ' order.
                     Dim sb As System.IO.StreamWriter = New System.IO.StreamWriter(m_sOfflineLog, True)
@@ -520,8 +520,8 @@ skip:
                     sb.Flush()
                     sb.Close()
                 Next
-                l.Text = "Upload complete with errors"
-                p.Refresh()
+                lblStatus.Text = "Upload complete with errors"
+                pnlUpload.Refresh()
             End If
         End If
 
