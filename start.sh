@@ -8,9 +8,9 @@ set -euo pipefail
 cd "$(dirname "$0")"
 root=$(pwd)
 port=${REUSABLES_PORT:-8765}
-app=002_AldaDor/src/bin/Debug
+app=AldaDor/src/bin/Debug
 svc=stubs/ReusablesService/bin/Debug
-dotnet build 002_AldaDor/src/AldaDor.vbproj -nologo -v q >/dev/null
+dotnet build AldaDor/src/AldaDor.vbproj -nologo -v q >/dev/null
 dotnet build stubs/ReusablesService/ReusablesService.vbproj -nologo -v q >/dev/null
 
 REUSABLES_PORT=$port mono "$svc/ReusablesService.exe" &

@@ -1,6 +1,6 @@
 #!/bin/sh
 # Runs the RelayOptical example under Mono (through xvfb-run when there is no X display).
-# Build first: dotnet build 001_Intermec/example/RelayOpticalExample.csproj
+# Build first: dotnet build Intermec/example/RelayOpticalExample.csproj
 # Arguments: [refresh time] [seconds to wait for sensor changes]
 # The sensors are the mask in the file $ITC_OPTO_INPUT (default: opto-input.txt in the output folder).
 set -e
