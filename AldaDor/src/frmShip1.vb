@@ -85,18 +85,17 @@ Public Class frmShip1
                 foundRows = dtNSRTIList.Select("Barcode='" & txtBarcodeNbr.Text.Replace("'", "''") & "'")
 
                 If foundRows.Length > 0 Then
-                    Dim objNB As New frmNB
-                    Dim nbResult As Windows.Forms.DialogResult = objNB.ShowDialog()
-                    Dim strNBQty As String = objNB.TextBox1.Text
-                    objNB.Dispose()
-                    If nbResult = Windows.Forms.DialogResult.Cancel Then
+                    Using objNB As New frmNB
+                    objNB.ShowDialog()
+                    If objNB.DialogResult = Windows.Forms.DialogResult.Cancel Then
                         txtBarcodeNbr.Text = ""
                         txtBarcodeNbr.Focus()
                         Exit Sub
                     Else
-                        iAdjQty = CType(strNBQty, Integer)
+                        iAdjQty = CType(objNB.TextBox1.Text, Integer)
                         iSKUNbr = CType(foundRows(0).Item(1).ToString(), Integer)
                     End If
+                    End Using
                 End If
 
             End If
