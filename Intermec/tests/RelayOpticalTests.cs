@@ -1,5 +1,6 @@
 using System;
 using System.IO;
+using System.Reflection;
 using System.Runtime.InteropServices;
 using System.Threading;
 using System.Windows.Forms;
@@ -109,7 +110,8 @@ namespace Intermec.Device.IO.Tests
 			{
 				object sender = null;
 				OptoChangeEventArgs seen = null;
-				board.OptoChange += delegate(object s, OptoChangeEventArgs e) { sender = s; seen = e; };
+				OptoChangeEventHandler handler = delegate(object s, OptoChangeEventArgs e) { sender = s; seen = e; };
+				board.OptoChange += handler;
 				SetSensors("0x0201");
 				// The event comes through the component's control, on this thread's messages.
 				DateTime end = DateTime.Now.AddSeconds(10);
@@ -122,6 +124,22 @@ namespace Intermec.Device.IO.Tests
 				Assert.Same(board, sender);
 				Assert.Equal(0x0201, Mask(seen.State));
 				Assert.Equal(0x0201, Mask(seen.Changed));
+
+				// The last subscriber leaves after the poll thread has seen it, before the change
+				// reaches this thread: the change is dropped, and the pending arguments cleared.
+				FieldInfo pending = typeof(RelayOptical).GetField("OptoChangeEventArguments", BindingFlags.NonPublic | BindingFlags.Instance);
+				SetSensors("0x0001");
+				end = DateTime.Now.AddSeconds(10);
+				while (pending.GetValue(board) == null && DateTime.Now < end) { Thread.Sleep(10); }
+				Assert.NotNull(pending.GetValue(board));
+				board.OptoChange -= handler;
+				end = DateTime.Now.AddSeconds(10);
+				while (pending.GetValue(board) != null && DateTime.Now < end)
+				{
+					Application.DoEvents();
+					Thread.Sleep(10);
+				}
+				Assert.Null(pending.GetValue(board));
 			}
 		}
 

@@ -702,10 +702,12 @@ namespace Intermec.Device.IO
 		private void OptoNotifyEvent( object dummyobject, EventArgs dummyArgs )
 		{
 			// This runs on the UI thread through FormsCtrl.Invoke, so handlers may touch controls
-			// directly.
-			optoChangeHandler( this, OptoChangeEventArguments );
-			// The field is cleared after delivery. It only holds a value while an event is
-			// pending.
+			// directly. The handler is read once: the last subscriber may have left since the
+			// polling thread checked, and then the change is dropped.
+			OptoChangeEventHandler handler = optoChangeHandler;
+			if( handler != null ){handler( this, OptoChangeEventArguments );}
+			// The field is cleared afterwards, delivered or not. It only holds a value while an
+			// event is pending.
 			OptoChangeEventArguments=null;
 		}
 
