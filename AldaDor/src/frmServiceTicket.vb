@@ -58,11 +58,11 @@ Public Class frmServiceTicket
             End If
 
             ' Written before either path runs, so it is logged whether or not the save succeeds.
-            AppXML.SaveLog("SERVICETICKET", m_strAccessID, 0, txtTicketNbr.Text, "", m_lLocationID, m_lDeviceID, m_strUsername, "", "", "", "", "", "", "", 0, 0, "", 0)
+            AppXML.SaveLog("SERVICETICKET", m_strAccessID, 0, txtTicketNbr.Text, txtBarcodeNbr.Text, m_lLocationID, m_lDeviceID, m_strUsername, "", "", "", "", "", "", "", 0, 0, "", 0)
 
             If m_bWorkOffline = True Then
 
-                If AppXML.SaveOfflineLog("SERVICETICKET", m_strAccessID, 0, txtTicketNbr.Text, "", m_lLocationID, m_lDeviceID, m_strUsername, "", "", "", "", "", "", "", 0, 0, "", 0) = True Then
+                If AppXML.SaveOfflineLog("SERVICETICKET", m_strAccessID, 0, txtTicketNbr.Text, txtBarcodeNbr.Text, m_lLocationID, m_lDeviceID, m_strUsername, "", "", "", "", "", "", "", 0, 0, "", 0) = True Then
 
                     strErrorMessage = ""
 

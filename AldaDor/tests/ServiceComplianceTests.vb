@@ -149,6 +149,13 @@ Public Class ServiceComplianceTests
                  Assert.Empty(Messages)
                  Assert.Equal("2", f.btnCounter.Text)
                  Assert.Single(Rows("TicketRTIs", "TicketID=1001 AND Barcode='STK0003'"))
+
+                 ' Offline the RTI is logged with its ticket.
+                 OpenForm(Of frmWorkbook3)().miOfflineMode.PerformClick()
+                 Scan(NewRTI("STK0004"))
+                 Assert.Equal(Color.Gold, f.btnSubmit.BackColor)
+                 Assert.StartsWith("SERVICETICKET,DEMO,0,1001,STK0004,100,", File.ReadAllLines(m_sOfflineLog).Single())
+                 Assert.StartsWith("SERVICETICKET,DEMO,0,1001,STK0004,100,", File.ReadAllLines(m_sLogPath).Last())
              End Sub)
     End Sub
 
