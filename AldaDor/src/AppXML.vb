@@ -148,11 +148,12 @@ Public Class AppXML
                         ' Each line has its own Try, so one failing line is set aside and the rest
                         ' still go out. A failure can come from CLng or CInt on a non-numeric
                         ' field, from an index past the end of a short line, or from the web call
-                        ' itself.
+                        ' itself, including a refusal it returns.
                         Try
-                            ' Only an exception keeps a line for retry. A non-empty strstatus
-                            ' returned by the service does not, and a type not listed here reaches
-                            ' skip with no call made.
+                            ' An exception keeps a line for retry. A non-empty status returned by
+                            ' the service is thrown after each call, so a refused line is kept too;
+                            ' for the two receives that is msg, as strstatus there only warns of a
+                            ' flag. A type not listed here reaches skip with no call made.
                             Select Case saFields(0)
                                 Case "ASSOCIATE"
                                     If gboolTestMode Then
@@ -166,6 +167,7 @@ Public Class AppXML
                                         ' saFields(10) here is the percent-full slot of the
                                         ' SaveOfflineLog layout.
                                         objRti.AssociateRTI(saFields(1), saFields(3), saFields(4), saFields(10), CLng(saFields(5)), CLng(saFields(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -175,6 +177,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.AssociateRTI(saFields(1), saFields(3), saFields(4), saFields(10), CLng(saFields(5)), CLng(saFields(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "COMPLIANCE"
                                     If gboolTestMode Then
@@ -186,6 +189,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ComplianceRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(9)), saFields(10), saFields(11), CLng(saFields(2)), saFields(12), saFields(13), saFields(14), saFields(15), CLng(saFields(5)), CLng(saFields(6)), CLng(saFields(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -195,6 +199,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ComplianceRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(9)), saFields(10), saFields(11), CLng(saFields(2)), saFields(12), saFields(13), saFields(14), saFields(15), CLng(saFields(5)), CLng(saFields(6)), CLng(saFields(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "CHANGERTI"
                                     If gboolTestMode Then
@@ -206,6 +211,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ChangeRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -215,6 +221,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ChangeRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "CHANGESKU"
                                     If gboolTestMode Then
@@ -228,6 +235,7 @@ Public Class AppXML
                                         ' CInt on the SKU field overflows above Int32.MaxValue,
                                         ' which sends the line to the retry list.
                                         objRti.ChangeSKU(saFields(1), saFields(3), CInt(saFields(2)), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -237,6 +245,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ChangeSKU(saFields(1), saFields(3), CInt(saFields(2)), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "COMMISSION"
                                     If gboolTestMode Then
@@ -248,6 +257,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.CommissionRTI(saFields(1), CLng(saFields(2)), saFields(3), saFields(4), CLng(0), CLng(saFields(5)), CLng(saFields(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -257,6 +267,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.CommissionRTI(saFields(1), CLng(saFields(2)), saFields(3), saFields(4), CLng(0), CLng(saFields(5)), CLng(saFields(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "FLAG"
                                     If gboolTestMode Then
@@ -268,6 +279,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.Flag(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -277,6 +289,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.Flag(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "FLAGCLEAR"
                                     If gboolTestMode Then
@@ -288,6 +301,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.FlagClear(saFields(1), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -297,6 +311,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.FlagClear(saFields(1), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "RECEIVE"
                                     If gboolTestMode Then
@@ -309,6 +324,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
                                         objRti.ReceiveRTILocationScanner(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", saFields(7), saFields(8))
+                                        If msg <> "" Then Throw New Exception(msg)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -319,6 +335,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
                                         objRti.ReceiveRTILocationScanner(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", saFields(7), saFields(8))
+                                        If msg <> "" Then Throw New Exception(msg)
                                     End If
                                 ' Dock receipts are counted as done but never sent. Because they
                                 ' are not added to slKept, they are gone once the file is deleted.
@@ -337,6 +354,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
                                         objRti.ReceiveRTITrailer(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If msg <> "" Then Throw New Exception(msg)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -347,6 +365,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
                                         objRti.ReceiveRTITrailer(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If msg <> "" Then Throw New Exception(msg)
                                     End If
                                 Case "RECEIVETRAILERCOMPLETE"
                                     If gboolTestMode Then
@@ -358,6 +377,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ReceiveRTITrailerComplete(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -367,6 +387,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ReceiveRTITrailerComplete(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "SHIPASN"
                                     If gboolTestMode Then
@@ -381,6 +402,7 @@ Public Class AppXML
                                         ' refer to the SaveOfflineLog layout, for example saFields(16)
                                         ' is the issue ID and saFields(9) the quantity.
                                         objRti.ShipASN(saFields(1), CLng(saFields(16)), saFields(4), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -390,6 +412,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ShipASN(saFields(1), CLng(saFields(16)), saFields(4), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "SHIPBYLOCATION"
                                     If gboolTestMode Then
@@ -401,6 +424,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ShipRTITransactionOnly(saFields(1), CLng(saFields(16)), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -410,6 +434,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ShipRTITransactionOnly(saFields(1), CLng(saFields(16)), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "SHIP"
                                     If gboolTestMode Then
@@ -424,6 +449,7 @@ Public Class AppXML
                                         ' whose percent-full or PO field is empty or not numeric
                                         ' therefore fails and is kept for retry.
                                         objRti.ShipRTINoTrailerScanner(saFields(1), CLng(0), CLng(saFields(16)), CLng(saFields(9)), CLng(saFields(10)), CLng(0), saFields(4), "", saFields(3), CLng(saFields(2)), CLng(saFields(11)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", saFields(7), False, 1, saFields(8), CLng(0), "", 0, "")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -433,6 +459,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ShipRTINoTrailerScanner(saFields(1), CLng(0), CLng(saFields(16)), CLng(saFields(9)), CLng(saFields(10)), CLng(0), saFields(4), "", saFields(3), CLng(saFields(2)), CLng(saFields(11)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", saFields(7), False, 1, saFields(8), CLng(0), "", 0, "")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "SHIPSHIPMENT"
                                     If gboolTestMode Then
@@ -463,6 +490,7 @@ Public Class AppXML
                                                                             "ShipRTINoTrailer_Scanner", _
                                                                             "OfflineMode_Scanner", _
                                                                             saFields(7), False, CLng(saFields(15)), saFields(8), CLng(saFields(17)), saFields(18), CInt(saFields(19)), "")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -488,6 +516,7 @@ Public Class AppXML
                                                                             "ShipRTINoTrailer_Scanner", _
                                                                             "OfflineMode_Scanner", _
                                                                             saFields(7), False, CLng(saFields(15)), saFields(8), CLng(saFields(17)), saFields(18), CInt(saFields(19)), "")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                             End Select
 skip:

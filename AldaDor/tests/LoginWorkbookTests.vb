@@ -218,6 +218,15 @@ Public Class LoginWorkbookTests
                  wb.miOfflineMode.PerformClick()
                  Pump(200)
                  Assert.Equal("No records to be uploaded", Messages.Single())
+                 ' Lines the service refuses (a receive's refusal comes in its second message) stay
+                 ' in the offline log for the next upload; the good line goes.
+                 wb.miOfflineMode.PerformClick()
+                 Assert.True(AppXML.SaveOfflineLog("FLAG", m_strAccessID, 2, "NOSUCH1", "", m_lLocationID, m_lDeviceID, m_strUsername))
+                 Assert.True(AppXML.SaveOfflineLog("RECEIVE", m_strAccessID, 0, "NOSUCH2", "0", m_lLocationID, m_lDeviceID, m_strUsername, "1"))
+                 Assert.True(AppXML.SaveOfflineLog("FLAGCLEAR", m_strAccessID, 0, "RTI0013", "", m_lLocationID, m_lDeviceID, m_strUsername))
+                 wb.miOfflineMode.PerformClick()
+                 Assert.Empty(Rows("RTIs", "Barcode='RTI0013' AND Flagged=true"))
+                 Assert.Equal({"NOSUCH1", "NOSUCH2"}, File.ReadAllLines(m_sOfflineLog).Select(Function(l) l.Split(","c)(3)))
              End Sub)
     End Sub
 
