@@ -79,10 +79,10 @@ Public Class AppXML
         If System.IO.File.Exists(m_sAuditLog) Then
             ' Progress starts at 1, so pbProgress.Value = iStep is in range from the first counted line.
             pbProgress.Minimum = 1
-            Dim sr As IO.StreamReader = New IO.StreamReader(m_sAuditLog)
+            Dim strstatus As String = ""
+            Using sr As IO.StreamReader = New IO.StreamReader(m_sAuditLog)
             ' ReadToEnd consumes the whole stream, so this loop body runs at most once.
             While Not sr.EndOfStream
-                Dim strstatus As String = ""
                 Dim strAudits As String = sr.ReadToEnd
 
                 ' Test mode switches to the DRASADEX_DEV proxy class. Both branches must stay
@@ -118,10 +118,11 @@ Public Class AppXML
                     pnlUpload.Refresh()
                 End If
             End While
-            sr.Close()
-            ' The file is deleted whatever strstatus said. An exception from AuditFile leaves this
-            ' method before this point, so the file stays for the next attempt.
-            System.IO.File.Delete(m_sAuditLog)
+            End Using
+            ' The file is deleted only when strstatus is empty. After a refusal, or an exception from
+            ' AuditFile, which leaves this method with the reader closed by End Using, it stays for
+            ' the next attempt.
+            If strstatus = "" Then System.IO.File.Delete(m_sAuditLog)
         End If
 
         ' Offline replay runs after the audit upload, and only if the offline file exists.

@@ -247,6 +247,22 @@ Public Class StatusFlagAuditTests
                  Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
                  Assert.Single(Rows("Transactions", "Type='AUDIT' AND Barcode='AUD2' AND Reference='CNT2' AND DeviceID=3 AND UserName='dock'"))
                  Assert.Equal("2", f.btnCounter.Text)
+
+                 ' A record the service refuses keeps the audit log for the next upload, and so does
+                 ' an unreachable service, which leaves the log free for the next offline audit.
+                 SetOffline(True)
+                 Submit(f, "NOSUCH4")
+                 SetOffline(False)
+                 Assert.Contains(",NOSUCH4,", File.ReadAllText(m_sAuditLog))
+                 SetOffline(True)
+                 Dim url As String = m_strProxyURL
+                 m_strProxyURL = "http://127.0.0.1:1"
+                 SetOffline(False)
+                 m_strProxyURL = url
+                 SetOffline(True)
+                 Submit(f, "AUD2")
+                 Assert.Empty(Messages)
+                 Assert.Equal(2, File.ReadAllLines(m_sAuditLog).Length)
              End Sub)
     End Sub
 
