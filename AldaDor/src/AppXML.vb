@@ -79,10 +79,10 @@ Public Class AppXML
         If System.IO.File.Exists(m_sAuditLog) Then
             ' Progress starts at 1, so pbProgress.Value = iStep is in range from the first counted line.
             pbProgress.Minimum = 1
-            Dim sr As IO.StreamReader = New IO.StreamReader(m_sAuditLog)
+            Dim strstatus As String = ""
+            Using sr As IO.StreamReader = New IO.StreamReader(m_sAuditLog)
             ' ReadToEnd consumes the whole stream, so this loop body runs at most once.
             While Not sr.EndOfStream
-                Dim strstatus As String = ""
                 Dim strAudits As String = sr.ReadToEnd
 
                 ' Test mode switches to the DRASADEX_DEV proxy class. Both branches must stay
@@ -118,10 +118,11 @@ Public Class AppXML
                     pnlUpload.Refresh()
                 End If
             End While
-            sr.Close()
-            ' The file is deleted whatever strstatus said. An exception from AuditFile leaves this
-            ' method before this point, so the file stays for the next attempt.
-            System.IO.File.Delete(m_sAuditLog)
+            End Using
+            ' The file is deleted only when strstatus is empty. After a refusal, or an exception from
+            ' AuditFile, which leaves this method with the reader closed by End Using, it stays for
+            ' the next attempt.
+            If strstatus = "" Then System.IO.File.Delete(m_sAuditLog)
         End If
 
         ' Offline replay runs after the audit upload, and only if the offline file exists.
@@ -148,11 +149,12 @@ Public Class AppXML
                         ' Each line has its own Try, so one failing line is set aside and the rest
                         ' still go out. A failure can come from CLng or CInt on a non-numeric
                         ' field, from an index past the end of a short line, or from the web call
-                        ' itself.
+                        ' itself, including a refusal it returns.
                         Try
-                            ' Only an exception keeps a line for retry. A non-empty strstatus
-                            ' returned by the service does not, and a type not listed here reaches
-                            ' skip with no call made.
+                            ' An exception keeps a line for retry. A non-empty status returned by
+                            ' the service is thrown after each call, so a refused line is kept too;
+                            ' for the two receives that is msg, as strstatus there only warns of a
+                            ' flag. A type not listed here reaches skip with no call made.
                             Select Case saFields(0)
                                 Case "ASSOCIATE"
                                     If gboolTestMode Then
@@ -166,6 +168,7 @@ Public Class AppXML
                                         ' saFields(10) here is the percent-full slot of the
                                         ' SaveOfflineLog layout.
                                         objRti.AssociateRTI(saFields(1), saFields(3), saFields(4), saFields(10), CLng(saFields(5)), CLng(saFields(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -175,6 +178,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.AssociateRTI(saFields(1), saFields(3), saFields(4), saFields(10), CLng(saFields(5)), CLng(saFields(6)), strstatus, "AssociateRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "COMPLIANCE"
                                     If gboolTestMode Then
@@ -186,6 +190,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ComplianceRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(9)), saFields(10), saFields(11), CLng(saFields(2)), saFields(12), saFields(13), saFields(14), saFields(15), CLng(saFields(5)), CLng(saFields(6)), CLng(saFields(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -195,6 +200,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ComplianceRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(9)), saFields(10), saFields(11), CLng(saFields(2)), saFields(12), saFields(13), saFields(14), saFields(15), CLng(saFields(5)), CLng(saFields(6)), CLng(saFields(16)), CDbl(0), strstatus, "ComplianceRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "CHANGERTI"
                                     If gboolTestMode Then
@@ -206,6 +212,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ChangeRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -215,6 +222,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ChangeRTI(saFields(1), saFields(3), saFields(4), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeRTI_Scanner", "OfflineMode_Scanner")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "CHANGESKU"
                                     If gboolTestMode Then
@@ -228,6 +236,7 @@ Public Class AppXML
                                         ' CInt on the SKU field overflows above Int32.MaxValue,
                                         ' which sends the line to the retry list.
                                         objRti.ChangeSKU(saFields(1), saFields(3), CInt(saFields(2)), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -237,6 +246,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ChangeSKU(saFields(1), saFields(3), CInt(saFields(2)), CLng(saFields(5)), saFields(7), CLng(saFields(6)), strstatus, "ChangeSKU_Scanner", "OfflineMode_Scanner")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "COMMISSION"
                                     If gboolTestMode Then
@@ -248,6 +258,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.CommissionRTI(saFields(1), CLng(saFields(2)), saFields(3), saFields(4), CLng(0), CLng(saFields(5)), CLng(saFields(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -257,6 +268,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.CommissionRTI(saFields(1), CLng(saFields(2)), saFields(3), saFields(4), CLng(0), CLng(saFields(5)), CLng(saFields(6)), "", strstatus, "CommissionRTI_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "FLAG"
                                     If gboolTestMode Then
@@ -268,6 +280,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.Flag(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -277,6 +290,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.Flag(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "Flag_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "FLAGCLEAR"
                                     If gboolTestMode Then
@@ -288,6 +302,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.FlagClear(saFields(1), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -297,6 +312,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.FlagClear(saFields(1), saFields(3), CLng(saFields(5)), CLng(saFields(6)), strstatus, "FlagClear_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "RECEIVE"
                                     If gboolTestMode Then
@@ -309,6 +325,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
                                         objRti.ReceiveRTILocationScanner(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", saFields(7), saFields(8))
+                                        If msg <> "" Then Throw New Exception(msg)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -319,6 +336,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
                                         objRti.ReceiveRTILocationScanner(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTILocation_Scanner", "OfflineMode_Scanner", saFields(7), saFields(8))
+                                        If msg <> "" Then Throw New Exception(msg)
                                     End If
                                 ' Dock receipts are counted as done but never sent. Because they
                                 ' are not added to slKept, they are gone once the file is deleted.
@@ -337,6 +355,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
                                         objRti.ReceiveRTITrailer(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If msg <> "" Then Throw New Exception(msg)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -347,6 +366,7 @@ Public Class AppXML
                                         Dim strstatus As String = ""
                                         Dim msg As String = ""
                                         objRti.ReceiveRTITrailer(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, msg, "ReceiveRTITrailer_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If msg <> "" Then Throw New Exception(msg)
                                     End If
                                 Case "RECEIVETRAILERCOMPLETE"
                                     If gboolTestMode Then
@@ -358,6 +378,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ReceiveRTITrailerComplete(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -367,6 +388,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ReceiveRTITrailerComplete(saFields(1), CLng(saFields(2)), saFields(3), CLng(saFields(4)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ReceiveRTITrailerComplete_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "SHIPASN"
                                     If gboolTestMode Then
@@ -381,6 +403,7 @@ Public Class AppXML
                                         ' refer to the SaveOfflineLog layout, for example saFields(16)
                                         ' is the issue ID and saFields(9) the quantity.
                                         objRti.ShipASN(saFields(1), CLng(saFields(16)), saFields(4), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -390,6 +413,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ShipASN(saFields(1), CLng(saFields(16)), saFields(4), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipASN_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "SHIPBYLOCATION"
                                     If gboolTestMode Then
@@ -401,6 +425,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ShipRTITransactionOnly(saFields(1), CLng(saFields(16)), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -410,6 +435,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ShipRTITransactionOnly(saFields(1), CLng(saFields(16)), saFields(3), CLng(saFields(2)), CLng(saFields(9)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipByLocation_Scanner", "OfflineMode_Scanner", saFields(7))
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "SHIP"
                                     If gboolTestMode Then
@@ -424,6 +450,7 @@ Public Class AppXML
                                         ' whose percent-full or PO field is empty or not numeric
                                         ' therefore fails and is kept for retry.
                                         objRti.ShipRTINoTrailerScanner(saFields(1), CLng(0), CLng(saFields(16)), CLng(saFields(9)), CLng(saFields(10)), CLng(0), saFields(4), "", saFields(3), CLng(saFields(2)), CLng(saFields(11)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", saFields(7), False, 1, saFields(8), CLng(0), "", 0, "")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -433,6 +460,7 @@ Public Class AppXML
                                         End If
                                         Dim strstatus As String = ""
                                         objRti.ShipRTINoTrailerScanner(saFields(1), CLng(0), CLng(saFields(16)), CLng(saFields(9)), CLng(saFields(10)), CLng(0), saFields(4), "", saFields(3), CLng(saFields(2)), CLng(saFields(11)), CLng(saFields(5)), CLng(saFields(6)), strstatus, "ShipRTINoTrailer_Scanner", "OfflineMode_Scanner", saFields(7), False, 1, saFields(8), CLng(0), "", 0, "")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                                 Case "SHIPSHIPMENT"
                                     If gboolTestMode Then
@@ -463,6 +491,7 @@ Public Class AppXML
                                                                             "ShipRTINoTrailer_Scanner", _
                                                                             "OfflineMode_Scanner", _
                                                                             saFields(7), False, CLng(saFields(15)), saFields(8), CLng(saFields(17)), saFields(18), CInt(saFields(19)), "")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     Else
                                         Dim objRti As New DRASADEX.ReusablesWS()
                                         If m_bUseProxy Then
@@ -488,6 +517,7 @@ Public Class AppXML
                                                                             "ShipRTINoTrailer_Scanner", _
                                                                             "OfflineMode_Scanner", _
                                                                             saFields(7), False, CLng(saFields(15)), saFields(8), CLng(saFields(17)), saFields(18), CInt(saFields(19)), "")
+                                        If strstatus <> "" Then Throw New Exception(strstatus)
                                     End If
                             End Select
 skip:
