@@ -617,9 +617,9 @@ ReadFailed:
                     btnSubmit.BackColor = Color.LimeGreen
                 End If
 
-                ' After a successful complete, each picker goes back to its first entry and the
-                ' trailer, RTI # and counter are cleared for the next trailer.
-                cbLocations.SelectedIndex = 0
+                ' After a successful complete, each picker that holds entries goes back to its first one,
+                ' and the trailer, RTI # and counter are cleared for the next trailer.
+                If cbLocations.Items.Count <> 0 Then cbLocations.SelectedIndex = 0
                 txTrailer.Text = ""
                 cbDockdoors.SelectedIndex = 0
                 cbCarriers.SelectedIndex = 0
