@@ -227,9 +227,11 @@ Public Class frmShip3
                     ' This relies on Load and the counter button having set the text to 0.
                     btnCounter.Text = btnCounter.Text + 1
                     ' After the first accepted scan, destination and shipment are locked, so later
-                    ' scans cannot be posted against a different shipment.
+                    ' scans cannot be posted against a different shipment. Complete, disabled by
+                    ' the last completion, is enabled again.
                     Me.cbLocations.Enabled = False
                     Me.cbShipments.Enabled = False
+                    miComplete.Enabled = True
                     txtBarcodeNbr.Text = ""
                     txtBarcodeNbr.Focus()
 

@@ -98,6 +98,12 @@ Public Class ShipTests
                  Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
                  Assert.Equal("Shipped", Rows("Shipments", "ShipmentID=5001")(0)("Status"))
                  Assert.Equal({"Are you sure you want to complete this shipment?"}, Messages.ToArray())
+                 ' The next shipment's first scan enables Complete again.
+                 Assert.False(f.miComplete.Enabled)
+                 NewRTIs(2, "S3E")
+                 Scan("BOL5004")
+                 Scan("S3E")
+                 Assert.True(f.miComplete.Enabled)
              End Sub)
     End Sub
 
