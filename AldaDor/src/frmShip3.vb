@@ -254,7 +254,8 @@ Public Class frmShip3
                     MessageBox.Show(lResult, m_sLanguageError, MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
 
                     ' On Yes the same scan is sent again with the acknowledge flag set to True.
-                    ' The barcode is then cleared without showing lResult from that second call.
+                    ' Its lResult is handled as the first call's: empty counts the scan and clears
+                    ' the barcode, anything else is shown and the barcode is kept.
                     Dim retChoice As MsgBoxResult = MsgBox(lResult & ". Do you acknowledge that the error has been addressed?", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, m_sLanguageWarning)
                     If retChoice = MsgBoxResult.Yes Then
                         If gboolTestMode = True Then
@@ -275,8 +276,17 @@ Public Class frmShip3
                             End If
                             myWS.ShipRTINoTrailerScanner(m_strAccessID, CLng(cbShipments.SelectedValue), cbLocations.SelectedValue, cbDockdoors.SelectedValue, cbCarriers.SelectedValue, cbFreightTerms.SelectedValue, txTrailer.Text, m_sDriver, txtBarcodeNbr.Text, lSKUID, lQuantity, m_lLocationID, m_lDeviceID, lResult, "ShipRTINoTrailer_Scanner", "ShipRTI_Scanner", m_strUsername, True, cbShipmentMethod.SelectedValue, "", cbType.SelectedValue, txtReference.Text, cbPickUpLocation.SelectedValue, txtStopNbr.Text)
                         End If
-                        txtBarcodeNbr.Text = ""
-                        txtBarcodeNbr.Focus()
+                        If lResult = "" Then
+                            btnSubmit.BackColor = System.Drawing.Color.LimeGreen
+                            btnCounter.Text = btnCounter.Text + 1
+                            Me.cbLocations.Enabled = False
+                            Me.cbShipments.Enabled = False
+                            miComplete.Enabled = True
+                            txtBarcodeNbr.Text = ""
+                            txtBarcodeNbr.Focus()
+                        Else
+                            MessageBox.Show(lResult, m_sLanguageError, MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
+                        End If
                     End If
                 End If
 

@@ -227,6 +227,13 @@ Public Class ShipTests
                  Assert.EndsWith("Do you acknowledge that the error has been addressed?", Messages(2))
                  Assert.Single(Rows("ShipmentItems", "ShipmentID=5004 AND Barcode='S3D'"))
                  Assert.Single(Rows("ShipmentExceptions", "ShipmentID=5004 AND Barcode='S3D'"))
+                 Assert.Equal("1", f.btnCounter.Text)
+                 Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
+                 ' An acknowledged retry that is refused again is shown, and the barcode kept.
+                 Scan("NOPE3")
+                 Assert.Equal({"RTI NOPE3 not found.", "RTI NOPE3 not found.. Do you acknowledge that the error has been addressed?", "RTI NOPE3 not found."}, Messages.Skip(3).ToArray())
+                 Assert.Equal("NOPE3", f.txtBarcodeNbr.Text)
+                 Assert.Equal("1", f.btnCounter.Text)
              End Sub)
     End Sub
 
