@@ -428,7 +428,7 @@ Public Class frmShip
                     ' Offline, only a SHIPADD log record is written, and strErrMsg stays empty
                     ' when that write succeeds.
                     If m_bWorkOffline = True Then
-                        If SaveOfflineLog("SHIPADD", m_strAccessID, "", "", "", m_lLocationID, m_lDeviceID, m_strUsername) = True Then
+                        If SaveOfflineLog("SHIPADD", m_strAccessID, m_lShippingID, tbContainerBarcode.Text, tbPartNbr.Text, m_lLocationID, m_lDeviceID, m_strUsername, tbPartQty.Text, cbCarriers.SelectedValue, tbPONbr.Text, tbShipmentNbr.Text, tbTrigNbr.Text, tbTrailerNbr.Text, cbDockdoors.SelectedValue, cbLocations.SelectedValue, 0, tbBillLadingNbr.Text, 0) = True Then
                             strErrMsg = ""
                         Else
                             strErrMsg = m_sLanguageCannotSaveToOfflineMode

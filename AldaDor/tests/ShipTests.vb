@@ -256,6 +256,15 @@ Public Class ShipTests
                  Assert.Equal(Color.Crimson, f.btnSubmit.BackColor)
                  Assert.False(f.miComplete.Enabled)
                  Assert.Empty(Rows("Shipments", "ShipNbr='ASN-9002'"))
+                 ' Offline the container is kept in the offline log with what was scanned.
+                 SetOffline(True)
+                 f.tbContainerBarcode.Text = ""
+                 Scan("PPN-4")
+                 Scan("Q3")
+                 Scan("OFF1")
+                 Assert.Equal(Color.Gold, f.btnSubmit.BackColor)
+                 Dim saFields As String() = File.ReadAllText(m_sOfflineLog).Split(","c)
+                 Assert.Equal({"SHIPADD", "OFF1", "PN4", "3", "ASN-9002", "300"}, {saFields(0), saFields(3), saFields(4), saFields(9), saFields(12), saFields(16)})
              End Sub)
     End Sub
 
