@@ -98,6 +98,12 @@ Public Class ShipTests
                  Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
                  Assert.Equal("Shipped", Rows("Shipments", "ShipmentID=5001")(0)("Status"))
                  Assert.Equal({"Are you sure you want to complete this shipment?"}, Messages.ToArray())
+                 ' The next shipment's first scan enables Complete again.
+                 Assert.False(f.miComplete.Enabled)
+                 NewRTIs(2, "S3E")
+                 Scan("BOL5004")
+                 Scan("S3E")
+                 Assert.True(f.miComplete.Enabled)
              End Sub)
     End Sub
 
@@ -221,6 +227,13 @@ Public Class ShipTests
                  Assert.EndsWith("Do you acknowledge that the error has been addressed?", Messages(2))
                  Assert.Single(Rows("ShipmentItems", "ShipmentID=5004 AND Barcode='S3D'"))
                  Assert.Single(Rows("ShipmentExceptions", "ShipmentID=5004 AND Barcode='S3D'"))
+                 Assert.Equal("1", f.btnCounter.Text)
+                 Assert.Equal(Color.LimeGreen, f.btnSubmit.BackColor)
+                 ' An acknowledged retry that is refused again is shown, and the barcode kept.
+                 Scan("NOPE3")
+                 Assert.Equal({"RTI NOPE3 not found.", "RTI NOPE3 not found.. Do you acknowledge that the error has been addressed?", "RTI NOPE3 not found."}, Messages.Skip(3).ToArray())
+                 Assert.Equal("NOPE3", f.txtBarcodeNbr.Text)
+                 Assert.Equal("1", f.btnCounter.Text)
              End Sub)
     End Sub
 
@@ -243,6 +256,15 @@ Public Class ShipTests
                  Assert.Equal(Color.Crimson, f.btnSubmit.BackColor)
                  Assert.False(f.miComplete.Enabled)
                  Assert.Empty(Rows("Shipments", "ShipNbr='ASN-9002'"))
+                 ' Offline the container is kept in the offline log with what was scanned.
+                 SetOffline(True)
+                 f.tbContainerBarcode.Text = ""
+                 Scan("PPN-4")
+                 Scan("Q3")
+                 Scan("OFF1")
+                 Assert.Equal(Color.Gold, f.btnSubmit.BackColor)
+                 Dim saFields As String() = File.ReadAllText(m_sOfflineLog).Split(","c)
+                 Assert.Equal({"SHIPADD", "OFF1", "PN4", "3", "ASN-9002", "300"}, {saFields(0), saFields(3), saFields(4), saFields(9), saFields(12), saFields(16)})
              End Sub)
     End Sub
 
